@@ -1,0 +1,50 @@
+Partial Class FrmSatTalepGiris
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents ebat02 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mm3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mm1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mm2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents mm0 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents agirlik As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents agirlik2 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SeparatorControl4 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents PictureEdit1 As DevExpress.XtraEditors.PictureEdit
+    Friend WithEvents LabelControl24 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl25 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents lblacik1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblacik2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblacik3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblozkod1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl26 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl27 As DevExpress.XtraEditors.LabelControl
+    Public WithEvents txtStkKod As DevExpress.XtraEditors.ButtonEdit
+    Public WithEvents txtStkCinsi As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtBirim As DevExpress.XtraEditors.ComboBoxEdit
+    Public WithEvents txtmiktar As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtDepo As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtCarUnvan As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtCarKod As DevExpress.XtraEditors.ButtonEdit
+    Public WithEvents txtTalepEdilenTarih As DevExpress.XtraEditors.DateEdit
+    Public WithEvents txtAciklama As DevExpress.XtraEditors.MemoEdit
+    Public WithEvents txtTalepEden As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtBirimAmiri As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtBirimFiyat As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtTalepNo As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtTalepTar As DevExpress.XtraEditors.DateEdit
+    Public WithEvents txtDovizKodu As DevExpress.XtraEditors.ComboBoxEdit
+    Public WithEvents txtId As DevExpress.XtraEditors.TextEdit
+    Public WithEvents btnInfo As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents btnCarInfo As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents txtKodTip As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtKaynak As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtKaynakId As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtBirim2 As DevExpress.XtraEditors.ComboBoxEdit
+    Public WithEvents txtMiktar2 As DevExpress.XtraEditors.TextEdit
+    Public WithEvents txtmateryal As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtSekil As DevExpress.XtraEditors.ComboBoxEdit
+End Class

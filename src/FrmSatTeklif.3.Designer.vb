@@ -1,0 +1,67 @@
+Partial Class FrmSatTeklif
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl13 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtVerHesNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtVerdaire As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents BandedGridColumn11 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn12 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn13 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn14 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtNot As DevExpress.XtraEditors.MemoEdit
+    Friend WithEvents btnDigerIslemler As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPreview As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnPrint As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BtnPdf As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnWord As DevExpress.XtraBars.BarButtonItem
+
+    Friend WithEvents txtRefNo As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTopGenel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDovTopGenel As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTopKdv As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDovTopKdv As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTopMatrah As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDovTopMatrah As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtTopToplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents txtDovToplam As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl19 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl18 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl12 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl21 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl20 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl7 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents SeparatorControl1 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents BandedGridColumn15 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn16 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn17 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents BandedGridColumn18 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents secTeslimatSekli As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents secOdemeSekli As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents secDovKod As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarSubItem3 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents btnAktivite As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnYeniTedarikciAdayi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnYeniTedarikci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSeciliTedarikci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSeciliTalepBilgi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem15 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem16 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents txtSirket As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents colFiy9 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy5 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy10 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy4 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy7 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy6 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy8 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy3 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colFiy2 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents btnExcel As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BandedGridColumn4 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+End Class

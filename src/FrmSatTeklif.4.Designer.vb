@@ -1,0 +1,61 @@
+Partial Class FrmSatTeklif
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+    Friend WithEvents BandedGridColumn19 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents secKulKod As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents txtFiyatTipi As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents secKodTip As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
+    Friend WithEvents SplitContainerControl1 As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents GroupControl6 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents StandaloneBarDockControl1 As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnSatirKaldir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSatirEkle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnOtomatikGenislik As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSutunSecimi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnDisaVer As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnSiparis As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSiparisFisi As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents RibbonPageGroup2 As DevExpress.XtraBars.Ribbon.RibbonPageGroup
+    Friend WithEvents LabelControl22 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl11 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage1 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents GridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents GridColumn1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn16 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn17 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn18 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn19 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GroupControl8 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents SeparatorControl2 As DevExpress.XtraEditors.SeparatorControl
+    Friend WithEvents LookUpEdit1 As DevExpress.XtraEditors.LookUpEdit
+    Friend WithEvents btnYapistir As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents XtraTabControl2 As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents XtraTabPage3 As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents txtSipRefNo As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents GroupControl25 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl23 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOzkod1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOzkod2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblOzkod3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents txtOzkod1 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtOzkod2 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents txtOzkod3 As DevExpress.XtraEditors.ButtonEdit
+    Friend WithEvents colSATTEKHARACIKLAMA1 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colSATTEKHARACIKLAMA2 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colSATTEKHARACIKLAMA3 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents colSATTEKHAROZKOD As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
+    Friend WithEvents secOzkod As DevExpress.XtraEditors.Repository.RepositoryItemButtonEdit
+    Friend WithEvents btnYukari As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnAsagi As DevExpress.XtraBars.BarButtonItem
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class FrmSatTeklifTop
+    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
+
+End Class
