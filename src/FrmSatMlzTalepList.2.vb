@@ -10,7 +10,7 @@ Partial Public Class FrmSatMlzTalepList
     Dim MasterName As String = ObredexCommon.Islemler.MasterName
     Dim Con As New ObredexCommon.Obredex.Convert
     Dim States As String = ""
-    Dim IResult As New List(Of Integer)
+    Public IResult As New List(Of Integer)
     Dim DtSecim As New DataTable
     Dim Yetki As New Controls(ObredexCommon.Islemler.KulInfo.KULYETKIKOD, ObredexCommon.Islemler.Command)
     ''' <summary>

@@ -147,7 +147,7 @@ Partial Public Class FrmSatTalepGiris
 
             Dim cmd As New System.Data.SqlClient.SqlCommand()
             cmd.Connection = Baglan
-            If Islemler.Uygulama = Uygulama.Mex Then
+            If Islemler.Uygulama = Obredex.Enums.Uygulama.Mex Then
                 ' DEPO_KODU is cast to text so DEPKOD is a string in both branches. A CAST to
                 ' VARCHAR without a length keeps at most 30 characters. A NULL code gives an empty
                 ' DEPKOD but a NULL DEPADI.
@@ -166,7 +166,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
 
             ' The adapter keeps a reference to cmd, so changing CommandText here makes the next
             ' Fill run the unit query.
-            If Islemler.Uygulama = Uygulama.Mex Then
+            If Islemler.Uygulama = Obredex.Enums.Uygulama.Mex Then
                 cmd.CommandText = "SELECT DISTINCT OLCU_BR1 FROM TBLSTSABIT WHERE OLCU_BR1 IS NOT NULL"
             Else
                 cmd.CommandText = "SELECT STKBIRIMKOD from STKBIRIM WITH(NOLOCK) ORDER BY STKBIRIMKOD"
@@ -246,7 +246,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
                 txtKodTip.EditValue = SatinalmaKodTipi.Urun
             End If
 
-            If Islemler.Uygulama = Uygulama.Mex Then
+            If Islemler.Uygulama = Obredex.Enums.Uygulama.Mex Then
                 Select Case Me.txtKodTip.EditValue
                     Case SatinalmaKodTipi.Urun
 

@@ -7,7 +7,6 @@ Imports DevExpress.XtraBars.Ribbon.ViewInfo
 Imports DevExpress.XtraBars.Ribbon
 Imports ObredexCommon.Obredex.Satinalma
 Imports ObredexCommon.Obredex.Enums
-Imports ObredexCommon.Obredex
 
 Partial Public Class FrmSatTalepGiris
     Inherits DevExpress.XtraBars.Ribbon.RibbonForm

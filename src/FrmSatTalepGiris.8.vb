@@ -1,4 +1,5 @@
 Imports ObredexCommon
+Imports ObredexCommon.Obredex
 Imports ObredexCommon.Obredex.Data
 Imports ObredexCommon.Obredex.Editors
 Imports System.Data.SqlClient

@@ -74,14 +74,4 @@ Partial Public Class FrmSatTalepGiris
     Friend WithEvents tabDokuman As DevExpress.XtraTab.XtraTabPage
     Friend WithEvents UserDocument1 As ObredexComponents.userDocument
 
-    ''' <summary>
-    ''' In VB.NET every name in this list gets the As Boolean type, not only the last one, and each
-    ''' starts False.
-    ''' </summary>
-    Dim DepartmanBekle As Boolean
-    Dim OnSipTarBekle As Boolean
-
-    Dim MaxMiktar As Decimal
-    Dim TedarikGun As Decimal
-
 End Class

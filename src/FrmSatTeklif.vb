@@ -38,11 +38,4 @@ Partial Public Class FrmSatTeklif
     Friend WithEvents UserDocument1 As ObredexComponents.userDocument
     Friend WithEvents BandedGridColumn8 As DevExpress.XtraGrid.Views.BandedGrid.BandedGridColumn
 
-    ''' <summary>
-    ''' WithEvents lets this form's Handles clauses subscribe to the typed table's row and column
-    ''' events. Assigning a new table to DtKalem moves those handlers to the new table and detaches
-    ''' them from the old one, so no second subscription is needed after reloading.
-    ''' </summary>
-    Dim WithEvents DtKalem As DataSet1.SATTALEPTEKLIFDataTable
-
 End Class

@@ -246,6 +246,4 @@ Partial Class FrmSatTeklifTop
     Friend WithEvents secTeslimat As DevExpress.XtraEditors.Repository.RepositoryItemLookUpEdit
     Friend WithEvents comboOdemeSekli As DevExpress.XtraEditors.Repository.RepositoryItemComboBox
 
-    Friend WithEvents DtKalem As DataSet1.SATTALEPTEKLIFDataTable
-
 End Class

@@ -205,9 +205,5 @@ Partial Public Class userTopluTalep
         Public Property KodTipi As SatinalmaKodTipi
         Public Property StkKod As String
         Public Property StkCinsi As String
-        Public Property Birim As String
-        Public Property Miktar As Decimal
-        Public Property Kaynak As Moduller
-        Public Property KaynakId As Integer
     End Class
 End Class

@@ -1,0 +1,56 @@
+Imports ObredexCommon
+Imports ObredexCommon.Obredex.Editors
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+' Shared ground of the tests: the start's sign-in (once), unattended messages, and plain SQL for
+' making and reading test data in the stand-in database.
+Public Module TestOrtam
+
+    Private girildi As Boolean
+
+    ''' <summary>Signs in as the start does (the settings' user), and answers every question with OK.</summary>
+    Public Sub Baslat()
+        Messages.Otomatik = True
+        Messages.Cevap = DialogResult.OK
+        Messages.Gecmis.Clear()
+        If girildi Then Exit Sub
+        SelvaVo.Program.GirisYap(SelvaVo.Program.Ayarlar())
+        girildi = True
+    End Sub
+
+    ''' <summary>Runs SQL with @p0, @p1, ... taken from the values; returns the first column of the first row.</summary>
+    Public Function Sql(metin As String, ParamArray degerler As Object()) As Object
+        Using cn As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+            cn.Open()
+            Using k As New SqlCommand(metin, cn)
+                For i = 0 To degerler.Length - 1
+                    k.Parameters.AddWithValue("@p" & i, If(degerler(i), DBNull.Value))
+                Next
+                Return k.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>The rows that the SQL returns.</summary>
+    Public Function Tablo(metin As String, ParamArray degerler As Object()) As DataTable
+        Using cn As New SqlConnection(Islemler.Command.Connection.ConnectionString)
+            Using k As New SqlCommand(metin, cn)
+                For i = 0 To degerler.Length - 1
+                    k.Parameters.AddWithValue("@p" & i, If(degerler(i), DBNull.Value))
+                Next
+                Dim dt As New DataTable
+                Using da As New SqlDataAdapter(k)
+                    da.Fill(dt)
+                End Using
+                Return dt
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>A code no earlier run has used, for test rows that must not meet old ones.</summary>
+    Public Function YeniKod(onEk As String) As String
+        Return onEk & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()
+    End Function
+
+End Module
