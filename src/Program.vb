@@ -91,6 +91,9 @@ Public Module Program
         If tip Is GetType(List(Of Integer)) Then
             Return deger.Split(","c).Where(Function(s) s.Trim <> "").Select(Function(s) CInt(s)).ToList()
         End If
+        If tip Is GetType(List(Of FrmSatTeklifOny.TalepList)) Then
+            Return deger.Split(","c).Where(Function(s) s.Trim <> "").Select(Function(s) New FrmSatTeklifOny.TalepList With {.TalepNo = s.Trim}).ToList()
+        End If
         Return System.Convert.ChangeType(deger, tip, Globalization.CultureInfo.InvariantCulture)
     End Function
 
