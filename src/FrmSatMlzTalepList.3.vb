@@ -122,12 +122,12 @@ Partial Public Class FrmSatMlzTalepList
             Dim Where = ""
             If States = "" Then
                 If State = -1 Then
-                    Where = "SS.DURUM=SS.DURUM"
+                    Where = "SS.SONDURUM=SS.SONDURUM"
                 Else
-                    Where = "SS.DURUM=" & State & ""
+                    Where = "SS.SONDURUM=" & State & ""
                 End If
             Else
-                Where = "SS.DURUM IN(" & States & ")"
+                Where = "SS.SONDURUM IN(" & States & ")"
             End If
             If ObredexCommon.Islemler.Uygulama = Obredex.Enums.Uygulama.obredexNET Then
 
@@ -316,7 +316,7 @@ ORDER BY SS.TALID DESC"
     Private Sub GridView1_PopupMenuShowing(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles SatTalepGridView1.PopupMenuShowing
         Try
 
-            If e.HitInfo.HitTest = DevExpress.XtraGrid.Views.Grid.ViewInfo.GridHitTest.Row Then
+            If e.HitInfo.InRow Then
                 ' On data rows the grid's built-in menu is suppressed and PopupMenu1 is shown at
                 ' the click point, converted to screen coordinates.
                 e.Allow = False

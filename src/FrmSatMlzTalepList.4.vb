@@ -356,7 +356,7 @@ WHERE SATAKTREFNO=@REFNO ORDER BY SATAKTTAR DESC"
                 Sip.Yeni(SipList.Result(0).FisTipNo)
                 Sip.txtcarkod.Text = ""
                 Dim SatSip As New SatinalmaSiparis
-                Call SatSip.SiparisOlustur(2, SiparisStok, Sip)
+                Call SatSip.SiparisOlustur(GridViewTeklifList.GetFocusedRowCellValue("SATTEKFISID"), SiparisStok, Sip)
                 Sip.ShowDialog()
             End If
 

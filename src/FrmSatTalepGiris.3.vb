@@ -68,9 +68,9 @@ Partial Public Class FrmSatTalepGiris
                             If Carpan = 1 And Bolen = 1 Then
                                 txtMiktar2.EditValue = 0
                             Else
-                                ' Second quantity = quantity × factor ÷ divisor. For example, 10 ×
-                                ' 12 ÷ 1 gives 120, and 10 × 1 ÷ 4 gives 2.5.
-                                txtMiktar2.EditValue = CDec(txtmiktar.EditValue) * Carpan / Bolen
+                                ' Second quantity = quantity × divisor ÷ factor, as in the edit
+                                ' handlers. For example, 10 × 12 ÷ 1 gives 120, and 10 × 1 ÷ 4 gives 2.5.
+                                txtMiktar2.EditValue = CDec(txtmiktar.EditValue) * Bolen / Carpan
                             End If
                             IsCalculating = False
                         End If
@@ -148,7 +148,7 @@ Partial Public Class FrmSatTalepGiris
                             ElseIf Carpan = 1 And Bolen = 1 Then
                                 txtMiktar2.EditValue = 0D
                             Else
-                                txtMiktar2.EditValue = CDec(txtmiktar.EditValue) * Carpan / Bolen
+                                txtMiktar2.EditValue = CDec(txtmiktar.EditValue) * Bolen / Carpan
                             End If
                             IsCalculating = False
                         End If
@@ -269,10 +269,9 @@ Partial Public Class FrmSatTalepGiris
                         If Baglan.State = ConnectionState.Open Then Baglan.Close()
                         Dim Fcar As New FrmListCarKart(True)
                         If Fcar.ShowDialog = Windows.Forms.DialogResult.OK Then
-                            ' The reload always passes Musteri, so a code picked here fills the
-                            ' customer fields even when this call began with OnGorulen. txtCarTip
-                            ' must have a selected item here.
-                            CariGetir(Fcar.Result(0).CarKod, CarType.Musteri, txtCarTip.SelectedItem.ToString.Trim)
+                            ' The reload passes the same Tip, so the picked code fills the fields
+                            ' this call began with. txtCarTip must have a selected item here.
+                            CariGetir(Fcar.Result(0).CarKod, Tip, txtCarTip.SelectedItem.ToString.Trim)
                         End If
                     End If
 
@@ -290,7 +289,7 @@ Partial Public Class FrmSatTalepGiris
                         If Baglan.State = ConnectionState.Open Then Baglan.Close()
                         Dim Fpot As New FrmListPotKart(FrmListPotKart.PotType.Potansiyel, True)
                         If Fpot.ShowDialog = Windows.Forms.DialogResult.OK Then
-                            CariGetir(Fpot.Result(0).SatKod, CarType.Musteri, txtCarTip.SelectedItem.ToString.Trim)
+                            CariGetir(Fpot.Result(0).SatKod, Tip, txtCarTip.SelectedItem.ToString.Trim)
                         End If
                     End If
                 End If
@@ -497,7 +496,7 @@ Partial Public Class FrmSatTalepGiris
             ' close, and any other answer cancels it.
             If Bekle = True Then
                 If Msg.Sor("Ekrandaki Bilgi Kayıt Edilmemiş." & vbCrLf &
-                "Yinede Yeni Kayıt Açmak İstediğinizden Emin misiniz ...", True) = Windows.Forms.DialogResult.OK Then
+                "Yinede Çıkmak İstediğinizden Emin misiniz ...", True) = Windows.Forms.DialogResult.OK Then
                     e.Cancel = False
                 Else
                     e.Cancel = True

@@ -207,10 +207,10 @@ Partial Public Class FrmSatTalepGiris
                 txtId.Text = RefNo.ToString.Trim
                 txtImages.Images.Clear()
                 DtResim.Rows.Clear()
-                ' Pictures are read from SatinalmaPath & TalepNo & "\". A missing folder throws,
+                ' Pictures are read from SatinalmaPath & TalepNo & the separator. A missing folder throws,
                 ' and this inner Try swallows it so the rest of the load goes on.
                 Try
-                    Dim ResimPath As String = ObredexCommon.Islemler.Path.SatinalmaPath & txtTalepNo.Text.Trim & "\"
+                    Dim ResimPath As String = ObredexCommon.Islemler.Path.SatinalmaPath & txtTalepNo.Text.Trim & IO.Path.DirectorySeparatorChar
                     Dim Dosyalar As String() = System.IO.Directory.GetFiles(ResimPath)
                     For Each resim As String In Dosyalar
                         Dim fInfo As New IO.FileInfo(resim)

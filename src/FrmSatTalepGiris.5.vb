@@ -391,7 +391,7 @@ Partial Public Class FrmSatTalepGiris
                         For i As Integer = 0 To txtImages.Images.Count - 1
                             If DtResim.Rows.Count Then
                                 If Not txtImages.Images(i).Equals(My.Resources.ResimYok) Then
-                                    Dim UrunYol As String = Yol & "\" & DtResim(i)(0).ToString
+                                    Dim UrunYol As String = Yol & IO.Path.DirectorySeparatorChar & DtResim(i)(0).ToString
                                     ' An existing file with the same name is kept, never
                                     ' overwritten.
                                     If My.Computer.FileSystem.FileExists(UrunYol) = False Then

@@ -203,7 +203,7 @@ Public Class FrmSatTalepGirisTop
             For Each Id As Integer In TalId
                 Komut.CommandText = "select * FROM SATTALEP WITH(NOLOCK) WHERE TALID='" & Id & "'"
                 Oku = Komut.ExecuteReader
-                If Oku.Read Then
+                If Oku.HasRows Then
                     Dt.Load(Oku)
                     Oku.Close()
                 Else
@@ -791,7 +791,9 @@ Public Class FrmSatTalepGirisTop
                         Dim talId As Integer = If(UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALID").ToString.Trim = "", 0, UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALID").ToString.Trim)
                         Dim TalepNo As String = UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALNO").ToString
                         Dim TakipNo As String = UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALTAKIPNO").ToString
-                        Dim Durum As Integer = If(UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALDURUM").ToString.Trim = "", 0, UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALDURUM").ToString.Trim)
+                        ' TALDURUM is a grid-only column added by UserTopluTalep1.Yeni; rows loaded by
+                        ' YeniTalep or Eski have none, so a missing cell counts as 0.
+                        Dim Durum As Integer = If(System.Convert.ToString(UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALDURUM")).Trim = "", 0, UserTopluTalep1.GridViewSatTalepTop.GetRowCellValue(sat, "TALDURUM").ToString.Trim)
                         KodTip = CInt(KodTip)
                         Dim KulAd As New ObredexCommon.Obredex.Satinalma.ISatinAlma(ObredexCommon.Islemler.KulKod, ObredexCommon.Islemler.KulAdi)
                         Komut.Parameters.Clear()

@@ -359,9 +359,10 @@ WHERE SATAKTREFNO='" & TalepID & "' and SATAKTTIPI NOT IN (0,1,2) ORDER BY SATAK
                         dr.Close()
 
                         ' The document check applies only to approvals, and only when the
-                        ' GTalepOnayDokumanZorunlu parameter is 1. It counts the rows in
-                        ' UserDocument1's document list.
+                        ' GTalepOnayDokumanZorunlu parameter is 1. It loads this request's documents
+                        ' into UserDocument1 and counts them.
                         If drm = "Onaylandı" AndAlso ObredexCommon.Obredex.Params.ParamList.Satinalma.GTalepOnayDokumanZorunlu = 1 Then
+                            UserDocument1.Getir(Islemler.Path.SatinalmaPath & Dt.Rows(x).Item("TALNO").ToString.Trim)
                             If UserDocument1.GridView1.DataRowCount = 0 Then
                                 Msg.Mesaj("Talep No: " & Dt.Rows(x).Item("TALNO") & " için doküman yüklenmesi zorunludur." & vbCrLf & "Lütfen doküman ekleyiniz.", True)
 

@@ -140,6 +140,8 @@ Partial Public Class FrmSatTeklif
             BaslikGetir()
             GizleGoster()
             Temizle()
+            ' A quote opened by Eski before Load was summed on the empty first binding.
+            AltToplam()
             Call SatinalmaIslemler.GetFiyatCaption(SatTeklifBanded1)
 
             Dim DtAlan As New DataTable
@@ -255,8 +257,9 @@ Partial Public Class FrmSatTeklif
             Dim DR As SqlDataReader = Cmmd.ExecuteReader
             If DR.Read Then
                 txtTarih.EditValue = CDate(DR("SATTEKFISTAR"))
-                txtDovKuru.EditValue = CDec(DR("SATTEKFISDOVKUR"))
+                ' The currency goes first: its handler puts today's rate, the saved rate replaces it.
                 txtDovKod.SelectedItem = DR("SATTEKFISDOVKOD")
+                txtDovKuru.EditValue = CDec(DR("SATTEKFISDOVKUR"))
                 txtEvrakNo.Text = DR("SATTEKFISEVRAKNO")
                 txtOdemeSekli.SelectedItem = DR("SATTEKFISODEMESEKLI")
                 txtTedEPosta.Text = DR("SATTEKFISEPOSTA")
@@ -265,9 +268,11 @@ Partial Public Class FrmSatTeklif
                 txtTedUnvan.Text = DR("SATTEKFISCARUNVAN")
                 txtTedYetkili.Text = DR("SATTEKFISCARYETKILI")
                 txtTeslimatSekli.EditValue = DR("SATTEKFISTESLIMAT").ToString.Trim
-                ' A 1900 due date is shown as empty, the same as in Temizle.
-                txtVadeTAr.EditValue = If(CDate(DR("SATTEKFISVADETAR")).Year = 1900, Nothing, CDate(DR("SATTEKFISVADETAR")))
+                ' The days go first: their handler sets the date to today + days, and the saved date
+                ' set after them counts the days again from today. A 1900 due date is shown as
+                ' empty (Nothing, not a Date's zero value), the same as in Temizle.
                 txtVadeGun.EditValue = CInt(DR("SATTEKFISVADEGUN"))
+                txtVadeTAr.EditValue = If(CDate(DR("SATTEKFISVADETAR")).Year = 1900, Nothing, DR("SATTEKFISVADETAR"))
                 txtVerdaire.Text = DR("SATTEKFISVERDAIRE")
                 txtVerHesNo.Text = DR("SATTEKFISVERHESNO")
                 txtNot.Text = DR("SATTEKFISNOT")

@@ -232,6 +232,12 @@ where (CARKOD + CARUNVAN) LIKE '%' + @Ara + '%'"
                 ' open the pick list.
                 If Toplam = 1 Then
                     If Islemler.Uygulama = Obredex.Enums.Uygulama.GenelMuhasebe Then
+                        cmd.CommandText = "select top 1 * from (
+select dbo.TRK(CARI_KOD) CARKOD,dbo.TRK(CARI_ISIM) CARUNVAN,'Cari' as 'Tipi' from TBLCASABIT
+UNION ALL 
+SELECT SATKOD,SATUNVAN,'Aday' FROM SATKART)a
+where (CARKOD + CARUNVAN) LIKE '%' + @Ara + '%'
+order by a.CARKOD,a.[Tipi]"
                     Else
                         ' The Tipi values "Cari" and "Aday" become KodTipi, which makes CariGetir
                         ' read CARKART or SATKART.

@@ -66,7 +66,7 @@ Partial Public Class FrmSatTeklif
                 End If
             End If
 
-            If CType(txtVadeTAr.EditValue, Date).ToString("yyyyMMdd") < Now.ToString("yyyyMMdd") Then
+            If txtVadeTAr.EditValue IsNot Nothing AndAlso CType(txtVadeTAr.EditValue, Date).ToString("yyyyMMdd") < Now.ToString("yyyyMMdd") Then
                 If Msg.Sor("Vade Tarihi Bugünden Küçük." + ControlChars.NewLine +
                            "Yinede Kayıt İşlemine Devam Etmek İstediğinizden Emin misiniz ...", True) = DialogResult.OK Then
                 Else
@@ -86,7 +86,7 @@ Partial Public Class FrmSatTeklif
 
             Komut.Connection = Baglanti
             If txtTedKodTip.Text.Trim = "Cari" Then
-                If Islemler.Uygulama = Enums.Uygulama.TEK Then
+                If Islemler.Uygulama = Enums.Uygulama.GenelMuhasebe Then
                     Komut.CommandText = "select *,cast(0 as int) CARKARALISTEFLAG,cast(1 as int) CARCALFLAG," + ControlChars.NewLine +
         "'' CARUYARI" + ControlChars.NewLine +
         "from TBLCASABIT WHERE CARI_KOD=@CARKOD"
@@ -155,7 +155,7 @@ Partial Public Class FrmSatTeklif
                     EvrakNo = Dr("EvrakNo").ToString()
                     Dr.Close()
                     Komut.CommandText = "UPDATE  " & Islemler.SirketName & "..EVRAKNO SET EVRNO='" & EvrNo &
-                                        "' WHERE EVRNOMODUL=" & Enums.EvrakNo.TedTeklifNo & ""
+                                        "' WHERE EVRNOMODUL=" & Enums.EvrakNo.TedTeklifNo & " AND EVRSIRANO=1"
                     Komut.ExecuteNonQuery()
                 Else
                     Dr.Close()

@@ -25,7 +25,7 @@ Public Class FrmSatTeklifList
     End Class
     Public Result As New List(Of IResult)
     Dim Msg As New ObredexCommon.Obredex.Editors.Messages(ObredexCommon.Islemler.ApplicationName)
-    Sub New(_FormDialog As Boolean)
+    Sub New(Optional _FormDialog As Boolean = False)
         InitializeComponent()
         FormDialog = _FormDialog
     End Sub

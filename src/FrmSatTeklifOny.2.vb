@@ -53,7 +53,7 @@ Partial Public Class FrmSatTeklifOny
                 Cmt.CommandText = " select TOP 1 SATAKTTIPI,SATAKTDURUM from SATAKT WITH(NOLOCK)
 WHERE SATAKTREFNO=@TalepNo ORDER BY SATAKTTAR DESC"
                 Dim RD = Cmt.ExecuteReader
-                Dim Typ As SatinAlmaTalepleri
+                Dim Typ As SatinAlmaTalepleri = Nothing
                 If RD.Read Then
                     Typ = CInt(RD("SATAKTTIPI").ToString.Trim)
                     ' The reader is closed on both branches because the next command runs on the
@@ -109,7 +109,6 @@ WHERE SATTEKFISID=SATTEKHARFISID AND SATTEKHARTALID=TALID and SATTEKHARTALID=@Ta
             Dt.Columns.Add("SATAKTNEDEN", GetType(String))
             Dt.Columns.Add("KIYAS", GetType(Decimal))
 
-            GridControl1.DataSource = DtTalepList
             For I As Integer = 0 To Dt.Rows.Count - 1
                 Dim Miktar As Decimal
                 ' An empty quantity counts as 0. A zero or negative ordered quantity is replaced
@@ -164,6 +163,8 @@ order by BASTANITEMNO"
             Dw = Dt.DefaultView
 
             GridControl2.DataSource = Dw
+            ' Bound after the quote view, so the first focused request already filters it and totals its lines.
+            GridControl1.DataSource = DtTalepList
             If GridView1.FocusedRowHandle >= 0 Then Dw.RowFilter = "SATTEKHARTALID='" & TalepNo & "'"
             GridView1.OptionsBehavior.Editable = True
             Dim DsTeklif As New DataSet
@@ -246,6 +247,8 @@ order by BASTANITEMNO"
 
             Dim _Grid As New ObredexCommon.Obredex.Views.Grid(GridView1)
             _Grid.ListeAyar(50, True)
+            ' The list settings make the view non-editable; the constructor opened it for the "Red" buttons.
+            GridView1.OptionsBehavior.Editable = True
             Dim _Grid4 As New ObredexCommon.Obredex.Views.Grid(GridView4)
             _Grid4.ListeAyar(50, True)
             colSATTEKFISTESLIMAT.ColumnEdit = New ObredexCommon.Obredex.Data.TTech.Repository.TeslimatTipGrid(ObredexCommon.Islemler.Command)

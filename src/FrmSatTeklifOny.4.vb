@@ -92,8 +92,8 @@ Partial Public Class FrmSatTeklifOny
                     End If
                     If sattekharTedMiktar <> 0 Then
                         If sattekharSipMiktar <> 0 Then
-                            ' A price type of "" or "0" counts as not selected.
-                            If sattekharFiyTip = "" OrElse sattekharFiyTip = "0" Then 'Sipariş Oluşturulacak Satırlar için Fiyat Tipi Seçilmesi Zorunlu
+                            ' A price type of "", "0" or "-1" (the quote's "none") counts as not selected.
+                            If sattekharFiyTip = "" OrElse sattekharFiyTip = "0" OrElse sattekharFiyTip = "-1" Then 'Sipariş Oluşturulacak Satırlar için Fiyat Tipi Seçilmesi Zorunlu
                                 Msg.Mesaj("Lütfen Sipariş Oluşturulacak Satırlar İçin Fiyat Tipi Seçiniz...", True)
                                 Secim(sattekharTalId, sattekharId)
                                 Exit Sub
@@ -200,6 +200,8 @@ Partial Public Class FrmSatTeklifOny
                 Dim TalepID_ As String = ""
                 For i As Integer = 0 To Dt.Rows.Count - 1
                     Dim dr As DataRow = Dt.Rows(i)
+                    ' A rejected request orders nothing, so its lines are written and grouped with 0.
+                    If dr("SATAKTNEDEN").ToString.Trim <> "" Then dr("SATTEKHARSIPMIKTAR") = 0D
                     Dim talMiktar As Decimal = dr("TALMIKTAR").ToString
                     Dim sattekharTedMiktar As Decimal = If(dr("SATTEKHARTEDMIKTAR").ToString() = "", "0", dr("SATTEKHARTEDMIKTAR").ToString())
                     Dim sattekharSipMiktar As Decimal = If(dr("SATTEKHARSIPMIKTAR").ToString() = "", "0", dr("SATTEKHARSIPMIKTAR").ToString())
@@ -229,7 +231,7 @@ Partial Public Class FrmSatTeklifOny
                 For i As Integer = 0 To (GridView1.DataRowCount - 1)
                     Dim talId As String = GridView1.GetRowCellValue(i, "TALID").ToString
                     Dim AktNeden As String = GridView1.GetRowCellValue(i, "SATAKTNEDEN").ToString
-                    Dim TalepKalDurum As Obredex.Enums.SatinAlmaTalepKalan = CType(txtTalepKalDurum.EditValue, Obredex.Enums.SatinAlmaTalepKalan)
+                    Dim TalepKalDurum As Obredex.Enums.SatinAlmaTalepKalan = CType(CInt(GridView1.GetRowCellValue(i, "TALKALDURUM")), Obredex.Enums.SatinAlmaTalepKalan)
                     Dim talMiktar As Decimal = GridView1.GetRowCellValue(i, "TALMIKTAR").ToString
                     Dim satTeklifVeren As Decimal = 0
                     If AktNeden = "" Then 'Aktivite Nedeni Seçili Değilse

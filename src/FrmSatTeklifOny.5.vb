@@ -405,10 +405,15 @@ Partial Public Class FrmSatTeklifOny
         Try
             If GridView1.FocusedRowHandle < 0 Then Exit Sub
             If Msg.Sor("Seçili Talebi Teklif Onay / Red Ekranından Kaldırmak İstediğinizden Emin misiniz ...", True) = Windows.Forms.DialogResult.OK Then
-                ' The row is removed only from the in-memory table. AcceptChanges drops it from Dt
-                ' rather than leaving it marked as deleted.
+                ' The request and its quote lines are removed only from the in-memory tables, so the
+                ' save neither checks nor orders them. AcceptChanges drops them rather than leaving
+                ' them marked as deleted.
+                For Each Satir As DataRow In Dt.Select("SATTEKHARTALID=" & CInt(GridView1.GetFocusedRowCellValue("TALID")))
+                    Satir.Delete()
+                Next
                 GridView1.DeleteRow(GridView1.FocusedRowHandle)
                 Dt.AcceptChanges()
+                DtTalepList.AcceptChanges()
             Else
 
             End If

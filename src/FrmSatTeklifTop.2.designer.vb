@@ -1034,7 +1034,7 @@ Partial Class FrmSatTeklifTop
        ' colSATTEKHARACIKLAMA3
        ' 
        colSATTEKHARACIKLAMA3.Caption = "Açıklama 3"
-       colSATTEKHARACIKLAMA3.FieldName = "lSATTEKHARACIKLAMA3"
+       colSATTEKHARACIKLAMA3.FieldName = "SATTEKHARACIKLAMA3"
        colSATTEKHARACIKLAMA3.Name = "colSATTEKHARACIKLAMA3"
        colSATTEKHARACIKLAMA3.Visible = True
        ' 

@@ -240,13 +240,13 @@ SATKARALISTEFLAG CARKARALISTEFLAG,SATKOD CARKOD,SATUNVAN CARUNVAN,SATYETKILI CAR
         Try
             If Uygulama = Enums.Uygulama.Seg Then
                 Dim ListeCari As New FrmListNCarKart(True)
-                If ListeCari.ShowDialog Then
-                    CariGetir(CarType.Cari, ListeCari.Result(0).CARI_KOD)
+                If ListeCari.ShowDialog = DialogResult.OK Then
+                    CariGetir(ListeCari.Result(0).CARI_KOD, "tedarikçi", "Kayıtlı")
                 End If
             Else
                 Dim ListeCari As New FrmListCarKart(True)
-                If ListeCari.ShowDialog Then
-                    CariGetir(CarType.Cari, ListeCari.Result(0).CarKod)
+                If ListeCari.ShowDialog = DialogResult.OK Then
+                    CariGetir(ListeCari.Result(0).CarKod, "tedarikçi", "Kayıtlı")
                 End If
             End If
 
@@ -360,9 +360,9 @@ where (CARKOD + CARUNVAN) LIKE '%' + @Ara + '%'"
                 If SayYuz = 1 Then
                     If Uygulama = Enums.Uygulama.Seg Then
                         sqlcmd.CommandText = "select top 1 * from (
-select dbo.TRK(CARI_KOD) CARKOD,dbo.TRK(CARI_ISIM) CARUNVAN,'Cari' as 'Tipi' from TBLCASABIT
+select dbo.TRK(CARI_KOD) CARKOD,dbo.TRK(CARI_ISIM) CARUNVAN,'Kayıtlı' as 'Tipi' from TBLCASABIT
 UNION ALL 
-SELECT SATKOD,SATUNVAN,'Aday' FROM SATKART)a
+SELECT SATKOD,SATUNVAN,'Kayıtsız' FROM SATKART)a
 where (CARKOD + CARUNVAN) LIKE '%' + @Ara + '%'
 order by a.CARKOD,a.[Tipi]"
                     Else
@@ -391,12 +391,12 @@ order by a.CARKOD,a.[Tipi]"
                     If Uygulama = Enums.Uygulama.Seg Then
                         Dim ListeCari As New FrmListNCarKart(True)
                         If ListeCari.ShowDialog = DialogResult.OK Then
-                            CariGetir(CarType.Cari, ListeCari.Result(0).CARI_KOD)
+                            CariGetir(ListeCari.Result(0).CARI_KOD, "tedarikçi", "Kayıtlı")
                         End If
                     Else
                         Dim ListeCari As New FrmListCarKart(True)
                         If ListeCari.ShowDialog = DialogResult.OK Then
-                            CariGetir(CarType.Cari, ListeCari.Result(0).CarKod)
+                            CariGetir(ListeCari.Result(0).CarKod, "tedarikçi", "Kayıtlı")
                         End If
                     End If
                 End If

@@ -50,7 +50,7 @@ Partial Public Class FrmSatTeklifTop
                 Dim KodTipi As SatinalmaKodTipi = CType(BandedGridView1.GetFocusedRowCellValue("TALKODTIP").ToString.Trim, SatinalmaKodTipi)
                 ' Each request keeps its photos in a folder named after its TALNO. SatinalmaPath
                 ' is joined with no separator, so it must already end with one.
-                Dim directoryPath As String = Islemler.Path.SatinalmaPath & TalepNo & "\"
+                Dim directoryPath As String = Islemler.Path.SatinalmaPath & TalepNo & IO.Path.DirectorySeparatorChar
                 ' A request with no photo folder makes GetFiles throw. This inner Catch clears the
                 ' slider so the activity grid and buttons below are still refreshed.
                 Try

@@ -104,12 +104,13 @@ Partial Public Class FrmSatTeklifTop
 
             For I As Integer = 0 To BList
 
-                Dim vadeTarih As Date = Date.MinValue
-                Dim termTarih As Date = Date.MinValue
-                Dim doviz_vadeGun As Integer = 0
-                Dim doviz_kur As Integer = 0
-                Dim fiyat As Decimal = Decimal.Zero
-                Dim tutar As Decimal = Decimal.Zero
+                ' Each test reads the row's own value, so only unset cells (year-1 dates, zero numbers) are blanked.
+                Dim vadeTarih As Date = If(IsDate(BandedGridView1.GetRowCellValue(I, "SATTEKHARVADETAR")), CDate(BandedGridView1.GetRowCellValue(I, "SATTEKHARVADETAR")), Date.MinValue)
+                Dim termTarih As Date = If(IsDate(BandedGridView1.GetRowCellValue(I, "SATTEKHARTERMINTAR")), CDate(BandedGridView1.GetRowCellValue(I, "SATTEKHARTERMINTAR")), Date.MinValue)
+                Dim doviz_vadeGun As Integer = If(IsNumeric(BandedGridView1.GetRowCellValue(I, "SATTEKHARVADEGUN")), CInt(BandedGridView1.GetRowCellValue(I, "SATTEKHARVADEGUN")), 0)
+                Dim doviz_kur As Decimal = If(IsNumeric(BandedGridView1.GetRowCellValue(I, "SATTEKHARDOVKUR")), CDec(BandedGridView1.GetRowCellValue(I, "SATTEKHARDOVKUR")), 0D)
+                Dim fiyat As Decimal = If(IsNumeric(BandedGridView1.GetRowCellValue(I, "SATTEKHARFIYAT")), CDec(BandedGridView1.GetRowCellValue(I, "SATTEKHARFIYAT")), 0D)
+                Dim tutar As Decimal = If(IsNumeric(BandedGridView1.GetRowCellValue(I, "SATTEKHARTUTAR")), CDec(BandedGridView1.GetRowCellValue(I, "SATTEKHARTUTAR")), 0D)
 
                 ' Date.MinValue has Year 1, so this test matches an unset date.
                 If vadeTarih.Year = 1 Then
@@ -154,6 +155,9 @@ Partial Public Class FrmSatTeklifTop
             GridColumn7.ColumnEdit = New ObredexCommon.Obredex.Satinalma.SatinAlmaKodTipGrid()
 
             OdemeGetir()
+            GizleGoster()
+            ' The buttons follow the reference number from the start, also when Yeni left it empty (no TextChanged).
+            txtRefNo_TextChanged(txtRefNo, EventArgs.Empty)
 
             ' This is reached only if every step above succeeds. Any exception skips the remaining
             ' steps and goes to Msg.Hata.

@@ -200,6 +200,14 @@ ORDER BY SATTEKFISCARUNVAN"
         End Try
     End Sub
 
+    Private Sub BarButtonItem1_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem1.ItemClick
+        GridView1.SelectAll()
+    End Sub
+
+    Private Sub BarButtonItem2_ItemClick(sender As Object, e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem2.ItemClick
+        GridView1.ClearSelection()
+    End Sub
+
     Private Sub FrmSatinalmaSiparis_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
 

@@ -40,6 +40,8 @@ Public Module Program
         Islemler.LayoutPath = IO.Path.Combine(klasor, ayar("LayoutPath").Value)
         IO.Directory.CreateDirectory(Islemler.Path.SatinalmaPath)
         IO.Directory.CreateDirectory(Islemler.LayoutPath)
+        ObredexCrmForms.FrmTopluMail.SmtpSunucu = ayar("SmtpServer").Value
+        ObredexCrmForms.FrmTopluMail.SmtpPort = CInt(ayar("SmtpPort").Value)
 
         Dim kullanici = KullaniciBilgileriniDoldur(ayar("KulKod").Value, Islemler.Command)
         If kullanici.Count = 0 OrElse Not kullanici(0).KULAKTIF Then
@@ -76,10 +78,10 @@ Public Module Program
             Throw New ApplicationException("Form bulunamadı: " & args(0))
         End If
         Dim degerler = args.Skip(1).ToArray()
-        For Each kurucu In tip.GetConstructors()
+        For Each kurucu In tip.GetConstructors().OrderBy(Function(k) k.GetParameters().Length)
             Dim p = kurucu.GetParameters()
-            If p.Length = degerler.Length Then
-                Return CType(kurucu.Invoke(p.Select(Function(x, i) Cevir(degerler(i), x.ParameterType)).ToArray()), Form)
+            If p.Length >= degerler.Length AndAlso p.Skip(degerler.Length).All(Function(x) x.IsOptional) Then
+                Return CType(kurucu.Invoke(p.Select(Function(x, i) If(i < degerler.Length, Cevir(degerler(i), x.ParameterType), x.DefaultValue)).ToArray()), Form)
             End If
         Next
         Throw New ApplicationException(args(0) & " için " & degerler.Length & " bağımsız değişkenli kurucu yok.")

@@ -295,7 +295,8 @@ Partial Public Class userTopluTalep
                         ' Service codes are looked up in HIZMET, or in TBLSTSABIT under TTECH, and
                         ' code, name and unit are written straight into the row. Stock codes go
                         ' through StokGetir instead.
-                        If KodTip = Obredex.Enums.StkKodTipi.HizmetKod Then
+                        ' An empty code type is not compared as a number; it gets the message below.
+                        If KodTip <> "" AndAlso KodTip = Obredex.Enums.StkKodTipi.HizmetKod Then
                             If cn.State = ConnectionState.Open Then cn.Close()
                             cn.Open()
                             Dim sorgu As New SqlCommand With {
@@ -477,6 +478,7 @@ Partial Public Class userTopluTalep
                     End If
 
             End Select
+            If cn.State = ConnectionState.Open Then cn.Close()
 
         Catch ex As Exception
 

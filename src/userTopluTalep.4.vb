@@ -62,6 +62,7 @@ Partial Public Class userTopluTalep
 					End If
 				End If
 			End If
+			If V1.State = 1 Then V1.Close()
 
 		Catch ex As Exception
 			Msg.Hata(ex)
@@ -93,9 +94,9 @@ Partial Public Class userTopluTalep
 					Dr.Close()
 				Else
 					Dr.Close()
-					Dim CarKartLst As New ObredexCariForms.FrmListNCarKart(True)
-					If CarKartLst.ShowDialog = DialogResult.OK Then
-						StokGetir(CarKartLst.Result(0).CARI_KOD.ToString.Trim)
+					Dim StokLst As New ObredexStokForms.FrmListStk(True)
+					If StokLst.ShowDialog = DialogResult.OK Then
+						StokGetir(StokLst.Result(0).StkKod.ToString.Trim)
 					End If
 				End If
 			Else
@@ -116,15 +117,16 @@ Partial Public Class userTopluTalep
 					If Bolen = 0 Then Bolen = 1
 					YanBekle = False
 					Dr.Close()
+					StokAlisGetir(Kod)
 				Else
 					Dr.Close()
-					Dim CarKartLst As New ObredexCariForms.FrmListCarKart(True)
-					If CarKartLst.ShowDialog = DialogResult.OK Then
-						StokGetir(CarKartLst.Result(0).CarKod.ToString.Trim)
+					Dim StokLst As New ObredexStokForms.FrmListStk(True)
+					If StokLst.ShowDialog = DialogResult.OK Then
+						StokGetir(StokLst.Result(0).StkKod.ToString.Trim)
 					End If
 				End If
-				StokAlisGetir(Kod)
 			End If
+			If V1.State = 1 Then V1.Close()
 			StkDetay()
 		Catch ex As Exception
 			Msg.Hata(ex)
@@ -245,6 +247,7 @@ Partial Public Class userTopluTalep
 				k += 1
 			Next
 			GridControl1.DataSource = Dt
+			If cns.State = 1 Then cns.Close()
 			Bekle = False
 		Catch ex As Exception
 			Msg.Hata(ex)
@@ -268,7 +271,7 @@ Partial Public Class userTopluTalep
 				cm1.Parameters.Clear()
 				cm1.Parameters.AddWithValue("@TalId", i)
 				dr = cm1.ExecuteReader
-				If dr.Read Then
+				If dr.HasRows Then
 					Dt.Load(dr)
 					dr.Close()
 				Else

@@ -294,9 +294,8 @@ Partial Public Class userTopluTalep
             For Me_i As Integer = 0 To Dt2.Rows.Count - 1
                 GridViewSatTalepTop.FocusedRowHandle = Me_sayi + 1 + Me_i
                 GridViewSatTalepTop.SetFocusedRowCellValue("TALSTKKOD", Dt2.Rows(Me_i).Item(0).ToString.Trim)
-                ' The second clipboard field, or 0 when the line had none, is written to
-                ' TALSTKCINS.
-                GridViewSatTalepTop.SetFocusedRowCellValue("TALSTKCINS", Dt2.Rows(Me_i).Item(1).ToString.Trim)
+                ' The second clipboard field, or 0 when the line had none, is the quantity.
+                GridViewSatTalepTop.SetFocusedRowCellValue("TALMIKTAR", Dt2.Rows(Me_i).Item(1))
             Next
         Catch ex As Exception
             Dt2.Dispose()
@@ -418,6 +417,7 @@ Partial Public Class userTopluTalep
                     End If
                 End If
             End If
+            If CarCon.State = ConnectionState.Open Then CarCon.Close()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try

@@ -30,8 +30,9 @@ Partial Public Class userTopluTalep
             Dim list As IEnumerable
             If Group = True Then
                 ' Rows merge only when all 21 key fields match, so lines that differ even in date
-                ' or price stay apart. Each group keeps its source rows in GrouAA and totals both
-                ' quantities. For example, two matching lines of 5 and 3 give tTALMIKTAR = 8.
+                ' or price stay apart. Each group keeps its source rows in GrouAA, totals both
+                ' quantities (two matching lines of 5 and 3 give TALMIKTAR = 8) and takes the other
+                ' fields the loop below reads from its first line.
                 list = _list.GroupBy(Function(item) New With {
                                      Key .TALACIKLAMA = item.TALACIKLAMA,
                                      Key .TALACIKLAMA1 = item.TALACIKLAMA1,
@@ -77,8 +78,16 @@ Partial Public Class userTopluTalep
                                      .TALSATONTAR = key.TALSATONTAR,
                                      .TALTALEPEDEN = key.TALTALEPEDEN,
                                      .GrouAA = grp,
-                                     .tTALMIKTAR = grp.Sum(Function(item) item.TALMIKTAR),
-                                     .tTALMIKTAR2 = grp.Sum(Function(item) item.TALMIKTAR2)})
+                                     .TALMIKTAR = grp.Sum(Function(item) item.TALMIKTAR),
+                                     .TALMIKTAR2 = grp.Sum(Function(item) item.TALMIKTAR2),
+                                     .TALDURUM = grp.First.TALDURUM, .TALID = grp.First.TALID, .TALSTKBRM2 = grp.First.TALSTKBRM2,
+                                     .TALMLZMARKA = grp.First.TALMLZMARKA, .TALMLZKALITE = grp.First.TALMLZKALITE,
+                                     .TALMLZMEKANIK = grp.First.TALMLZMEKANIK, .TALMLZMATERYAL = grp.First.TALMLZMATERYAL,
+                                     .TALMLZOZKUTLE = grp.First.TALMLZOZKUTLE, .TALMLZSEKLI = grp.First.TALMLZSEKLI,
+                                     .TALEBT0 = grp.First.TALEBT0, .TALEBT1 = grp.First.TALEBT1, .TALEBT2 = grp.First.TALEBT2,
+                                     .TALEBT3 = grp.First.TALEBT3, .TALTOPBRMAGR = grp.First.TALTOPBRMAGR, .TALTOPAGR = grp.First.TALTOPAGR,
+                                     .TALSIRKET = grp.First.TALSIRKET, .TALKAYNAKID = grp.First.TALKAYNAKID,
+                                     .TALOZKOD1 = grp.First.TALOZKOD1, .TALTAKIPNO = grp.First.TALTAKIPNO})
             Else
                 list = _list
             End If

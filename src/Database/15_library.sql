@@ -157,3 +157,26 @@ INSERT INTO ALANBASLIK (ALBMODUL, ALBKONU, ALBITEMNO, ALBSTR) VALUES
     (43, 3, 1, N'Teklif Grubu'), (43, 3, 2, N'Proje Kodu'), (43, 3, 3, N'Öncelik'),
     (1, 3, 1, N'Ana Grup'), (1, 3, 2, N'Alt Grup'), (1, 3, 3, N'Marka'), (1, 3, 4, N'Model'), (1, 3, 5, N'Menşei')
 GO
+
+-- CRM activities of any record (ObredexCrmForms.FrmAktivite): AKTMODUL is the calling module (43 = bulk quote), AKTREFNO its record.
+CREATE TABLE AKTIVITE (
+    AKTID       INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    AKTMODUL    INT           NOT NULL DEFAULT 0,
+    AKTREFNO    INT           NOT NULL DEFAULT 0,
+    AKTTAR      DATETIME      NULL DEFAULT GETDATE(),
+    AKTKULKOD   NVARCHAR(50)  NOT NULL DEFAULT '',
+    AKTKONU     NVARCHAR(200) NOT NULL DEFAULT '',
+    AKTACIKLAMA NVARCHAR(500) NOT NULL DEFAULT ''
+)
+GO
+
+-- Special codes offered by the special-code pick list (ObredexForms.FrmListOzkod): per module and code slot.
+CREATE TABLE OZELKOD (
+    OZKID    INT IDENTITY(1,1) NOT NULL PRIMARY KEY,
+    OZKMODUL INT           NOT NULL DEFAULT 0,
+    OZKTIP   INT           NOT NULL DEFAULT 0,
+    OZKKOD   NVARCHAR(50)  NOT NULL DEFAULT '',
+    OZKADI   NVARCHAR(100) NOT NULL DEFAULT ''
+)
+GO
+

@@ -25,7 +25,7 @@ fi
 if ! "$pgbin/pg_isready" -q -h 127.0.0.1 -p $pgport; then
   touch "$pglog"; [ "$(id -u)" = 0 ] && chown postgres: "$pglog"
   as_pg "$pgbin/pg_ctl" -D "$pgdata" -l "$pglog" -w -t 60 \
-    -o "-p $pgport -k /tmp -c listen_addresses=127.0.0.1" start >/dev/null
+    -o "-p $pgport -k /tmp -c listen_addresses=127.0.0.1 -c max_connections=2000" start >/dev/null
 fi
 
 stop_listener() {
@@ -63,3 +63,5 @@ if ! port_open 1433; then
   fi
 fi
 echo "PostgreSQL on 127.0.0.1:$pgport, SQL Server stand-in on 127.0.0.1:1433 (log $tdslog)"
+# The mail server stand-in for the e-mail jobs
+bash "$here/../Smtp/start.sh"

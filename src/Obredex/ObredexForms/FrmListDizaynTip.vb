@@ -79,9 +79,7 @@ Namespace ObredexForms
                 If lstDizayn.SelectedIndex < 0 Then Return
                 Using belge = Me.Belge(lstDizayn.SelectedIndex)
                     If onizle Then
-                        Using dlg As New PrintPreviewDialog With {.Document = belge, .Width = 900, .Height = 700}
-                            dlg.ShowDialog(Me)
-                        End Using
+                        OnizlemeGoster(lstDizayn.Items(lstDizayn.SelectedIndex).ToString, belge.Sayfalar())
                     Else
                         Using dlg As New PrintDialog With {.Document = belge, .UseEXDialog = True}
                             If dlg.ShowDialog(Me) = DialogResult.OK Then belge.Print()
@@ -93,8 +91,28 @@ Namespace ObredexForms
             End Try
         End Sub
 
+        ''' <summary>The pages one under the other in a window (drawn without a printer).</summary>
+        Private Sub OnizlemeGoster(baslik As String, sayfalar As List(Of Bitmap))
+            Using f As New XtraForm With {.Text = baslik, .Size = New Size(900, 760), .StartPosition = FormStartPosition.CenterParent}
+                Dim liste As New FlowLayoutPanel With {.Dock = DockStyle.Fill, .AutoScroll = True, .FlowDirection = FlowDirection.TopDown,
+                                                       .WrapContents = False, .BackColor = Color.Gray}
+                For Each s In sayfalar
+                    liste.Controls.Add(New PictureBox With {.Image = s, .SizeMode = PictureBoxSizeMode.AutoSize, .Margin = New Padding(10)})
+                Next
+                f.Controls.Add(liste)
+                f.ShowDialog(Me)
+            End Using
+        End Sub
+
+        ''' <summary>The pages of design number no (the order of the list), filled with the record's data, as pictures.</summary>
+        Public Function Sayfalar(no As Integer) As List(Of Bitmap)
+            Using b = Belge(no)
+                Return b.Sayfalar()
+            End Using
+        End Function
+
         ''' <summary>The printable document of design number no (the order of the list), filled with the record's data.</summary>
-        Public Function Belge(no As Integer) As PrintDocument
+        Private Function Belge(no As Integer) As RaporBelgesi
             Dim d = _Dizaynlar(no)
             Dim basTablo = Veri.Tablo(d.BaslikSql, "@Ref", _Ref)
             Dim satTablo = Veri.Tablo(d.SatirSql, "@Ref", _Ref)
@@ -153,8 +171,30 @@ Namespace ObredexForms
 
             Protected Overrides Sub OnPrintPage(e As PrintPageEventArgs)
                 MyBase.OnPrintPage(e)
-                Dim g = e.Graphics
-                Dim alan = e.MarginBounds
+                e.HasMorePages = Ciz(e.Graphics, e.MarginBounds)
+            End Sub
+
+            ''' <summary>The pages as A4 pictures at 100 dpi.</summary>
+            Public Function Sayfalar() As List(Of Bitmap)
+                _Sira = 0
+                Dim liste As New List(Of Bitmap)
+                Dim devam As Boolean
+                Do
+                    Dim once = _Sira
+                    Dim b As New Bitmap(827, 1169)
+                    b.SetResolution(100, 100)
+                    Using g = Graphics.FromImage(b)
+                        g.Clear(Color.White)
+                        devam = Ciz(g, New Rectangle(60, 60, 707, 1049))
+                    End Using
+                    liste.Add(b)
+                    If devam AndAlso _Sira = once AndAlso liste.Count > 1 Then Exit Do
+                Loop While devam
+                Return liste
+            End Function
+
+            ''' <summary>Draws the next page into alan: the title and header fields on the first page, then as many lines as fit. True when lines are left.</summary>
+            Private Function Ciz(g As Graphics, alan As Rectangle) As Boolean
                 Dim y As Single = alan.Top
                 Using fBaslik As New Font("Arial", 14, FontStyle.Bold), f As New Font("Arial", 9), fKalin As New Font("Arial", 9, FontStyle.Bold)
                     Dim h = f.GetHeight(g) + 4
@@ -174,6 +214,7 @@ Namespace ObredexForms
                     Next
                     y += h
                     g.DrawLine(Pens.Black, alan.Left, y, alan.Right, y)
+                    y += 3
                     While _Sira < _Satirlar.Count AndAlso y + h <= alan.Bottom
                         For i = 0 To _Kolonlar.Count - 1
                             g.DrawString(_Satirlar(_Sira)(i), f, Brushes.Black, New RectangleF(alan.Left + i * genislik, y, genislik, h))
@@ -182,8 +223,8 @@ Namespace ObredexForms
                         _Sira += 1
                     End While
                 End Using
-                e.HasMorePages = _Sira < _Satirlar.Count
-            End Sub
+                Return _Sira < _Satirlar.Count
+            End Function
         End Class
 
     End Class

@@ -596,6 +596,17 @@ Namespace DevExpress.XtraEditors
         Public Overrides Function GetDisplayText() As String
             Return Combo.Text
         End Function
+
+        ''' <summary>Code may set any text, also with the text editor disabled: it becomes EditValue.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return If(Combo.SelectedIndex < 0 AndAlso EditValue IsNot Nothing, Properties.GetDisplayText(EditValue), Combo.Text)
+            End Get
+            Set(value As String)
+                Dim i = IndexOfValue(value)
+                EditValue = If(i >= 0, Properties.Items(i), CObj(value))
+            End Set
+        End Property
     End Class
 
     ''' <summary>Base of the lookups: the list shows the DisplayMember of each row; EditValue is the ValueMember of the chosen row.</summary>

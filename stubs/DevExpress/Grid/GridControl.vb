@@ -359,7 +359,16 @@ Namespace DevExpress.XtraGrid
                     _cols.Add(c)
                 Next
                 For i = _cols.Count - 1 To 0 Step -1
-                    If _cols(i) IsNot Nothing AndAlso _cols(i).Fixed = FixedStyle.Left Then Dgv.Columns(i).Frozen = True : Exit For
+                    If _cols(i) IsNot Nothing AndAlso _cols(i).Fixed = FixedStyle.Left Then
+                        Dgv.Columns(i).Frozen = True
+                        ' a frozen column can't fill (the DataGridView refuses Fill then): it keeps its width
+                        If fill Then
+                            For j = 0 To i
+                                Dgv.Columns(j).AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+                            Next
+                        End If
+                        Exit For
+                    End If
                 Next
                 Dgv.AutoSizeColumnsMode = If(fill, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
                 Dgv.RowHeadersVisible = _view.OptionsView.ShowIndicator
@@ -543,6 +552,13 @@ Namespace DevExpress.XtraGrid
             End If
             Dim c = ColAt(e.ColumnIndex)
             If c Is Nothing Then Return
+            ' a buttons-only editor shown always: the cell shows its first button's caption
+            Dim be = TryCast(c.ColumnEdit, RepositoryItemButtonEdit)
+            If be IsNot Nothing AndAlso be.TextEditStyle = Controls.TextEditStyles.HideTextEditor AndAlso be.Buttons.Count > 0 AndAlso
+               _view.OptionsView.ShowButtonMode = ShowButtonModeEnum.ShowAlways Then
+                e.Value = be.Buttons(0).Caption
+                Return
+            End If
             If TypeOf Dgv.Columns(e.ColumnIndex) Is DataGridViewCheckBoxColumn Then
                 e.Value = ToBool(_view.GetRowCellValue(e.RowIndex, c))
             Else
@@ -613,6 +629,10 @@ Namespace DevExpress.XtraGrid
                 Return
             End If
             Dim c = ColAt(e.ColumnIndex)
+            If c IsNot Nothing AndAlso c.ColumnEdit IsNot Nothing AndAlso Not _view.IsCheckColumn(c) AndAlso _view.CanShowEditor(c) Then
+                _view.ShowEditor()
+                Return
+            End If
             If c Is Nothing OrElse Not _view.CanEdit(c) Then Return
             If _view.IsCheckColumn(c) Then
                 If _view.AllowTextEdit(c) Then _view.PostUserValue(e.RowIndex, c, Not ToBool(_view.GetRowCellValue(e.RowIndex, c)))

@@ -1072,6 +1072,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             _sort.RemoveAll(Function(p) p.Key Is c)
         End Sub
 
+        ''' <summary>A read-only view or column still opens its cell editors, read-only (their buttons still click).</summary>
+        Friend Function CanShowEditor(c As GridColumn) As Boolean
+            Return c IsNot Nothing AndAlso OptionsBehavior.Editable AndAlso c.OptionsColumn.AllowEdit
+        End Function
+
         Friend Function CanEdit(c As GridColumn) As Boolean
             Return c IsNot Nothing AndAlso OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso
                 c.OptionsColumn.AllowEdit AndAlso Not c.OptionsColumn.ReadOnly
@@ -1171,16 +1176,17 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Opens the focused cell's editor: the column's ColumnEdit.CreateEditor() placed over the cell (or the text box).</summary>
         Public Sub ShowEditor()
             Dim c = FocusedColumn
-            If Presenter Is Nothing OrElse c Is Nothing OrElse Not IsDataRow(_focused) OrElse Not CanEdit(c) Then Return
+            If Presenter Is Nothing OrElse c Is Nothing OrElse Not IsDataRow(_focused) OrElse Not CanShowEditor(c) Then Return
             If _editor IsNot Nothing Then Return
             Dim ce As New CancelEventArgs
             RaiseEvent ShowingEditor(Me, ce)
             If ce.Cancel Then Return
             If c.ColumnEdit Is Nothing OrElse IsCheckColumn(c) Then
-                Presenter.BeginTextEdit()
+                If CanEdit(c) Then Presenter.BeginTextEdit()
                 Return
             End If
             Dim ed = c.ColumnEdit.CreateEditor()
+            If Not CanEdit(c) Then ed.Properties.ReadOnly = True
             ed.EditValue = GetRowCellValue(_focused, c)
             _editor = ed : _editorRow = _focused : _editorColumn = c : _editorModified = False
             AddHandler ed.EditValueChanged, AddressOf EditorValueChanged
@@ -1396,6 +1402,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
         Friend Overrides Sub OnPopupMenuShowing(e As PopupMenuShowingEventArgs)
             RaiseEvent PopupMenuShowing(Me, e)
+            ' The column header menu: its Column Chooser shows hidden columns.
+            If e.Allow AndAlso e.MenuType = GridMenuType.Column AndAlso GridControl IsNot Nothing Then
+                Dim m As New ContextMenuStrip
+                m.Items.Add("Column Chooser", Nothing, Sub() ShowCustomization())
+                m.Show(GridControl, e.Point)
+            End If
         End Sub
         Friend Overrides Sub OnRowClick(e As RowClickEventArgs)
             RaiseEvent RowClick(Me, e)

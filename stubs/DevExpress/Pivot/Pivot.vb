@@ -100,8 +100,27 @@ Namespace DevExpress.XtraPivotGrid
     End Class
 
     Public Class PivotGridOptionsView
-        Public Property ShowColumnGrandTotals As Boolean = True
-        Public Property ShowRowGrandTotals As Boolean = True
+        Friend Changed As Action
+        Private _colGrand As Boolean = True, _rowGrand As Boolean = True
+        ''' <summary>The grand-total row and column; a change rebuilds the table.</summary>
+        Public Property ShowColumnGrandTotals As Boolean
+            Get
+                Return _colGrand
+            End Get
+            Set(value As Boolean)
+                _colGrand = value
+                Changed?.Invoke()
+            End Set
+        End Property
+        Public Property ShowRowGrandTotals As Boolean
+            Get
+                Return _rowGrand
+            End Get
+            Set(value As Boolean)
+                _rowGrand = value
+                Changed?.Invoke()
+            End Set
+        End Property
         Public Property ShowColumnTotals As Boolean = True
         Public Property ShowVertLines As Boolean = True
         Public Property ShowHorzLines As Boolean = True
@@ -129,6 +148,7 @@ Namespace DevExpress.XtraPivotGrid
 
         Public Sub New()
             Fields = New PivotGridFieldCollection(Me)
+            OptionsView.Changed = AddressOf RefreshData
             _dgv = New DataGridView With {.Dock = DockStyle.Fill, .ReadOnly = True, .AllowUserToAddRows = False,
                 .AllowUserToDeleteRows = False, .RowHeadersVisible = False, .BackgroundColor = SystemColors.Window,
                 .SelectionMode = DataGridViewSelectionMode.CellSelect, .AutoGenerateColumns = True}

@@ -147,6 +147,7 @@ Namespace DevExpress.XtraTab
 
         Private _syncing As Boolean
         Private _last As XtraTabPage
+        Private _pending As XtraTabPage
         Private _showHeader As DefaultBoolean = DefaultBoolean.Default
 
         Public Sub New()
@@ -178,6 +179,7 @@ Namespace DevExpress.XtraTab
                     MyBase.TabPages.AddRange(want.ToArray())
                     If sel IsNot Nothing AndAlso want.Contains(sel) Then MyBase.SelectedTab = sel
                 End If
+                If _pending IsNot Nothing AndAlso want.Contains(_pending) Then MyBase.SelectedTab = _pending : _pending = Nothing
             Finally
                 _syncing = False
             End Try
@@ -189,7 +191,9 @@ Namespace DevExpress.XtraTab
                 Return TryCast(MyBase.SelectedTab, XtraTabPage)
             End Get
             Set(value As XtraTabPage)
-                If value Is Nothing OrElse Not MyBase.TabPages.Contains(value) Then Return
+                If value Is Nothing Then Return
+                ' The designer may select a page before it adds the pages: selected when it comes.
+                If Not MyBase.TabPages.Contains(value) Then _pending = value : Return
                 MyBase.SelectedTab = value
                 RaiseIfChanged()
             End Set

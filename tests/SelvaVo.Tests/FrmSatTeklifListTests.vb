@@ -1,0 +1,108 @@
+Imports ObredexCommon.Obredex.Editors
+Imports DevExpress.XtraBars
+
+' Purchase quote list (FrmSatTeklifList): jobs L1-L13 of the notes, through the form as the start opens it.
+Public Class FrmSatTeklifListTests
+
+    ''' <summary>A saved quote with one line (its request has the given type), and the list shown with it focused.</summary>
+    Private Function Hazirla(ByRef id As Integer, ByRef tal As Integer, Optional dialog As Boolean = False) As FrmSatTeklifList
+        tal = FrmSatTeklifTests.YeniTalep()
+        id = FrmSatTeklifTests.YeniTeklif(FrmSatTeklifTests.YeniCari(), 5D, tal)
+        Dim f As New FrmSatTeklifList(dialog)
+        f.Show()
+        Odakla(f, id)
+        Return f
+    End Function
+
+    Private Sub Odakla(f As FrmSatTeklifList, id As Integer)
+        For i = 0 To f.SatTeklifGridView1.DataRowCount - 1
+            If CInt(f.SatTeklifGridView1.GetRowCellValue(i, "SATTEKFISID")) = id Then
+                f.SatTeklifGridView1.FocusedRowHandle = i
+                Return
+            End If
+        Next
+        Throw New Xunit.Sdk.XunitException("Teklif listede yok: " & id)
+    End Sub
+
+    Private Sub CiftTikla(f As FrmSatTeklifList)
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.GridControl1, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub L1_L4_L12_ListeSatirlarDugmeler()
+        Dim id, tal As Integer
+        Using f = Hazirla(id, tal)
+            ' L4: the focused quote's lines, with their requests.
+            Assert.Equal(1, f.SatTeklifBandedGridView1.DataRowCount)
+            Assert.Equal(tal, CInt(f.SatTeklifBandedGridView1.GetRowCellValue(0, "TALID")))
+            Assert.Equal(BarItemVisibility.Never, f.btnSiparis.Visibility)
+            ' L12: the line buttons follow the line focus.
+            f.SatTeklifBandedGridView1.FocusedRowHandle = 0
+            Assert.True(f.btnKartInfo.Enabled AndAlso f.btnTalepInfo.Enabled AndAlso f.BarButtonItem7.Enabled)
+            ' L13: a 1900 date shows blank.
+            Assert.Equal("", f.SatTeklifBandedGridView1.GetRowCellDisplayText(0, f.BandedGridColumn1))
+            ' L3: refresh shows a quote saved meanwhile, and an order number shows the order button.
+            Dim yeni = FrmSatTeklifTests.YeniTeklif(FrmSatTeklifTests.YeniCari(), 1D, tal)
+            Sql("UPDATE SATTEKFIS SET SATTEKFISSIPREFNO=77 WHERE SATTEKFISID=@p0", yeni)
+            f.BarButtonItem5.PerformClick()
+            Odakla(f, yeni)
+            Assert.Equal(BarItemVisibility.Always, f.btnSiparis.Visibility)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub L5_L6_CiftTiklamaVeDuzenle()
+        Dim id, tal As Integer
+        ' L5 in dialog mode: the quote is handed back.
+        Using f = Hazirla(id, tal, True)
+            CiftTikla(f)
+            Assert.Equal(id, f.Result.Single.TekFisId)
+            Assert.Equal("Cari", f.Result.Single.TekFisCarTip)
+        End Using
+        ' L5 otherwise, and L6: the quote opens in its form.
+        Using f = Hazirla(id, tal)
+            CiftTikla(f)
+            f.BarButtonItem2.PerformClick()
+            Dim acilan = Application.OpenForms.OfType(Of FrmSatTeklif).ToList
+            Assert.Equal(2, acilan.Count)
+            Assert.All(acilan, Sub(t) Assert.Equal(id.ToString, t.txtRefNo.Text))
+            FrmSatTeklifTests.AcikKapat(Of FrmSatTeklif)()
+            f.BarButtonItem1.PerformClick()
+            Assert.Equal(1, FrmSatTeklifTests.AcikKapat(Of FrmSatTeklifTop)())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub L7_L11_YazdirDisaVerKartlarAktivite()
+        Dim id, tal As Integer
+        Using f = Hazirla(id, tal)
+            f.SatTeklifBandedGridView1.FocusedRowHandle = 0
+            Dim acilanlar As New List(Of String)
+            Dim kapat = Sub(x As Form)
+                            acilanlar.Add(x.GetType.Name)
+                            x.Close()
+                        End Sub
+            FrmSatTeklifTests.DiyalogCevapla(Of ObredexForms.FrmListDizaynTip)(kapat)
+            f.BarButtonItem6.PerformClick()
+            FrmSatTeklifTests.DiyalogCevapla(Of ObredexForms.FrmExport)(kapat)
+            f.BarButtonItem4.PerformClick()
+            FrmSatTeklifTests.DiyalogCevapla(Of ObredexForms.FrmExport)(kapat)
+            f.BarButtonItem7.PerformClick()
+            FrmSatTeklifTests.DiyalogCevapla(Of ObredexStokForms.FrmStkKart)(kapat)
+            f.btnKartInfo.PerformClick()
+            Dim talep = 0
+            FrmSatTeklifTests.DiyalogCevapla(Of FrmSatTalepGiris)(Sub(x)
+                                                                      talep = CInt(x.txtId.Text)
+                                                                      x.Close()
+                                                                  End Sub)
+            f.btnTalepInfo.PerformClick()
+            FrmSatTeklifTests.DiyalogCevapla(Of DevExpress.XtraEditors.XtraForm)(kapat, Function(x) x.Text = "Satınalma Talep Aktiviteleri")
+            f.BarButtonItem8.PerformClick()
+            Assert.Equal({"FrmListDizaynTip", "FrmExport", "FrmExport", "FrmStkKart", "XtraForm"}, acilanlar)
+            Assert.True(tal = talep, talep & " " & String.Join(" | ", Messages.Gecmis))
+            f.BarButtonItem3.PerformClick()
+            Assert.True(f.IsDisposed)
+        End Using
+    End Sub
+
+End Class
