@@ -43,19 +43,6 @@ Public Class FrmSatTalepGirisTests
         Return If(f.txtId.Text.Trim = "", 0, CInt(f.txtId.Text))
     End Function
 
-    ''' <summary>Runs is_ on the modal dialog of type T as soon as the form opens it (the user's part).</summary>
-    Private Function Dialogda(Of T As Form)(is_ As Action(Of T)) As Timer
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
-                                If d Is Nothing Then Return
-                                tm.Stop()
-                                is_(d)
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
-
     ''' <summary>A key pressed in an editor, as the user does.</summary>
     Private Sub Tus(c As Control, k As Keys)
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
@@ -401,7 +388,7 @@ Public Class FrmSatTalepGirisTests
             talId = CInt(Sql("SELECT MAX(TALID) FROM SATTALEP WHERE TALSTKKOD=@p0", stk))
         End Using
         Using f = YeniForm()
-            Using Dialogda(Of FrmSatMlzTalepList)(
+            Using Diyalogda(Of FrmSatMlzTalepList)(
                 Sub(d)
                     d.IResult.Add(talId)
                     d.DialogResult = DialogResult.OK
@@ -473,7 +460,7 @@ Public Class FrmSatTalepGirisTests
             f.txtStkKod.Text = stk
             f.txtStkCinsi.Text = ""
             Dim ara As String = Nothing
-            Using Dialogda(Of ObredexStokForms.FrmListStk)(
+            Using Diyalogda(Of ObredexStokForms.FrmListStk)(
                 Sub(d)
                     ara = d.txtAra.Text
                     d.Sec()
@@ -543,7 +530,7 @@ Public Class FrmSatTalepGirisTests
             Dim r = Tablo("SELECT * FROM SATTALEP WHERE TALID=@p0", talId).Rows(0)
             ' The "+" button opens the material list; a change there reloads the materials.
             Dim yeni = YeniKod("Alasim ")
-            Using Dialogda(Of ObredexForms.FrmMateryalTanimlari)(
+            Using Diyalogda(Of ObredexForms.FrmMateryalTanimlari)(
                 Sub(d)
                     Sql("INSERT INTO " & Islemler.MasterName & "..alloys (alloy,density) VALUES (@p0,2.5)", yeni)
                     d.DialogResult = DialogResult.OK
@@ -577,7 +564,7 @@ Public Class FrmSatTalepGirisTests
             Assert.Equal("Test Aday", f.txtOnCarUnvan.Text)
             ' An expected supplier not found: the pick from the list lands in the expected-supplier fields.
             f.txtCarTip.SelectedItem = "Cari"
-            Using Dialogda(Of ObredexCariForms.FrmListCarKart)(
+            Using Diyalogda(Of ObredexCariForms.FrmListCarKart)(
                 Sub(d)
                     d.txtAra.Text = cari
                     d.Listele()
@@ -611,7 +598,7 @@ Public Class FrmSatTalepGirisTests
         Sql("INSERT INTO OZELKOD (OZKMODUL,OZKTIP,OZKKOD,OZKADI) VALUES (@p0,9,@p1,'Test Ozel Kod')",
             CInt(Obredex.Enums.Moduller.SatinAlmaSatinAlmaTalebiGirisi), oz)
         Using f = YeniForm()
-            Using Dialogda(Of ObredexForms.FrmListOzkod)(
+            Using Diyalogda(Of ObredexForms.FrmListOzkod)(
                 Sub(d)
                     d.txtAra.Text = oz
                     d.Listele()
@@ -633,7 +620,7 @@ Public Class FrmSatTalepGirisTests
         Using f = YeniForm()
             f.StokGetir(stk, SatinalmaKodTipi.Stok)
             Dim kod As String = Nothing
-            Using Dialogda(Of ObredexStokForms.FrmStkKart)(
+            Using Diyalogda(Of ObredexStokForms.FrmStkKart)(
                 Sub(d)
                     kod = d.txtKod.Text
                     d.Close()
@@ -642,7 +629,7 @@ Public Class FrmSatTalepGirisTests
             End Using
             Assert.Equal(stk, kod)
             Dim acildi = False
-            Using Dialogda(Of ObredexStokForms.FrmDetayStk)(
+            Using Diyalogda(Of ObredexStokForms.FrmDetayStk)(
                 Sub(d)
                     acildi = True
                     d.Close()
@@ -652,7 +639,7 @@ Public Class FrmSatTalepGirisTests
             Assert.True(acildi)
             f.txtCarKod.Text = cari
             kod = Nothing
-            Using Dialogda(Of ObredexCariForms.FrmCariKart)(
+            Using Diyalogda(Of ObredexCariForms.FrmCariKart)(
                 Sub(d)
                     kod = d.txtAdi.Text
                     d.Close()
@@ -666,7 +653,7 @@ Public Class FrmSatTalepGirisTests
             f.txtKodTip.EditValue = CInt(SatinalmaKodTipi.Hizmet)
             f.txtStkKod.Text = hiz
             kod = Nothing
-            Using Dialogda(Of ObredexForms.FrmHizmetKarti)(
+            Using Diyalogda(Of ObredexForms.FrmHizmetKarti)(
                 Sub(d)
                     kod = d.txtKod.Text
                     d.Close()
@@ -693,7 +680,7 @@ Public Class FrmSatTalepGirisTests
             Assert.Equal(2, f.txtImages.Images.Count)
             Assert.Equal(3, CType(f.UserDocument1.GridControl1.DataSource, DataTable).Rows.Count)
             Dim sayi = 0
-            Using Dialogda(Of ObredexPreview.FrmResim)(
+            Using Diyalogda(Of ObredexPreview.FrmResim)(
                 Sub(d)
                     sayi = d.imageSlider1.Images.Count
                     d.Close()
@@ -717,7 +704,7 @@ Public Class FrmSatTalepGirisTests
             Doldur(f, stk, 1)
             Kaydet(f)
             Dim sayfa As Integer = 0
-            Using Dialogda(Of ObredexForms.FrmListDizaynTip)(
+            Using Diyalogda(Of ObredexForms.FrmListDizaynTip)(
                 Sub(d)
                     sayfa = d.Sayfalar(0).Count
                     d.Close()

@@ -57,23 +57,10 @@ Public Class FrmSatTeklifOnyTests
         Return f
     End Function
 
-    ''' <summary>Runs is_ on the first visible form that matches, as soon as it is shown (a modal dialog's user).</summary>
-    Private Shared Function Dialogda(Of T As Form)(is_ As Action(Of T), Optional baslik As String = Nothing) As Timer
-        Dim tm As New Timer With {.Interval = 50}
-        AddHandler tm.Tick, Sub()
-                                Dim d = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible AndAlso (baslik Is Nothing OrElse x.Text = baslik))
-                                If d Is Nothing Then Return
-                                tm.Stop()
-                                is_(d)
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
-
     ''' <summary>F2, picking the order slip type in its list.</summary>
     Private Shared Sub Kaydet(f As FrmSatTeklifOny)
         Messages.Gecmis.Clear()
-        Using tm = Dialogda(Of FrmSipFisTipList)(Sub(d) d.Sec())
+        Using tm = Diyalogda(Of FrmSipFisTipList)(Sub(d) d.Sec())
             f.BarButtonItem1.PerformClick()
             tm.Stop()
         End Using
@@ -91,10 +78,10 @@ Public Class FrmSatTeklifOnyTests
 
     ''' <summary>Rejects (or takes back the rejection of) the focused request; neden answers the reason box.</summary>
     Private Shared Sub Reddet(f As FrmSatTeklifOny, Optional neden As String = Nothing)
-        Using tm = Dialogda(Of Form)(Sub(d)
+        Using tm = Diyalogda(Of Form)(Sub(d)
                                          d.Controls.OfType(Of TextBox).First.Text = neden
                                          d.DialogResult = DialogResult.OK
-                                     End Sub, "Red Nedeni")
+                                     End Sub, Function(d) d.Text = "Red Nedeni")
             Dugme(f.GridView1, f.GridColumn25)
             tm.Stop()
         End Using
@@ -409,7 +396,7 @@ Public Class FrmSatTeklifOnyTests
             f.GridView2.FocusedRowHandle = 0
             Dim fis = f.GridView2.GetRowCellValue(0, "SATTEKFISID").ToString
             Dim acilan As String = Nothing
-            Using tm = Dialogda(Of FrmSatTeklif)(Sub(d)
+            Using tm = Diyalogda(Of FrmSatTeklif)(Sub(d)
                                                       acilan = d.txtRefNo.Text
                                                       d.Close()
                                                   End Sub)
@@ -420,7 +407,7 @@ Public Class FrmSatTeklifOnyTests
             Dim grpNo = YeniKod("GRP")
             Dim grp = CInt(Sql("INSERT INTO SATTEKFISGRP(SATTEKFISEVRAKNO) VALUES(@p0); SELECT SCOPE_IDENTITY()", grpNo))
             f.GridView2.SetRowCellValue(0, "SATTEKFISGRPID", grp)
-            Using tm = Dialogda(Of FrmSatTeklifTop)(Sub(d)
+            Using tm = Diyalogda(Of FrmSatTeklifTop)(Sub(d)
                                                          acilan = d.txtEvrakNo.Text
                                                          d.Close()
                                                      End Sub)
@@ -428,7 +415,7 @@ Public Class FrmSatTeklifOnyTests
             End Using
             Assert.Equal(grpNo, acilan)
             Dim cari As String = Nothing
-            Using tm = Dialogda(Of ObredexCariForms.FrmCariKart)(Sub(d)
+            Using tm = Diyalogda(Of ObredexCariForms.FrmCariKart)(Sub(d)
                                                                       cari = d.txtKod.Text
                                                                       d.Close()
                                                                   End Sub)

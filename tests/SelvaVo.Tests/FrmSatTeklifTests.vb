@@ -33,19 +33,6 @@ Public Class FrmSatTeklifTests
         Return id
     End Function
 
-    ''' <summary>Answers the next modal dialog of type T (once it is shown) with the given action.</summary>
-    Friend Shared Function DiyalogCevapla(Of T As Form)(cevap As Action(Of T), Optional uygun As Func(Of T, Boolean) = Nothing) As Timer
-        Dim zaman As New Timer With {.Interval = 100}
-        AddHandler zaman.Tick, Sub()
-                                   Dim f = Application.OpenForms.OfType(Of T).FirstOrDefault(Function(x) x.Modal AndAlso (uygun Is Nothing OrElse uygun(x)))
-                                   If f Is Nothing Then Return
-                                   zaman.Stop()
-                                   cevap(f)
-                               End Sub
-        zaman.Start()
-        Return zaman
-    End Function
-
     ''' <summary>Closes the non-modal forms of type T that a job opened; returns how many there were.</summary>
     Friend Shared Function AcikKapat(Of T As Form)() As Integer
         Dim l = Application.OpenForms.OfType(Of T).ToList
@@ -72,7 +59,7 @@ Public Class FrmSatTeklifTests
 
     ''' <summary>T13: adds the requests through "Talep Ekle", picking them in the request list dialog.</summary>
     Private Sub TalepEkle(f As FrmSatTeklif, ParamArray talIdler As Integer())
-        DiyalogCevapla(Of FrmSatMlzTalepList)(Sub(l)
+        Diyalogda(Of FrmSatMlzTalepList)(Sub(l)
                                                   l.IResult.AddRange(talIdler)
                                                   l.DialogResult = DialogResult.OK
                                               End Sub)
@@ -306,8 +293,8 @@ Public Class FrmSatTeklifTests
         Dim id = YeniTeklif(car, 12.5D, tal)
         Using f = EskiForm(id)
             Dim satirlar As DataTable = Nothing
-            Dim tip = DiyalogCevapla(Of ObredexOrderForms.FrmSipFisTipList)(Sub(l) l.Sec())
-            DiyalogCevapla(Of ObredexOrderForms.FrmSiparis)(Sub(s)
+            Dim tip = Diyalogda(Of ObredexOrderForms.FrmSipFisTipList)(Sub(l) l.Sec())
+            Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(s)
                                                                 satirlar = CType(s.GridControl1.DataSource, DataTable).Copy
                                                                 If s.Kaydet() Then s.DialogResult = DialogResult.OK
                                                             End Sub)
@@ -331,7 +318,7 @@ Public Class FrmSatTeklifTests
 
             ' T18: the linked order opens.
             Dim acilan As String = ""
-            DiyalogCevapla(Of ObredexOrderForms.FrmSiparis)(Sub(s)
+            Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(s)
                                                                 acilan = s.txtcarkod.Text
                                                                 s.Close()
                                                             End Sub)
@@ -446,7 +433,7 @@ Public Class FrmSatTeklifTests
             f.btnYapistir.PerformClick()
             Assert.Contains("Lütfen Fiyat Sahası Seçiniz ...", Messages.Gecmis)
             ' T10: the special-code pick list writes the picked code.
-            DiyalogCevapla(Of ObredexForms.FrmListOzkod)(Sub(l)
+            Diyalogda(Of ObredexForms.FrmListOzkod)(Sub(l)
                                                              l.Result.Add(New ObredexForms.FrmListOzkod.OzkodModel With {.OzKod = " OZ1 "})
                                                              l.DialogResult = DialogResult.OK
                                                          End Sub)
@@ -477,7 +464,7 @@ Public Class FrmSatTeklifTests
             Assert.Equal(1, CType(f.UserDocument1.GridControl1.DataSource, DataTable).Rows.Count)
             ' T25: export.
             Dim disa = False
-            DiyalogCevapla(Of ObredexForms.FrmExport)(Sub(x)
+            Diyalogda(Of ObredexForms.FrmExport)(Sub(x)
                                                           disa = True
                                                           x.Close()
                                                       End Sub)
@@ -485,12 +472,12 @@ Public Class FrmSatTeklifTests
             Assert.True(disa)
             ' The activity of the quote, and a new supplier card.
             Dim aktivite = 0
-            DiyalogCevapla(Of ObredexCrmForms.FrmAktivite)(Sub(x)
+            Diyalogda(Of ObredexCrmForms.FrmAktivite)(Sub(x)
                                                                aktivite += 1
                                                                x.Close()
                                                            End Sub)
             f.btnAktivite.PerformClick()
-            DiyalogCevapla(Of ObredexCariForms.FrmCariKart)(Sub(x)
+            Diyalogda(Of ObredexCariForms.FrmCariKart)(Sub(x)
                                                                 aktivite += 1
                                                                 x.Close()
                                                             End Sub)

@@ -207,7 +207,7 @@ Public Class FrmSatTeklifTopTests
             frm.btnKaydet.PerformClick()
             Dim gonderilen = -1
             Dim oncekiler = If(IO.Directory.Exists(klasor), IO.Directory.GetFiles(klasor).Length, 0)
-            FrmSatinalmaSiparisTests.DiyalogdaYap(Of ObredexCrmForms.FrmTopluMail)(Sub(f)
+            Diyalogda(Of ObredexCrmForms.FrmTopluMail)(Sub(f)
                                                                                       gonderilen = f.Gonder()
                                                                                       f.Close()
                                                                                   End Sub)
@@ -311,7 +311,7 @@ Public Class FrmSatTeklifTopTests
             Dim v = liste.SatTalepGridView1
             Dim h = Enumerable.Range(0, v.DataRowCount).First(Function(i) v.GetRowCellValue(i, "TALNO").ToString = talNo)
             v.SelectRow(h)
-            FrmSatinalmaSiparisTests.DiyalogdaYap(Of FrmSatTeklifTop)(Sub(f)
+            Diyalogda(Of FrmSatTeklifTop)(Sub(f)
                                                                          satirlar = f.BandedGridView1.DataRowCount
                                                                          termin = f.BandedGridView1.GetRowCellValue(0, "SATTEKHARTERMINTAR")
                                                                          f.Close()
@@ -354,7 +354,7 @@ Public Class FrmSatTeklifTopTests
                     Islemler.KulInfo.KULYETKIKOD = eski
                 End Try
                 Assert.Contains(Messages.Gecmis, Function(m) m.Contains("Yetkiniz"))
-                FrmSatinalmaSiparisTests.DiyalogdaYap(Of ObredexForms.FrmListDizaynTip)(Sub(f)
+                Diyalogda(Of ObredexForms.FrmListDizaynTip)(Sub(f)
                                                                                             acildi = True
                                                                                             f.Close()
                                                                                         End Sub)
@@ -370,7 +370,7 @@ Public Class FrmSatTeklifTopTests
                 tek.Dispose()
 
                 ' T-21: a new activity on the bulk quote.
-                FrmSatinalmaSiparisTests.DiyalogdaYap(Of ObredexCrmForms.FrmAktivite)(Sub(f)
+                Diyalogda(Of ObredexCrmForms.FrmAktivite)(Sub(f)
                                                                                           f.txtKonu.Text = "arandı"
                                                                                           f.Kaydet()
                                                                                           f.Close()
@@ -391,7 +391,7 @@ Public Class FrmSatTeklifTopTests
     ''' <summary>True when the action shows a form of type T (modal: closed at once; modeless: disposed after).</summary>
     Private Shared Function Acar(Of T As Form)(eylem As Action) As Boolean
         Dim goruldu = False
-        Dim tm = FrmSatinalmaSiparisTests.DiyalogdaYap(Of T)(Sub(f)
+        Dim tm = Diyalogda(Of T)(Sub(f)
                                                                 goruldu = True
                                                                 f.Close()
                                                             End Sub)

@@ -32,20 +32,6 @@ Public Class FrmSatinalmaSiparisTests
         Return False
     End Function
 
-    ''' <summary>Acts on the first shown dialog of type T once the modal loop runs (for ShowDialog in the form's code).</summary>
-    Friend Shared Function DiyalogdaYap(Of T As Form)(islem As Action(Of T)) As Timer
-        Dim tm As New Timer With {.Interval = 100}
-        AddHandler tm.Tick, Sub()
-                                Dim f = Application.OpenForms.Cast(Of Form).OfType(Of T).FirstOrDefault(Function(x) x.Visible)
-                                If f Is Nothing Then Return
-                                tm.Stop()
-                                tm.Dispose()
-                                islem(f)
-                            End Sub
-        tm.Start()
-        Return tm
-    End Function
-
     <Fact>
     Public Sub Liste_VeDetay_SiparisEdilecekSatirlar()
         Baslat()
@@ -80,9 +66,9 @@ Public Class FrmSatinalmaSiparisTests
             frm.Show()
             Assert.True(Odakla(frm, kod))
             frm.GridView1.SelectRow(If(frm.GridView1.GetRowCellValue(0, "TALSTKKOD").ToString = "STKB", 0, 1))
-            DiyalogdaYap(Of ObredexOrderForms.FrmSipFisTipList)(Sub(f) f.Sec())
+            Diyalogda(Of ObredexOrderForms.FrmSipFisTipList)(Sub(f) f.Sec())
             Dim kaydedildi = False
-            DiyalogdaYap(Of ObredexOrderForms.FrmSiparis)(Sub(f)
+            Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(f)
                                                               kaydedildi = f.Kaydet()
                                                               f.Close()
                                                           End Sub)

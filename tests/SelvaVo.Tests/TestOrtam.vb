@@ -48,6 +48,24 @@ Public Module TestOrtam
         End Using
     End Function
 
+    ''' <summary>
+    ''' Runs islem on the next form of type T that is shown after this call (a dialog the job opens, answered as its
+    ''' user would), once; uygun narrows which form. Forms that were already open are left alone.
+    ''' </summary>
+    Public Function Diyalogda(Of T As Form)(islem As Action(Of T), Optional uygun As Func(Of T, Boolean) = Nothing) As Timer
+        Dim once = Application.OpenForms.Cast(Of Form).ToList()
+        Dim tm As New Timer With {.Interval = 50}
+        AddHandler tm.Tick, Sub()
+                                Dim d = Application.OpenForms.OfType(Of T).FirstOrDefault(
+                                    Function(x) x.Visible AndAlso Not once.Contains(x) AndAlso (uygun Is Nothing OrElse uygun(x)))
+                                If d Is Nothing Then Return
+                                tm.Stop()
+                                islem(d)
+                            End Sub
+        tm.Start()
+        Return tm
+    End Function
+
     ''' <summary>A code no earlier run has used, for test rows that must not meet old ones.</summary>
     Public Function YeniKod(onEk As String) As String
         Return onEk & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()
