@@ -43,32 +43,6 @@ Public Class FrmSatTalepGirisTests
         Return If(f.txtId.Text.Trim = "", 0, CInt(f.txtId.Text))
     End Function
 
-    ''' <summary>A key pressed in an editor, as the user does.</summary>
-    Private Sub Tus(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-            Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    Private Sub UygulamaIle(u As Obredex.Enums.Uygulama, is_ As Action)
-        Dim eski = Islemler.Uygulama
-        Islemler.Uygulama = u
-        Try
-            is_()
-        Finally
-            Islemler.Uygulama = eski
-        End Try
-    End Sub
-
-    Private Sub YetkiIle(kod As String, is_ As Action)
-        Dim eski = Islemler.KulInfo.KULYETKIKOD
-        Islemler.KulInfo.KULYETKIKOD = kod
-        Try
-            is_()
-        Finally
-            Islemler.KulInfo.KULYETKIKOD = eski
-        End Try
-    End Sub
-
     <Fact>
     Public Sub TG1_AcilistaListelerDolar()
         Using f = YeniForm()

@@ -54,26 +54,6 @@ Public Class FrmSatTalepGirisTopTests
         If yeni Then f.btnKaydetYeni.PerformClick() Else f.btnKaydet.PerformClick()
     End Sub
 
-    Private Sub YetkiIle(kod As String, is_ As Action)
-        Dim eski = Islemler.KulInfo.KULYETKIKOD
-        Islemler.KulInfo.KULYETKIKOD = kod
-        Try
-            is_()
-        Finally
-            Islemler.KulInfo.KULYETKIKOD = eski
-        End Try
-    End Sub
-
-    Private Sub UygulamaIle(u As Obredex.Enums.Uygulama, is_ As Action)
-        Dim eski = Islemler.Uygulama
-        Islemler.Uygulama = u
-        Try
-            is_()
-        Finally
-            Islemler.Uygulama = eski
-        End Try
-    End Sub
-
     ''' <summary>Runs is_ and answers the first TForm it opens (a pick list: search ara, pick row 1; others: close).</summary>
     Private Function Acilan(Of TForm As Form)(is_ As Action, Optional ara As String = Nothing) As TForm
         Dim bulunan As TForm = Nothing

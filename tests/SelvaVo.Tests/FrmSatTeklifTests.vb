@@ -72,21 +72,6 @@ Public Class FrmSatTeklifTests
         Return If(f.txtRefNo.Text.Trim = "", 0, CInt(f.txtRefNo.Text))
     End Function
 
-    ''' <summary>Presses Enter in the editor.</summary>
-    Friend Shared Sub Enter(c As Control)
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(c, {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Private Sub YetkiIle(kod As String, is_ As Action)
-        Dim eski = Islemler.KulInfo.KULYETKIKOD
-        Islemler.KulInfo.KULYETKIKOD = kod
-        Try
-            is_()
-        Finally
-            Islemler.KulInfo.KULYETKIKOD = eski
-        End Try
-    End Sub
-
     <Fact>
     Public Sub T1_T3_AcilisFiyatTipleriVeBasliklar()
         Using f = YeniForm()
@@ -272,14 +257,14 @@ Public Class FrmSatTeklifTests
         Sql("INSERT INTO SATKART (SATKOD,SATUNVAN,SATYETKILI) VALUES (@p0,@p1,'Ayşe')", aday, "Aday " & aday)
         Using f = YeniForm()
             f.txtTedKod.Text = car
-            Enter(f.txtTedKod)
+            Tus(f.txtTedKod)
             Assert.True("Tedarikçi " & car = f.txtTedUnvan.Text, String.Join(" | ", Messages.Gecmis))
             Assert.Equal("Cari", f.txtTedKodTip.Text)
             Assert.Contains("Kara gün", Messages.Gecmis)
             Assert.Equal(odeme, f.txtOdemeSekli.SelectedItem)
             Assert.Equal(2, CInt(f.txtTeslimatSekli.EditValue))
             f.txtTedKod.Text = aday
-            Enter(f.txtTedKod)
+            Tus(f.txtTedKod)
             Assert.Equal("Aday", f.txtTedKodTip.Text)
             Assert.Equal("Ayşe", f.txtTedYetkili.Text)
             Assert.Equal("", f.txtOdemeSekli.Text)
@@ -497,7 +482,7 @@ Public Class FrmSatTeklifTests
             Using f = YeniForm()
                 TalepEkle(f, YeniTalep())
                 f.txtTedKod.Text = kod
-                Enter(f.txtTedKod)
+                Tus(f.txtTedKod)
                 Assert.Equal("Netsis " & kod, f.txtTedUnvan.Text)
                 Assert.Equal("987", f.txtVerHesNo.Text)
                 Assert.Equal("Cari", f.txtTedKodTip.Text)

@@ -277,7 +277,7 @@ Public Class FrmSatTeklifTopTests
             Using frm As New FrmSatTeklifTop
                 frm.Yeni()
                 frm.txtTedKod.Text = kod
-                GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.txtTedKod, {New KeyEventArgs(Keys.Enter)})
+                Tus(frm.txtTedKod)
                 Assert.Equal("Netsis " & kod, frm.txtTedUnvan.Text)
                 Assert.Equal("Kayıtlı", frm.txtTedKodTip.Text)
                 Assert.DoesNotContain("Seçmiş Olduğunuz Kart Tabloda Kayıtlı Değil", Messages.Gecmis)
@@ -291,7 +291,7 @@ Public Class FrmSatTeklifTopTests
         Using frm As New FrmSatTeklifTop
             frm.Yeni()
             frm.txtTedKod.Text = cari
-            GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm.txtTedKod, {New KeyEventArgs(Keys.Enter)})
+            Tus(frm.txtTedKod)
             Assert.Equal("Kara " & cari, frm.txtTedUnvan.Text)
             Assert.Contains("Dikkat: vadeli", Messages.Gecmis)
             Assert.Contains(Messages.Gecmis, Function(m) m.Contains("Kara Liste"))

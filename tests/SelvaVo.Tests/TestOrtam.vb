@@ -66,6 +66,34 @@ Public Module TestOrtam
         Return tm
     End Function
 
+    ''' <summary>Runs is_ with the signed-in user holding another rights code (e.g. YETKISIZ, which allows nothing).</summary>
+    Public Sub YetkiIle(kod As String, is_ As Action)
+        Dim eski = Islemler.KulInfo.KULYETKIKOD
+        Islemler.KulInfo.KULYETKIKOD = kod
+        Try
+            is_()
+        Finally
+            Islemler.KulInfo.KULYETKIKOD = eski
+        End Try
+    End Sub
+
+    ''' <summary>Runs is_ under another application kind (the settings' Uygulama).</summary>
+    Public Sub UygulamaIle(u As Obredex.Enums.Uygulama, is_ As Action)
+        Dim eski = Islemler.Uygulama
+        Islemler.Uygulama = u
+        Try
+            is_()
+        Finally
+            Islemler.Uygulama = eski
+        End Try
+    End Sub
+
+    ''' <summary>A key pressed in an editor, as the user does.</summary>
+    Public Sub Tus(c As Control, Optional k As Keys = Keys.Enter)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(c, {New KeyEventArgs(k)})
+    End Sub
+
     ''' <summary>A code no earlier run has used, for test rows that must not meet old ones.</summary>
     Public Function YeniKod(onEk As String) As String
         Return onEk & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()
