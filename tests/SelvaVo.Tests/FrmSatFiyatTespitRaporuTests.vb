@@ -54,6 +54,9 @@ Public Class FrmSatFiyatTespitRaporuTests
                 Dim metin = IO.File.ReadAllText(yol)
                 Assert.Contains(a & " - Fiyat (TL)", metin)
                 Assert.Contains("Peşin", metin)
+                ' Shown without being a dialog, it still closes with Kapat (and Esc).
+                ex.CancelButton.PerformClick()
+                Assert.True(ex.IsDisposed)
             Finally
                 ex.Dispose()
                 IO.File.Delete(yol)

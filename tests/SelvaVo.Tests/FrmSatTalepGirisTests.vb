@@ -44,6 +44,23 @@ Public Class FrmSatTalepGirisTests
     End Function
 
     <Fact>
+    Public Sub TG17_TakvimdenTarihSecilinceKlavyeCalisir()
+        ' The requested date picked from the calendar (which closes it), then the note typed with real keys.
+        Baslat()
+        Using f As New FrmSatTalepGiris
+            Modalda(f,
+                    Sub() f.YeniSatinAlmaTalep(),
+                    Sub() f.txtTalepEdilenTarih.ShowPopup(),
+                    Sub() f.txtTalepEdilenTarih.ClosePopup(),
+                    Sub()
+                        f.txtAciklama.Focus()
+                        Klavye(f, "type abc")
+                    End Sub,
+                    Sub() Assert.Equal("abc", f.txtAciklama.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TG1_AcilistaListelerDolar()
         Using f = YeniForm()
             Dim depolar = CType(f.txtDepo.Properties.DataSource, DataTable)

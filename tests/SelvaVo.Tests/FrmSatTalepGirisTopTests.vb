@@ -234,6 +234,52 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
+    Public Sub B4_B8_Tuslar_SatirAraclariVeDuzenlerkenF2()
+        ' Real keys in the program's own message loop. The code type picked in its cell, Tab to the code, the code
+        ' typed and Enter: the item is looked up. The row tools' shortcuts reach the grid's bar (the form's hidden bar
+        ' repeats them without handlers), and F2 (Kaydet) while a cell is being typed in saves its value.
+        Dim stk = YeniStok()
+        Using f As New FrmSatTalepGirisTop
+            Dim v = Grid(f)
+            Modalda(f,
+                    Sub() f.BarButtonItem2.PerformClick(),
+                    Sub()
+                        f.UserTopluTalep1.txtBirimAmiri.EditValue = "ADMIN"
+                        f.UserTopluTalep1.txtDepo.Text = "01"
+                        v.Focus()
+                        v.FocusedColumn = v.Columns("TALKODTIP")
+                        v.ShowEditor()
+                        Klavye(f, "key Down Tab")
+                    End Sub,
+                    Sub()
+                        v.ShowEditor()
+                        Klavye(f, "type " & stk)
+                    End Sub,
+                    Sub() Klavye(f, "key Return"),
+                    Sub()
+                        Assert.Equal("Toplu Malzeme " & stk, Hucre(f, 0, "TALSTKCINS"))
+                        v.SetRowCellValue(0, "TALMIKTAR", 1D)
+                        Klavye(f, "key ctrl+Insert")
+                    End Sub,
+                    Sub()
+                        Assert.Equal(22, v.DataRowCount)
+                        Assert.Equal(stk, Hucre(f, 1, "TALSTKKOD"))
+                        Klavye(f, "key alt+s")
+                    End Sub,
+                    Sub()
+                        Assert.Equal(stk, Hucre(f, 0, "TALSTKKOD"))
+                        v.FocusedRowHandle = 0
+                        v.FocusedColumn = v.Columns("TALMIKTAR")
+                        v.ShowEditor()
+                        Klavye(f, "type 7")
+                    End Sub,
+                    Sub() Klavye(f, "key F2"))
+            Assert.Equal(DialogResult.OK, f.DialogResult)
+        End Using
+        Assert.Equal(7D, CDec(Sql("SELECT TALMIKTAR FROM SATTALEP WHERE TALSTKKOD=@p0", stk)))
+    End Sub
+
+    <Fact>
     Public Sub B4_Netsis_TedarikciTBLCASABITten()
         Dim stk = YeniStok()
         Dim cari = YeniKod("TTN")

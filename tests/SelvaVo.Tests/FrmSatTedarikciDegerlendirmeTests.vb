@@ -49,6 +49,8 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal(80D, f.calcToplam.Value)
             Assert.Equal("70-89 Yeterli", f.txtPuanSonuc.Text)
             Assert.Equal("Yeterli", f.txtYeterlilik.Text)
+            ' The band's colour is what the read-only boxes show.
+            Assert.Equal(Drawing.Color.FromArgb(226, 242, 255).ToArgb, f.txtPuanSonuc.Controls(0).BackColor.ToArgb)
             Assert.Equal("Orta", f.cmbRisk.Text)
             Assert.Equal(32D, CDec(f.GridViewPuan.GetRowCellValue(1, "SATDEGHARAGIRLIKPUAN")))
 

@@ -51,6 +51,18 @@ Public Class FrmSatTeklifListTests
     End Sub
 
     <Fact>
+    Public Sub L12_SatirsizTeklifteSatirDugmeleriKapali()
+        Dim id, tal As Integer
+        Dim bos = CInt(Sql("INSERT INTO SATTEKFIS (SATTEKFISTAR,SATTEKFISKODTIP,SATTEKFISCARKOD) VALUES (GETDATE(),'Cari','X') SELECT SCOPE_IDENTITY()"))
+        Using f = Hazirla(id, tal)
+            Assert.True(f.btnKartInfo.Enabled)
+            ' A quote without lines leaves no line focused: the line buttons are off.
+            Odakla(f, bos)
+            Assert.False(f.btnKartInfo.Enabled OrElse f.btnTalepInfo.Enabled OrElse f.BarButtonItem7.Enabled OrElse f.BarButtonItem8.Enabled)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub L5_L6_CiftTiklamaVeDuzenle()
         Dim id, tal As Integer
         ' L5 in dialog mode: the quote is handed back.

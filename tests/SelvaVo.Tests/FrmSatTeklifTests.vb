@@ -435,8 +435,15 @@ Public Class FrmSatTeklifTests
         Dim klasor = Islemler.Path.SatinalmaPath & Sql("SELECT TALNO FROM SATTALEP WHERE TALID=@p0", tal).ToString
         IO.Directory.CreateDirectory(klasor)
         IO.File.WriteAllText(IO.Path.Combine(klasor, "teklif.txt"), "x")
+        Sql("UPDATE SATTEKHAR SET SATTEKHARFIYAT2=7, SATTEKHARFIYTIP=2 WHERE SATTEKHARFISID=@p0", id)
         Using f = EskiForm(id)
             f.btnPrint.PerformClick()
+            ' The quote form prints each line's price of its price type (7 of type 2, not the first price 5).
+            Dim dizayn = Application.OpenForms.OfType(Of ObredexForms.FrmListDizaynTip).Single
+            Dim gizli = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+            Dim belge = dizayn.GetType.GetMethod("Belge", gizli).Invoke(dizayn, {0})
+            Dim satirlar = CType(belge.GetType.GetField("_Satirlar", gizli).GetValue(belge), List(Of String()))
+            Assert.Equal(7D.ToString("N2"), satirlar.Single()(5))
             Assert.Equal(1, AcikKapat(Of ObredexForms.FrmListDizaynTip)())
             f.btnSeciliTedarikci.PerformClick()
             Assert.Equal(1, AcikKapat(Of ObredexCariForms.FrmCariKart)())

@@ -67,12 +67,15 @@ Public Class FrmSatinalmaSiparisTests
             Assert.True(Odakla(frm, kod))
             frm.GridView1.SelectRow(If(frm.GridView1.GetRowCellValue(0, "TALSTKKOD").ToString = "STKB", 0, 1))
             Diyalogda(Of ObredexOrderForms.FrmSipFisTipList)(Sub(f) f.Sec())
-            Dim kaydedildi = False
+            Dim kaydedildi = False, gorundu = False
             Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(f)
+                                                              ' The order shows the line it will save.
+                                                              gorundu = Gorunur(f.FrmSipFisGridView1, 0)
                                                               kaydedildi = f.Kaydet()
                                                               f.Close()
                                                           End Sub)
             frm.BarButtonItem3.PerformClick()
+            Assert.True(gorundu)
             Assert.True(kaydedildi)
         End Using
         Dim sip = Tablo("SELECT * FROM SIPHAR WHERE SIPHARCARKOD=@p0", kod)

@@ -94,6 +94,48 @@ Public Module TestOrtam
             Invoke(c, {New KeyEventArgs(k)})
     End Sub
 
+    ''' <summary>
+    ''' Shows f modally, in the program's own message loop (where keys take the way they take for a user), runs one step
+    ''' a tick, then closes it; a failed step fails the caller.
+    ''' </summary>
+    Public Sub Modalda(f As Form, ParamArray adimlar As Action())
+        Dim i = 0
+        Dim hata As Exception = Nothing
+        Using tm As New Timer With {.Interval = 300}
+            AddHandler tm.Tick, Sub()
+                                    If i < adimlar.Length AndAlso hata Is Nothing Then
+                                        Try
+                                            adimlar(i)()
+                                        Catch ex As Exception
+                                            hata = ex
+                                        End Try
+                                        i += 1
+                                    Else
+                                        tm.Stop()
+                                        f.Close()
+                                    End If
+                                End Sub
+            tm.Start()
+            f.ShowDialog()
+        End Using
+        If hata IsNot Nothing Then Throw New Exception("Adım " & i, hata)
+    End Sub
+
+    ''' <summary>Real keys typed on form f of the (virtual) screen, in xdotool's words: "key F2", "key ctrl+Insert", "type 7".</summary>
+    Public Sub Klavye(f As Form, tuslar As String)
+        Using p = Diagnostics.Process.Start("xdotool", "windowfocus --sync " & f.Handle.ToInt64() & " " & tuslar)
+            p.WaitForExit()
+        End Using
+    End Sub
+
+    ''' <summary>True when the grid's screen shows row h: its scroll offset puts the row inside the visible rows.</summary>
+    Public Function Gorunur(v As DevExpress.XtraGrid.Views.Base.ColumnView, h As Integer) As Boolean
+        Dim d = CType(v.GridControl.Controls(0), DataGridView)
+        Dim ust = Enumerable.Range(0, h).Sum(Function(i) d.Rows(i).Height)
+        Return ust >= d.VerticalScrollingOffset AndAlso
+            ust + d.Rows(h).Height <= d.VerticalScrollingOffset + d.DisplayRectangle.Height - d.ColumnHeadersHeight
+    End Function
+
     ''' <summary>A code no earlier run has used, for test rows that must not meet old ones.</summary>
     Public Function YeniKod(onEk As String) As String
         Return onEk & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()

@@ -48,6 +48,8 @@ Namespace ObredexForms
             Dim btnKapat As New SimpleButton With {.Text = "Kapat", .DialogResult = DialogResult.Cancel}
             Dim btnAktar As New SimpleButton With {.Text = "Dışa Aktar", .AutoSize = True}
             AddHandler btnAktar.Click, Sub() Aktar()
+            ' Opened with Show (not as a dialog) the DialogResult alone would not close it.
+            AddHandler btnKapat.Click, Sub() If Not Modal Then Close()
             alt.Controls.Add(btnKapat)
             alt.Controls.Add(btnAktar)
             Controls.Add(ust)
@@ -66,6 +68,7 @@ Namespace ObredexForms
                     Msg.Mesaj("Dosya Kaydedildi: " & dlg.FileName, False)
                 End Using
                 DialogResult = DialogResult.OK
+                If Not Modal Then Close()
             Catch ex As Exception
                 Msg.Hata(ex)
             End Try

@@ -37,12 +37,16 @@ Namespace ObredexForms
                     Dim bas = {"SATTEKFISEVRAKNO", "Evrak No", "SATTEKFISTAR", "Tarih", "SATTEKFISCARKOD", "Tedarikçi Kodu", "SATTEKFISCARUNVAN", "Tedarikçi", "SATTEKFISDOVKOD", "Döviz"}
                     Dim sat = {"TALSTKKOD", "Kod", "TALSTKCINS", "Açıklama", "MIKTAR", "Miktar", "BIRIM", "Birim", "SATTEKHARTERMINTAR", "Termin"}
                     Const basSql = "SELECT TOP 1 * FROM SATTEKFIS WITH(NOLOCK) WHERE SATTEKFISID=@Ref"
+                    ' FIYAT is the line's price of its price type (SATTEKHARFIYTIP), the one its amount comes from.
                     Const satSql = "SELECT H.*, T.TALSTKKOD, T.TALSTKCINS, " &
+                        "CASE H.SATTEKHARFIYTIP WHEN 2 THEN H.SATTEKHARFIYAT2 WHEN 3 THEN H.SATTEKHARFIYAT3 WHEN 4 THEN H.SATTEKHARFIYAT4 " &
+                        "WHEN 5 THEN H.SATTEKHARFIYAT5 WHEN 6 THEN H.SATTEKHARFIYAT6 WHEN 7 THEN H.SATTEKHARFIYAT7 WHEN 8 THEN H.SATTEKHARFIYAT8 " &
+                        "WHEN 9 THEN H.SATTEKHARFIYAT9 WHEN 10 THEN H.SATTEKHARFIYAT10 ELSE H.SATTEKHARFIYAT END AS FIYAT, " &
                         "CASE WHEN ISNULL(H.SATTEKHARTEDMIKTAR,0)=0 THEN T.TALMIKTAR ELSE H.SATTEKHARTEDMIKTAR END AS MIKTAR, " &
                         "CASE WHEN ISNULL(H.SATTEKHARTEDBIRIM,'')='' THEN T.TALSTKBRM ELSE H.SATTEKHARTEDBIRIM END AS BIRIM " &
                         "FROM SATTEKHAR H WITH(NOLOCK) LEFT JOIN SATTALEP T WITH(NOLOCK) ON T.TALID=H.SATTEKHARTALID WHERE H.SATTEKHARFISID=@Ref ORDER BY H.SATTEKHARID"
                     Ekle("Satınalma Teklif Formu", basSql, bas.Concat({"SATTEKFISGENTOP", "Genel Toplam"}).ToArray, satSql,
-                         sat.Concat({"SATTEKHARFIYAT", "Fiyat", "SATTEKHARTUTAR", "Tutar"}).ToArray)
+                         sat.Concat({"FIYAT", "Fiyat", "SATTEKHARTUTAR", "Tutar"}).ToArray)
                     Ekle("Teklif İstek Formu", basSql, bas, satSql, sat)
                 Case Design.Moduller.Siparisler
                     _Ref = CInt(Val(refNo))

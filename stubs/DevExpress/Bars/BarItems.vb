@@ -623,6 +623,17 @@ Namespace DevExpress.XtraBars
             Next
         End Sub
 
+        Private ReadOnly DismissOf As Reflection.MethodInfo = GetType(ToolStrip).GetMethod("Dismiss",
+            Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic, Nothing, {GetType(ToolStripDropDownCloseReason)}, Nothing)
+
+        ''' <summary>
+        ''' Closes a drop-down as a user's dismissal does. Mono's Close() leaves the keyboard captured by the hidden
+        ''' drop-down, so every key typed afterwards would be lost.
+        ''' </summary>
+        Sub Dismiss(d As ToolStripDropDown)
+            If DismissOf Is Nothing Then d.Close() Else DismissOf.Invoke(d, New Object() {ToolStripDropDownCloseReason.CloseCalled})
+        End Sub
+
         Sub Clear(target As ToolStripItemCollection)
             Dim old = target.Cast(Of ToolStripItem)().ToArray()
             target.Clear()
@@ -748,7 +759,7 @@ Namespace DevExpress.XtraBars
 
         Public Sub HidePopup()
             If _menu Is Nothing Then Return
-            _menu.Close()
+            BarViews.Dismiss(_menu)
             BarViews.Clear(_menu.Items)
             _menu.Dispose()
             _menu = Nothing

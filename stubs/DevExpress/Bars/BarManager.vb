@@ -205,9 +205,19 @@ Namespace DevExpress.XtraBars
             End Get
             Set(value As Control)
                 _form = value
-                ShortcutHook.Attach(value, Function() Items, False)
+                ShortcutHook.Attach(value, Function() Items.Where(AddressOf HasVisibleLink), False)
             End Set
         End Property
+
+        ''' <summary>True when a shown bar links the item (directly or in one of its sub-menus): only such an item takes its shortcut.</summary>
+        Private Function HasVisibleLink(item As BarItem) As Boolean
+            Return Bars.Any(Function(b) b.Strip IsNot Nothing AndAlso b.Visible AndAlso Linked(b.ItemLinks, item))
+        End Function
+
+        Private Shared Function Linked(links As BarItemLinkCollection, item As BarItem) As Boolean
+            Return links.Any(Function(l) l.Visible AndAlso (l.Item Is item OrElse
+                (TypeOf l.Item Is BarSubItem AndAlso Linked(DirectCast(l.Item, BarSubItem).ItemLinks, item))))
+        End Function
 
         Friend Sub OnItemClick(e As ItemClickEventArgs) Implements IBarItemOwner.OnItemClick
             RaiseEvent ItemClick(Me, e)

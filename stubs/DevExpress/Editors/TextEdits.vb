@@ -474,6 +474,18 @@ Namespace DevExpress.XtraEditors
             Return False
         End Function
 
+        ''' <summary>The editor's colour is its appearance's colour (as in the real editor), so the box shows it.</summary>
+        Public Overrides Property BackColor As Color
+            Get
+                Return MyBase.BackColor
+            End Get
+            Set(value As Color)
+                MyBase.BackColor = value
+                Properties.Appearance.BackColor = value
+                OnPropertiesChanged()
+            End Set
+        End Property
+
         Public Overrides Function GetDisplayText() As String
             Return Box.Text
         End Function
@@ -829,7 +841,7 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Public Overrides Sub ClosePopup()
-            If _popup IsNot Nothing Then _popup.Close()
+            If _popup IsNot Nothing Then XtraBars.BarViews.Dismiss(_popup)
             _popup = Nothing
         End Sub
     End Class

@@ -260,6 +260,36 @@ Namespace DevExpress.XtraGrid
             If e.KeyData = Keys.Enter AndAlso EnterMovesNextColumn IsNot Nothing AndAlso EnterMovesNextColumn() Then Return ProcessDialogKey(Keys.Enter)
             Return MyBase.ProcessDataGridViewKey(e)
         End Function
+
+        Private Shared ReadOnly KeyPreviewOf As Reflection.MethodInfo =
+            GetType(Control).GetMethod("ProcessKeyPreview", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+
+        ''' <summary>
+        ''' Mono's grid keeps the keys typed in a cell being edited from the form's KeyPreview (the .NET grid hands them
+        ''' on), so the form's shortcuts (a bar manager's F2, ...) would not work while a cell is edited: hand them on.
+        ''' </summary>
+        Protected Overrides Function ProcessKeyPreview(ByRef m As Message) As Boolean
+            If MyBase.ProcessKeyPreview(m) Then Return True
+            Dim ec = TryCast(EditingControl, IDataGridViewEditingControl)
+            If Parent Is Nothing OrElse ec Is Nothing OrElse (m.Msg <> &H100 AndAlso m.Msg <> &H104) Then Return False
+            If Not ec.EditingControlWantsInputKey(CType(m.WParam.ToInt32(), Keys) Or ModifierKeys, False) Then Return False
+            Return CBool(KeyPreviewOf.Invoke(Parent, New Object() {m}))
+        End Function
+
+        ''' <summary>
+        ''' Mono's grid paints from a first row and a scroll offset that go stale when rows change before it is shown;
+        ''' once shown, they are set from the top again, the current row is brought into view and the scroll bar placed.
+        ''' </summary>
+        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
+            MyBase.OnVisibleChanged(e)
+            If Not IsHandleCreated OrElse Not Visible Then Return
+            VerticalScrollBar.Value = 0
+            OnResize(EventArgs.Empty)
+            If CurrentCell IsNot Nothing Then CurrentCell = CurrentCell
+            PerformLayout()
+            Invalidate()
+        End Sub
+
         Public Sub New()
             DoubleBuffered = True
             VirtualMode = True

@@ -286,11 +286,17 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             If Columns.Count = 0 AndAlso OptionsBehavior.AutoPopulateColumns AndAlso _list IsNot Nothing Then PopulateColumns()
             _selected.Clear()
+            Dim prev = _focused
             _focused = GridControl.InvalidRowHandle
             _focusedKey = Nothing
             _lastRowCount = -1
             RaiseDataSourceChanged()
             DataChanged()
+            ' A new source with no row leaves no focused row: that is a focus change too.
+            If _focused = GridControl.InvalidRowHandle AndAlso prev <> _focused Then
+                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
+                RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(_focused, Nothing))
+            End If
         End Sub
 
         Private Shared Function ResolveList(source As Object, member As String) As IList
@@ -766,10 +772,10 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Return _focused
             End Get
             Set(value As Integer)
-                Dim n = RowCount
-                If n = 0 Then Return
-                If value < 0 Then Return
+                ' Moving the focus, even off every row, posts the open cell edit first.
                 CloseEditor()
+                Dim n = RowCount
+                If n = 0 OrElse value < 0 Then Return
                 ChangeFocus(Math.Min(value, n - 1))
             End Set
         End Property
@@ -811,8 +817,10 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Sub SetFocusedColumnQuiet(c As GridColumn)
             If c Is _focusedColumn Then Return
-            CloseEditor()
+            ' The column the user moved to is focused before the open editor posts, so that what the post does
+            ' (handlers that sync the grid's current cell) keeps the grid on that column.
             _focusedColumn = c
+            CloseEditor()
         End Sub
 
         Public Sub MoveFirst()
@@ -1249,8 +1257,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             RemoveHandler ed.EditValueChanged, AddressOf EditorValueChanged
             RemoveHandler ed.KeyDown, AddressOf EditorKeyDown
             RemoveHandler ed.Leave, AddressOf EditorLeave
+            ' The keyboard stays in the grid when the editor that had it goes (as after Enter or Tab).
+            Dim hadFocus = ed.ContainsFocus
             If ed.Parent IsNot Nothing Then ed.Parent.Controls.Remove(ed)
             ed.Dispose()
+            If hadFocus Then Presenter?.FocusGrid()
             Presenter?.Invalidate()
             RaiseEvent HiddenEditor(Me, EventArgs.Empty)
         End Sub
