@@ -293,10 +293,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             RaiseDataSourceChanged()
             DataChanged()
             ' A new source with no row leaves no focused row: that is a focus change too.
-            If _focused = GridControl.InvalidRowHandle AndAlso prev <> _focused Then
-                RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, _focused))
-                RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(_focused, Nothing))
-            End If
+            If _focused = GridControl.InvalidRowHandle AndAlso prev <> _focused Then RaiseFocusEvents(prev, _focused)
         End Sub
 
         Private Shared Function ResolveList(source As Object, member As String) As IList
@@ -798,6 +795,11 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Presenter?.SyncCurrentCell()
             Presenter?.Invalidate()
+            RaiseFocusEvents(prev, h)
+        End Sub
+
+        ''' <summary>FocusedRowChanged when the handle moved, and FocusedRowObjectChanged for the row now focused.</summary>
+        Private Sub RaiseFocusEvents(prev As Integer, h As Integer)
             If prev <> h Then RaiseEvent FocusedRowChanged(Me, New FocusedRowChangedEventArgs(prev, h))
             RaiseEvent FocusedRowObjectChanged(Me, New FocusedRowObjectChangedEventArgs(h, ItemAt(h)))
         End Sub
