@@ -872,10 +872,10 @@ Public Class FrmSatTalepGirisTop
 
                             ' Each request number gets its own folder under the purchasing path. A
                             ' folder error is ignored so the remaining rows still save.
-                            If My.Computer.FileSystem.DirectoryExists(ObredexCommon.Islemler.Path.SatinalmaPath + "\" + TalepNo.ToString) = True Then
+                            If My.Computer.FileSystem.DirectoryExists(IO.Path.Combine(ObredexCommon.Islemler.Path.SatinalmaPath, TalepNo.ToString)) = True Then
 
                             Else
-                                My.Computer.FileSystem.CreateDirectory(ObredexCommon.Islemler.Path.SatinalmaPath + "\" + TalepNo.ToString)
+                                My.Computer.FileSystem.CreateDirectory(IO.Path.Combine(ObredexCommon.Islemler.Path.SatinalmaPath, TalepNo.ToString))
 
                             End If
                         Catch ex As Exception

@@ -318,6 +318,7 @@ AND SIPFTMODUL='" & ObredexCommon.Obredex.Enums.Moduller.Siparisler & "'"
                 ' leaving it marked as deleted.
                 SatTeklifBanded1.DeleteRow(SatTeklifBanded1.FocusedRowHandle)
                 Dt.AcceptChanges()
+                AltToplam()
             End If
         Catch ex As Exception
             Msg.Hata(ex)

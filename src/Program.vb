@@ -15,7 +15,9 @@ Public Module Program
         Application.SetCompatibleTextRenderingDefault(False)
         Try
             GirisYap(Ayarlar())
-            Application.Run(FormOlustur(args))
+            Dim form = FormOlustur(args)
+            ' a form that found nothing to show has closed itself after its message
+            If Not form.IsDisposed Then Application.Run(form)
         Catch ex As Exception
             Console.Error.WriteLine(ex.Message)
             Environment.ExitCode = 1

@@ -25,7 +25,7 @@ Partial Public Class userTopluTalep
 			Dim V2 As New SqlCommand
 			V2.Connection = V1
 
-			If Uygulama = Obredex.Enums.Uygulama.Netsis Then
+			If Uygulama = Obredex.Enums.Uygulama.Netsis OrElse Uygulama = Obredex.Enums.Uygulama.TTECH Then
 				V2.CommandText = "select TOP 1 dbo.TRK(CARI_KOD) AS CARI_KOD,dbo.TRK(CARI_ISIM) AS CARI_ISIM from TBLCASABIT WHERE CARI_KOD=@Kod"
 				V2.Parameters.AddWithValue("@Kod", If(Kod, ""))
 				Dim Dr As SqlDataReader = V2.ExecuteReader

@@ -1,5 +1,6 @@
 Imports System.Configuration
 Imports ObredexCommon
+Imports ObredexCommon.Obredex.Editors
 
 ' The start: sign-in through the SQL Server stand-in, and the form chosen by the command line.
 Public Class BaslangicTests
@@ -29,6 +30,15 @@ Public Class BaslangicTests
         ayar("KulKod").Value = "YOK"
         Dim ex = Assert.Throws(Of ApplicationException)(Sub() SelvaVo.Program.GirisYap(ayar))
         Assert.Contains("YOK", ex.Message)
+    End Sub
+
+    <Fact>
+    Public Sub Main_KendiniKapatanFormdaMesajdanSonraHatasizBiter()
+        Baslat()
+        Environment.ExitCode = 0
+        SelvaVo.Program.Main({"FrmSatTeklifOny", "0"})
+        Assert.Contains("Onaylanacak Kayıt Bulunamadı ...", Messages.Gecmis)
+        Assert.Equal(0, Environment.ExitCode)
     End Sub
 
     <Fact>

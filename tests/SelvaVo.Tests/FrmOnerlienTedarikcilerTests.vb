@@ -13,7 +13,7 @@ Public Class FrmOnerlienTedarikcilerTests
     Private Shared Function Hazirla(ByRef a As String, ByRef b As String) As String
         Dim stk = YeniKod("STK")
         a = YeniKod("TEDA") : b = YeniKod("TEDB")
-        Dim tal = CInt(Sql("INSERT INTO SATTALEP(TALNO,TALSTKKOD) VALUES(@p0,@p0); SELECT SCOPE_IDENTITY()", stk))
+        Dim tal = CInt(Sql("INSERT INTO SATTALEP(TALNO,TALSTKKOD,TALTALEPTAR) VALUES(@p0,@p0,GETDATE()); SELECT SCOPE_IDENTITY()", stk))
         For Each t In {New With {.Kod = a, .Fiyat = 10D}, New With {.Kod = b, .Fiyat = 20D}}
             Dim fis = CInt(Sql("INSERT INTO SATTEKFIS(SATTEKFISTAR,SATTEKFISCARKOD,SATTEKFISCARUNVAN) VALUES('2026-01-10',@p0,@p1); SELECT SCOPE_IDENTITY()", t.Kod, "Ünvan " & t.Kod))
             Sql("INSERT INTO SATTEKHAR(SATTEKHARFISID,SATTEKHARTALID,SATTEKHARFIYAT,SATTEKHARTERMINTAR) VALUES(@p0,@p1,@p2,'2026-01-20')", fis, tal, t.Fiyat)

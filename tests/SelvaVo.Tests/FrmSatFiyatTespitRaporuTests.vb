@@ -6,7 +6,7 @@ Public Class FrmSatFiyatTespitRaporuTests
 
     ''' <summary>A request and one quote line of a supplier; returns the request id.</summary>
     Friend Shared Function Talep(no As String) As Integer
-        Return CInt(Sql("INSERT INTO SATTALEP(TALNO,TALSTKKOD,TALSTKCINS,TALMIKTAR,TALSTKBRM,TALFIYAT) VALUES(@p0,@p1,'Vida',5,'AD',9); SELECT SCOPE_IDENTITY()", no, "STK" & no))
+        Return CInt(Sql("INSERT INTO SATTALEP(TALNO,TALSTKKOD,TALSTKCINS,TALMIKTAR,TALSTKBRM,TALFIYAT,TALTALEPTAR) VALUES(@p0,@p1,'Vida',5,'AD',9,GETDATE()); SELECT SCOPE_IDENTITY()", no, "STK" & no))
     End Function
 
     Friend Shared Sub Teklif(talId As Integer, unvan As String, doviz As String, kur As Decimal, fiyat As Decimal, fiyat3 As Decimal)

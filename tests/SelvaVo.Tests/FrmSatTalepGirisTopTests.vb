@@ -110,11 +110,13 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B2_B7_TTech_BirimVeHizmetYabanciKartlardan()
+    Public Sub B2_B7_TTech_BirimHizmetVeTedarikciYabanciKartlardan()
         Baslat()
         Dim kod = YeniKod("TTT")
         Dim birim = "B" & kod.Substring(3, 6)
         Sql("INSERT INTO TBLSTSABIT (STOK_KODU,STOK_ADI,OLCU_BR1) VALUES (@p0,'TTech Hizmet',@p1)", kod, birim)
+        Dim cari = YeniKod("TTC")
+        Sql("INSERT INTO TBLCASABIT (CARI_KOD,CARI_ISIM) VALUES (@p0,'TTech Tedarikçi')", cari)
         Dim eski = Islemler.Uygulama
         Islemler.Uygulama = Obredex.Enums.Uygulama.TTECH
         Try
@@ -124,6 +126,11 @@ Public Class FrmSatTalepGirisTopTests
                 Grid(f).SetRowCellValue(0, "TALKODTIP", CInt(SatinalmaKodTipi.Hizmet))
                 Grid(f).SetRowCellValue(0, "TALSTKKOD", kod.Substring(1))
                 Assert.Equal(kod & "|TTech Hizmet|" & birim, String.Join("|", Hucre(f, 0, "TALSTKKOD"), Hucre(f, 0, "TALSTKCINS"), Hucre(f, 0, "TALSTKBRM")))
+                ' The one supplier card that the typed text finds fills the row (no pick list opens).
+                Using Diyalogda(Of ObredexCariForms.FrmListCarKart)(Sub(d) d.Close())
+                    Grid(f).SetRowCellValue(0, "TALCARKOD", cari.Substring(1))
+                End Using
+                Assert.Equal(cari & "|TTech Tedarikçi", Hucre(f, 0, "TALCARKOD") & "|" & Hucre(f, 0, "TALCARUNVAN"))
             End Using
         Finally
             Islemler.Uygulama = eski

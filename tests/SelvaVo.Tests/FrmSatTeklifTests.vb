@@ -380,10 +380,14 @@ Public Class FrmSatTeklifTests
         Assert.Equal(t1, CInt(f.SatTeklifBanded1.GetRowCellValue(1, "TALID")))
         f.btnYukari.PerformClick()
         Assert.Equal(t1, CInt(f.SatTeklifBanded1.GetRowCellValue(0, "TALID")))
-        ' T14: the focused request leaves the quote.
+        ' T14: the focused request leaves the quote, and its amount the totals (4 x 10 + 4 x 20).
+        f.SatTeklifBanded1.SetRowCellValue(0, "SATTEKHARFIYAT", 10D)
+        f.SatTeklifBanded1.SetRowCellValue(1, "SATTEKHARFIYAT", 20D)
+        Assert.Equal(120D, CDec(f.txtTopToplam.EditValue))
         f.btnSatirKaldir.PerformClick()
         Assert.Equal(1, f.SatTeklifBanded1.DataRowCount)
         Assert.Equal(t2, CInt(f.SatTeklifBanded1.GetRowCellValue(0, "TALID")))
+        Assert.Equal(80D, CDec(f.txtTopToplam.EditValue))
         ' T4: a new quote after confirming the unsaved changes clears the header.
         Assert.True(f.Bekle)
         f.BarButtonItem4.PerformClick()

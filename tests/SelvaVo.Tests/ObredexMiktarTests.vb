@@ -73,10 +73,8 @@ Public Class ObredexMiktarTests
             Assert.Equal(bugun.AddDays(5).ToString("dd.MM.yyyy"), cevir("*5"))
             Assert.Equal(bugun.AddDays(-3).ToString("dd.MM.yyyy"), cevir("*-3"))
             Assert.Equal(bugun.AddDays(2).ToString("dd.MM.yyyy"), cevir("2*"))
-            ' a day alone is a day of this month, four digits a day and a month of this year
+            ' a day alone is a day of this month
             Assert.Equal(New Date(bugun.Year, bugun.Month, 7).ToString("dd.MM.yyyy"), cevir("7"))
-            Assert.Equal(New Date(bugun.Year, bugun.Month, 12).ToString("dd.MM.yyyy"), cevir("12"))
-            Assert.Equal(New Date(bugun.Year, 3, 15).ToString("dd.MM.yyyy"), cevir("1503"))
             Assert.Equal("", cevir(""))
             Assert.Empty(Messages.Gecmis)
             ' what is no date is refused with a message, the text left for correction

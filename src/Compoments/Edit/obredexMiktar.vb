@@ -106,9 +106,6 @@ Public Class obredexMiktar
                 ElseIf Dtm.Length = 2 Or Dtm.Length = 1 Then
                     ' "7" becomes the 7th of the current month and year.
                     Dtm = New Date(Now.Year, Now.Month, CInt(Dtm))
-                ElseIf Dtm.Length = 4 AndAlso Dtm.All(AddressOf Char.IsDigit) Then
-                    ' "1503" (ddmm) becomes 15 March of the current year.
-                    Dtm = New Date(Now.Year, CInt(Dtm.Substring(2)), CInt(Dtm.Substring(0, 2)))
                 End If
                 ' CDate parses with the current culture, and the dd.MM.yyyy format drops any time
                 ' part taken from Now.
