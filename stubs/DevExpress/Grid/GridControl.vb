@@ -162,37 +162,19 @@ Namespace DevExpress.XtraGrid
         Public Sub ExportToXlsx(filePath As String)
             _main?.ExportToXlsx(filePath)
         End Sub
-        Public Sub ExportToXlsx(filePath As String, options As Object)
-            _main?.ExportToXlsx(filePath)
-        End Sub
         Public Sub ExportToXls(filePath As String)
-            _main?.ExportToXls(filePath)
-        End Sub
-        Public Sub ExportToXls(filePath As String, options As Object)
             _main?.ExportToXls(filePath)
         End Sub
         Public Sub ExportToCsv(filePath As String)
             _main?.ExportToCsv(filePath)
         End Sub
-        Public Sub ExportToCsv(filePath As String, options As Object)
-            _main?.ExportToCsv(filePath)
-        End Sub
         Public Sub ExportToText(filePath As String)
-            _main?.ExportToText(filePath)
-        End Sub
-        Public Sub ExportToText(filePath As String, options As Object)
             _main?.ExportToText(filePath)
         End Sub
         Public Sub ExportToHtml(filePath As String)
             _main?.ExportToHtml(filePath)
         End Sub
-        Public Sub ExportToHtml(filePath As String, options As Object)
-            _main?.ExportToHtml(filePath)
-        End Sub
         Public Sub ExportToPdf(filePath As String)
-            _main?.ExportToPdf(filePath)
-        End Sub
-        Public Sub ExportToPdf(filePath As String, options As Object)
             _main?.ExportToPdf(filePath)
         End Sub
         Public Sub ShowPrintPreview()

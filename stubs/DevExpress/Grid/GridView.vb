@@ -158,37 +158,19 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Sub ExportToXlsx(filePath As String)
             XtraPrinting.ExportWriter.Write(Me, filePath, "xlsx")
         End Sub
-        Public Sub ExportToXlsx(filePath As String, options As Object)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "xlsx")
-        End Sub
         Public Sub ExportToXls(filePath As String)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "xls")
-        End Sub
-        Public Sub ExportToXls(filePath As String, options As Object)
             XtraPrinting.ExportWriter.Write(Me, filePath, "xls")
         End Sub
         Public Sub ExportToCsv(filePath As String)
             XtraPrinting.ExportWriter.Write(Me, filePath, "csv")
         End Sub
-        Public Sub ExportToCsv(filePath As String, options As Object)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "csv")
-        End Sub
         Public Sub ExportToText(filePath As String)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "txt")
-        End Sub
-        Public Sub ExportToText(filePath As String, options As Object)
             XtraPrinting.ExportWriter.Write(Me, filePath, "txt")
         End Sub
         Public Sub ExportToHtml(filePath As String)
             XtraPrinting.ExportWriter.Write(Me, filePath, "html")
         End Sub
-        Public Sub ExportToHtml(filePath As String, options As Object)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "html")
-        End Sub
         Public Sub ExportToPdf(filePath As String)
-            XtraPrinting.ExportWriter.Write(Me, filePath, "pdf")
-        End Sub
-        Public Sub ExportToPdf(filePath As String, options As Object)
             XtraPrinting.ExportWriter.Write(Me, filePath, "pdf")
         End Sub
         Public Sub ShowPrintPreview()

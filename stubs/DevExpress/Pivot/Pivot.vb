@@ -368,19 +368,10 @@ Namespace DevExpress.XtraPivotGrid
         Public Sub ExportToXlsx(filePath As String)
             Export(filePath, "xlsx")
         End Sub
-        Public Sub ExportToXlsx(filePath As String, options As Object)
-            Export(filePath, "xlsx")
-        End Sub
         Public Sub ExportToXls(filePath As String)
             Export(filePath, "xls")
         End Sub
-        Public Sub ExportToXls(filePath As String, options As Object)
-            Export(filePath, "xls")
-        End Sub
         Public Sub ExportToCsv(filePath As String)
-            Export(filePath, "csv")
-        End Sub
-        Public Sub ExportToCsv(filePath As String, options As Object)
             Export(filePath, "csv")
         End Sub
         Public Sub ExportToText(filePath As String)
