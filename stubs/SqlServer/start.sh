@@ -16,17 +16,17 @@ as_pg() { if [ "$(id -u)" = 0 ]; then runuser -u postgres -- "$@"; else "$@"; fi
 psql_pg() { "$pgbin/psql" -h 127.0.0.1 -p $pgport -U postgres -v ON_ERROR_STOP=1 -qtA "$@"; }
 port_open() { (exec 3<>"/dev/tcp/127.0.0.1/$1") 2>/dev/null; }
 
-# PostgreSQL cluster; one whose server left its pid file but can't be reached from here (another machine sharing
-# /tmp, or a crash) is left as it is, and a new one made
-if ! "$pgbin/pg_isready" -q -h 127.0.0.1 -p $pgport && [ -f "$pgdata/postmaster.pid" ]; then
-  pgdata="$(mktemp -d /tmp/selvavo-pg.XXXXXX)"; pglog="${pgdata}.log"
-fi
-if [ ! -f "$pgdata/PG_VERSION" ]; then
-  mkdir -p "$pgdata"
-  [ "$(id -u)" = 0 ] && chown postgres: "$pgdata"
-  as_pg "$pgbin/initdb" -D "$pgdata" -U postgres --auth=trust -E UTF8 --locale=C.UTF-8 >/dev/null
-fi
+# PostgreSQL cluster, started when no server answers; one whose server left its pid file but can't be reached from
+# here (another machine sharing /tmp, or a crash) is left as it is, and a new one made
 if ! "$pgbin/pg_isready" -q -h 127.0.0.1 -p $pgport; then
+  if [ -f "$pgdata/postmaster.pid" ]; then
+    pgdata="$(mktemp -d /tmp/selvavo-pg.XXXXXX)"; pglog="${pgdata}.log"
+  fi
+  if [ ! -f "$pgdata/PG_VERSION" ]; then
+    mkdir -p "$pgdata"
+    [ "$(id -u)" = 0 ] && chown postgres: "$pgdata"
+    as_pg "$pgbin/initdb" -D "$pgdata" -U postgres --auth=trust -E UTF8 --locale=C.UTF-8 >/dev/null
+  fi
   touch "$pglog"; [ "$(id -u)" = 0 ] && chown postgres: "$pglog"
   as_pg "$pgbin/pg_ctl" -D "$pgdata" -l "$pglog" -w -t 60 \
     -o "-p $pgport -k $pgdata -c listen_addresses=127.0.0.1 -c max_connections=2000" start >/dev/null
