@@ -235,7 +235,7 @@ Partial Public Class DataSet1
             MyBase.Columns.Add(Me.columnSATTEKHARGENTOP)
             Me.columnTALTAKIPNO = New Global.System.Data.DataColumn("TALTAKIPNO", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTALTAKIPNO)
-            Me.columnTALSATONTAR = New Global.System.Data.DataColumn("TALSATONTAR", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTALSATONTAR = New Global.System.Data.DataColumn("TALSATONTAR", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTALSATONTAR)
             Me.columnTALNO.Caption = "Talep No"
             Me.columnTALTAR.Caption = "Talep Tarihi"
