@@ -120,6 +120,8 @@ Public Class FrmOnerlienTedarikciler
             Msg.Hata(ex)
             ' On failure the error is shown and the grid binds to an empty table.
             Return New DataTable
+        Finally
+            If Baglan.State = 1 Then Baglan.Close()
         End Try
     End Function
 
