@@ -116,6 +116,8 @@ Public Class FrmSatFiyatTespitRaporu
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.BildirimAlert(Msg.BaslikHata, ex.ToString, Messages.BildirimTipi.Hata, "0", 0, 0, 0, 0, 0, "", "", "", "")
+        Finally
+            If Baglan.State <> ConnectionState.Closed Then Baglan.Close()
         End Try
     End Sub
 
@@ -124,7 +126,7 @@ Public Class FrmSatFiyatTespitRaporu
             Dim F As New FrmExport(PivotGridControl1, "Kıyas Tablosu")
             F.Show()
         Catch ex As Exception
-
+            Msg.BildirimAlert(Msg.BaslikHata, ex.ToString, Messages.BildirimTipi.Hata, "0", 0, 0, 0, 0, 0, "", "", "", "")
         End Try
     End Sub
 
