@@ -118,7 +118,7 @@ Partial Public Class FrmSatMlzTalepList
                 Exit Sub
             End If
             ' Where is built from States (a comma-separated list) or State (-1 means any status).
-            ' It is only concatenated into the obredexNET query.
+            ' It is concatenated into both queries.
             Dim Where = ""
             If States = "" Then
                 If State = -1 Then
@@ -161,10 +161,11 @@ from SATTALEP WITH(NOLOCK))SS WHERE 1=1 and " & Where & " ORDER BY TALTAR DESC "
         SATAKTREFNO, 
         SATAKTTIPI AS DURUM, 
         SATAKTKULKOD AS OLUSTURAN,
-        ROW_NUMBER() OVER(PARTITION BY SATAKTREFNO ORDER BY SATAKTID DESC) as RowNum
+        ROW_NUMBER() OVER(PARTITION BY SATAKTREFNO ORDER BY SATAKTID DESC) as RowNum,
+        ROW_NUMBER() OVER(PARTITION BY SATAKTREFNO ORDER BY SATAKTID ASC) as RowNumAsc
     FROM " & SirketName & "..SATAKT WITH(NOLOCK)
 )
-SELECT 
+SELECT * FROM (SELECT 
     SS.*,
     CASE 
         WHEN SS.TALMIKTAR - SS.SIPTESMIKTAR <= 0 THEN 9 
@@ -190,7 +191,7 @@ FROM (
         SUM(ISNULL(T3.SIPHARTESMIKTAR, 0)) AS SIPTESMIKTAR
     FROM " & SirketName & "..SATTALEP T1 WITH(NOLOCK)
     LEFT JOIN SonAktivite SA ON SA.SATAKTREFNO = T1.TALID AND SA.RowNum = 1
-    LEFT JOIN SonAktivite SA_First ON SA_First.SATAKTREFNO = T1.TALID AND SA_First.RowNum = 1
+    LEFT JOIN SonAktivite SA_First ON SA_First.SATAKTREFNO = T1.TALID AND SA_First.RowNumAsc = 1
     LEFT JOIN " & SirketName & "..SATTAKIP T2 ON T1.TALID = T2.TALID
     LEFT JOIN " & SirketName & "..SIPHAR T3 ON T2.SIPHARTAKIPNO = T3.SIPHARTAKIPNO 
          AND T3.SIPHARAKFLAG = 1 
@@ -209,6 +210,7 @@ FROM (
         SA.DURUM, SA_First.OLUSTURAN
 ) SS LEFT JOIN " & SirketName & "..HIZMET H WITH(NOLOCK) ON H.HIZKOD = SS.TALSTKKOD AND SS.TALKODTIP = 3
 LEFT JOIN " & SirketName & "..STKKART S WITH(NOLOCK) ON S.STKKOD = SS.TALSTKKOD AND SS.TALKODTIP <> 3
+) SS WHERE " & Where & "
 ORDER BY SS.TALID DESC"
 
             End If
@@ -220,6 +222,8 @@ ORDER BY SS.TALID DESC"
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
