@@ -117,11 +117,11 @@ Partial Public Class FrmSatMlzTalepList
             If e.Column.FieldName = "TALSATONTAR" Then
                 ' A date in year 1900 is treated as having no date and is shown blank, the same as
                 ' DBNull or Nothing.
-                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.Value))
+                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.DisplayText))
             ElseIf e.Column.FieldName = "TALTAR" Then
-                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.Value))
+                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.DisplayText))
             ElseIf e.Column.FieldName = "TALTALEPTAR" Then
-                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.Value))
+                e.DisplayText = If(IsDBNull(e.Value) Or e.Value Is Nothing, "", If(CType(e.Value, Date).Year = 1900, "", e.DisplayText))
             End If
         Catch ex As Exception
 
@@ -160,7 +160,8 @@ WHERE  SIPFISREFNO=SIPHARREFNO AND SIPHARTAKIPNO = @TAKIPNO AND SIPFISAKFLAG=" &
             End If
 
         Catch ex As Exception
-
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -212,19 +213,22 @@ WHERE  SIPFISREFNO=SIPHARREFNO AND SIPHARTAKIPNO = @TAKIPNO AND SIPFISAKFLAG=" &
             ' Activity rows of type 3 and above are removed and lower types are kept. The tracking
             ' rows for this request are removed next, which takes the request back to the
             ' quote-preparation stage.
+            CmdCR.Transaction = Baglan.BeginTransaction()
             CmdCR.CommandText = "DELETE FROM " & SirketName & "..SATAKT WHERE SATAKTREFNO=" & RefNo & " AND SATAKTTIPI>=" & 3 & ""
             CmdCR.ExecuteNonQuery()
 
 
             CmdCR.CommandText = "DELETE FROM " & SirketName & "..SATTAKIP WHERE TALID='" & RefNo & "'  AND TALTAKIPNO=@TAKIPNO"
             CmdCR.ExecuteNonQuery()
+            CmdCR.Transaction.Commit()
 
 
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Liste()
 
         Catch ex As Exception
-
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
+            Msg.Hata(ex)
         End Try
 
 
@@ -352,6 +356,8 @@ WHERE  SIPFISREFNO=SIPHARREFNO AND SIPHARTAKIPNO = @TAKIPNO AND SIPFISAKFLAG=" &
                         Msg.Mesaj("Seçilen Talep İçin Kalan Miktar Bulunamadı ..." & vbNewLine &
                     "Talep Miktarı : " & TalMik & vbNewLine &
                     "Sipariş Miktarı : " & SipMik, True)
+                        If Baglan.State = ConnectionState.Open Then Baglan.Close()
+                        Exit Sub
                     End If
                     Continue For
                 End If
