@@ -394,7 +394,7 @@ Partial Class FrmSatMlzTalepList
         Me.colTALMIKTAR.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colTALMIKTAR.FieldName = "TALMIKTAR"
         Me.colTALMIKTAR.Name = "colTALMIKTAR"
-        Me.colTALMIKTAR.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TALMIKTAR", "n3")})
+        Me.colTALMIKTAR.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TALMIKTAR", "{0:n3}")})
         Me.colTALMIKTAR.Visible = True
         Me.colTALMIKTAR.VisibleIndex = 11
         '
