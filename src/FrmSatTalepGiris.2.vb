@@ -220,7 +220,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
                 Bekle = True
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
 
     End Sub
@@ -228,6 +228,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
     Private Sub SimpleButton1_Click(sender As Object, e As EventArgs) Handles SimpleButton1.Click
         Try
             txtImages.Images.Clear()
+            DtResim.Rows.Clear()
             txtImages.Images.Add(My.Resources.Resources.ResimYok)
             Bekle = True
         Catch ex As Exception
@@ -314,7 +315,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
                 End If
                 ' This opens its own connection from Baglan's connection string, so Baglan's open
                 ' or closed state is not changed here.
-                Dim Corrxx As New SqlClient.SqlConnection(Baglan.ConnectionString)
+                Using Corrxx As New SqlClient.SqlConnection(Baglan.ConnectionString)
                 If Corrxx.State = ConnectionState.Open Then
                     Corrxx.Close()
                 End If
@@ -344,6 +345,7 @@ FROM DEPO WITH(NOLOCK) ORDER BY DEPADI ASC"
                 If Corrxx.State = ConnectionState.Open Then
                     Corrxx.Close()
                 End If
+                End Using
 
                 If TedarikGun = 0 Then
                     ' With no lead time the order date simply copies the requested date, even when
