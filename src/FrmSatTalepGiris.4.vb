@@ -24,7 +24,7 @@ Partial Public Class FrmSatTalepGiris
             Listeler()
             If Yetki.Satinalma(ObredexCommon.Obredex.Yetki.Satinalma.UretimSatinAlmaTalep, True) = False Then Exit Sub
 
-            txtImages.Images.Clear()
+            ResimleriTemizle()
 
             txtId.Text = ""
             txtCarKod.Text = ""
@@ -86,6 +86,7 @@ Partial Public Class FrmSatTalepGiris
     ''' Loads request RefNo by TALID. If no row matches, the form keeps whatever it showed before.
     ''' </summary>
     Sub EskiSatinAlmaTalep(RefNo As Integer)
+        Dim Okuyucu As SqlDataReader = Nothing
         Try
             If Yetki.Satinalma(ObredexCommon.Obredex.Yetki.Satinalma.UretimSatinAlmaGuncelleme, True) = False Then Exit Sub
 
@@ -97,7 +98,7 @@ Partial Public Class FrmSatTalepGiris
             Komut.Connection = Baglan
             Komut.CommandText = "select TOP 1 * from SATTALEP WITH(NOLOCK) WHERE [TALID]=@TALID"
             Komut.Parameters.AddWithValue("@TALID", RefNo.ToString)
-            Dim Okuyucu As SqlDataReader = Komut.ExecuteReader
+            Okuyucu = Komut.ExecuteReader
             If Okuyucu.Read Then
                 ' OnSipTarBekle stays True while the fields are filled. It returns to False only
                 ' after every column is read, so an exception part way leaves it True.
@@ -205,7 +206,7 @@ Partial Public Class FrmSatTalepGiris
                 ' txtId is set only after the row has been read, so it always names the record on
                 ' screen.
                 txtId.Text = RefNo.ToString.Trim
-                txtImages.Images.Clear()
+                ResimleriTemizle()
                 DtResim.Rows.Clear()
                 ' Pictures are read from SatinalmaPath & TalepNo & the separator. A missing folder throws,
                 ' and this inner Try swallows it so the rest of the load goes on.
@@ -234,8 +235,20 @@ Partial Public Class FrmSatTalepGiris
                 Okuyucu.Close()
             End If
         Catch ex As Exception
+            If Okuyucu IsNot Nothing Then Okuyucu.Close()
             Msg.Hata(ex)
         End Try
+    End Sub
+
+    Private Sub ResimleriTemizle()
+        Dim Eskiler As New List(Of Image)
+        For Each img As Image In txtImages.Images
+            Eskiler.Add(img)
+        Next
+        txtImages.Images.Clear()
+        For Each img As Image In Eskiler
+            If img IsNot Nothing Then img.Dispose()
+        Next
     End Sub
 
     ''' <summary>
