@@ -22,7 +22,7 @@ Partial Public Class FrmSatTalepGiris
                 EskiSatinAlmaTalep(f.IResult(0))
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     Private Sub SimpleButton2_Click(sender As Object, e As EventArgs) Handles btnInfo.Click
@@ -151,6 +151,7 @@ Partial Public Class FrmSatTalepGiris
 
                     Else
                         Msg.Mesaj("Talep Tarafınızdan Oluşturulmamış." + vbCrLf + "Silme İşlemi Gerçekleştirilemez ...", True)
+                        If Baglan.State = ConnectionState.Open Then Baglan.Close()
                         Exit Sub
                     End If
                 Else
