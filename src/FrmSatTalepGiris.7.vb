@@ -293,30 +293,33 @@ Partial Public Class FrmSatTalepGiris
             ' In the ASNA application the account list is always used and the type passed is
             ' "Cari", whatever txtCarTip shows.
             If Islemler.Uygulama = ObredexCommon.Obredex.Enums.Uygulama.ASNA Then
-                Dim frm As New ObredexCariForms.FrmListNCarKart(True)
+                Using frm As New ObredexCariForms.FrmListNCarKart(True)
                 If frm.ShowDialog() = DialogResult.OK Then
                     CariGetir(frm.Result.Item(0).CARI_KOD, CarType.OnGorulen, "Cari")
                 End If
+                End Using
             Else
                 ' Otherwise the selected type decides the list: "Cari" opens the account list and
                 ' "Aday" opens the prospect list. Any other selection opens nothing.
                 If txtCarTip.SelectedItem = "Cari" Then
-                    Dim frm As New ObredexCariForms.FrmListCarKart(True)
+                    Using frm As New ObredexCariForms.FrmListCarKart(True)
                     If frm.ShowDialog() = DialogResult.OK Then
                         CariGetir(frm.Result.Item(0).CarKod, CarType.OnGorulen, txtCarTip.SelectedItem.ToString.Trim)
                     End If
+                    End Using
                 ElseIf txtCarTip.SelectedItem = "Aday" Then
                     ' The prospect list is opened in TEKLIF mode, and the prospect's SatKod is
                     ' passed as the account code.
-                    Dim frm As New ObredexCariForms.FrmListPotKart(ObredexCariForms.FrmListPotKart.PotType.TEKLIF, True)
+                    Using frm As New ObredexCariForms.FrmListPotKart(ObredexCariForms.FrmListPotKart.PotType.TEKLIF, True)
                     If frm.ShowDialog() = DialogResult.OK Then
                         CariGetir(frm.Result.Item(0).SatKod, CarType.OnGorulen, txtCarTip.SelectedItem.ToString.Trim)
                     End If
+                    End Using
                 End If
             End If
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
