@@ -150,6 +150,7 @@ Partial Public Class FrmSatTalepGiris
         Catch ex As Exception
             ' Any failure, including an empty txtCarTip selection, ends up here and shows the
             ' stack trace.
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Msg.Mesaj(ex.Message & vbNewLine & ex.StackTrace, True)
         End Try
     End Sub
@@ -176,6 +177,7 @@ Partial Public Class FrmSatTalepGiris
                 End If
             End If
         Catch ex As Exception
+            Msg.Hata(ex)
         End Try
     End Sub
 
