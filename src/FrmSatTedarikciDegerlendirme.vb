@@ -315,10 +315,10 @@ Public Class FrmSatTedarikciDegerlendirme
                 Satir("SATDEGHARAGIRLIKPUAN") = agirlikPuan
                 toplam += agirlikPuan
 
-                ' The 75 limit applies to the raw entered score from 0 to 75, not to the score
-                ' relative to the maximum. Any critical row in that range marks the whole rating
-                ' insufficient, whatever the total.
-                If CBool(If(IsDBNull(Satir("SATDEGHARKRITIK")), False, Satir("SATDEGHARKRITIK"))) AndAlso puan >= 0D AndAlso puan <= 75D Then
+                ' The 75 limit applies to the score relative to the maximum, on a 0 to 100 scale,
+                ' not to the raw entered score. Any critical row in that range marks the whole
+                ' rating insufficient, whatever the total.
+                If CBool(If(IsDBNull(Satir("SATDEGHARKRITIK")), False, Satir("SATDEGHARKRITIK"))) AndAlso puan >= 0D AndAlso puan / maks * 100D <= 75D Then
                     kritikYetersiz = True
                 End If
                 If CBool(If(IsDBNull(Satir("SATDEGHARUYGUNSUZ")), False, Satir("SATDEGHARUYGUNSUZ"))) Then
@@ -431,6 +431,16 @@ Public Class FrmSatTedarikciDegerlendirme
         If secCari.Text.Trim <> "" AndAlso txtUnvan.Text.Trim = "" Then
             CariGetir(secCari.Text.Trim)
         End If
+    End Sub
+
+    Private Sub secCari_TextChanged(sender As System.Object, e As System.EventArgs) Handles secCari.TextChanged
+        ' A changed code no longer matches the loaded title.
+        txtUnvan.Text = ""
+    End Sub
+
+    Private Sub Baslik_TextChanged(sender As System.Object, e As System.EventArgs) Handles dtTarih.TextChanged, cmbTip.TextChanged, txtSorumlu.TextChanged, txtKaliteSorumlu.TextChanged, txtAciklama.TextChanged, txtKaliteAciklama.TextChanged, cmbDurum.TextChanged
+        ' Header edits count as unsaved work.
+        Bekle = True
     End Sub
 
     Private Sub GridViewPuan_CellValueChanged(sender As System.Object, e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridViewPuan.CellValueChanged
