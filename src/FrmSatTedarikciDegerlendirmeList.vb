@@ -39,7 +39,7 @@ Public Class FrmSatTedarikciDegerlendirmeList
         Try
             ' The CASE edges 50, 70 and 90 must stay equal to those in PuanRenk, or the band text
             ' and the cell colour disagree. For example, 69.99 gives '50-69' and 70 gives '70-89'.
-            ' A NULL score matches no WHEN and falls to '90-100'.
+            ' A NULL score gets no band text.
             Dim sql As String = "SELECT TOP 500 " &
                                 "SATDEGFISID," &
                                 "SATDEGFISTAR," &
@@ -49,6 +49,7 @@ Public Class FrmSatTedarikciDegerlendirmeList
                                 "SATDEGFISTIP," &
                                 "SATDEGFISTOPLAMPUAN," &
                                 "CASE " &
+                                "WHEN SATDEGFISTOPLAMPUAN IS NULL THEN NULL " &
                                 "WHEN SATDEGFISTOPLAMPUAN < 50 THEN '0-49' " &
                                 "WHEN SATDEGFISTOPLAMPUAN < 70 THEN '50-69' " &
                                 "WHEN SATDEGFISTOPLAMPUAN < 90 THEN '70-89' " &
@@ -122,17 +123,18 @@ Public Class FrmSatTedarikciDegerlendirmeList
         ' Negative handles such as the auto filter row have no data row to read.
         If e.RowHandle < 0 Then Exit Sub
 
-        ' A NULL score is coloured as 0, the lowest band, even though its band text reads
-        ' '90-100'.
+        ' A NULL score leaves the score, band and result cells uncoloured, and its band text
+        ' is empty.
         Dim puan As Decimal = 0
         Dim valPuan As Object = GridViewListe.GetRowCellValue(e.RowHandle, "SATDEGFISTOPLAMPUAN")
         If valPuan IsNot Nothing AndAlso Not IsDBNull(valPuan) Then
             puan = CDec(valPuan)
         End If
 
-        If e.Column.FieldName = "SATDEGFISTOPLAMPUAN" OrElse
+        If valPuan IsNot Nothing AndAlso Not IsDBNull(valPuan) AndAlso
+           (e.Column.FieldName = "SATDEGFISTOPLAMPUAN" OrElse
            e.Column.FieldName = "PUANARALIK" OrElse
-           e.Column.FieldName = "PUANSONUC" Then
+           e.Column.FieldName = "PUANSONUC") Then
             ' The score, band and result cells all take the score colour, so the three stay
             ' visually in step.
             e.Appearance.BackColor = PuanRenk(puan)
