@@ -22,7 +22,7 @@ Partial Public Class FrmSatTeklif
             End If
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -38,7 +38,7 @@ Partial Public Class FrmSatTeklif
             Frm.Show()
 
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -416,6 +416,7 @@ TALMIKTAR SATTEKHARTEDMIKTAR,
             Temizle()
             Splash.Close()
         Catch ex As Exception
+            Splash.Close()
             Msg.Hata(ex)
         End Try
     End Sub
