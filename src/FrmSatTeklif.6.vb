@@ -110,7 +110,7 @@ Partial Public Class FrmSatTeklif
                 UserDocument1.Getir(Islemler.Path.SatinalmaPath & SatTeklifBanded1.GetFocusedRowCellValue("TALNO").ToString.Trim)
             End If
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 End Class
