@@ -736,6 +736,7 @@ Partial Class FrmSatTeklif
         'colFiy7
         '
         Me.colFiy7.Caption = "Fiyat 7"
+        Me.colFiy7.DisplayFormat.FormatString = "N3"
         Me.colFiy7.DisplayFormat.FormatType = DevExpress.Utils.FormatType.Numeric
         Me.colFiy7.FieldName = "SATTEKHARFIYAT7"
         Me.colFiy7.Name = "colFiy7"
