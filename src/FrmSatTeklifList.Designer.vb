@@ -1101,7 +1101,7 @@ Partial Class FrmSatTeklifList
         '
         'gridBand2
         '
-        Me.gridBand2.AppearanceHeader.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(198, Byte), Integer))
+        Me.gridBand2.AppearanceHeader.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(198, Byte), Integer))
         Me.gridBand2.AppearanceHeader.Options.UseBackColor = True
         Me.gridBand2.Caption = "Fiyat Bilgileri"
         Me.gridBand2.Columns.Add(Me.BandedGridColumn1)
