@@ -68,7 +68,7 @@ Public Class FrmSatTeklifList
     End Sub
     Sub Liste()
         Try
-            ' Errors are swallowed, so a failed refresh leaves the previous rows on screen.
+            ' A failed refresh leaves the previous rows on screen.
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
             Baglan.Open()
             Dim Cmd As New SqlCommand
@@ -85,7 +85,7 @@ FROM SATTEKFIS WITH(NOLOCK) ORDER BY SATTEKFISTAR"
             GridControl1.DataSource = Dt
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     ''' <summary>
@@ -167,6 +167,7 @@ WHERE SATTEKHARTALID=TALID AND SATTEKHARFISID=@FisId ORDER BY SATTEKHARID"
         Try
             Dim ExpFrm As New ObredexForms.FrmExport(SatTeklifGridView1, Me.Text)
             ExpFrm.ShowDialog()
+            ExpFrm.Dispose()
         Catch ex As Exception
 
         End Try
@@ -322,6 +323,7 @@ WHERE SATTEKHARTALID=TALID AND SATTEKHARFISID=@FisId ORDER BY SATTEKHARID"
             ' in its grid closes the window.
             AddHandler Aktivite.GridView2.KeyDown, AddressOf aktFrm_keydown
             f.ShowDialog()
+            f.Dispose()
         Catch ex As Exception
             Msg.Hata(ex)
         End Try
