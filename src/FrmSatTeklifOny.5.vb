@@ -58,7 +58,9 @@ Partial Public Class FrmSatTeklifOny
             secDepo.DisplayMember = "DEPADI"
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
@@ -197,7 +199,10 @@ Partial Public Class FrmSatTeklifOny
             End If
 
         Catch ex As Exception
-
+            GridControl3.DataSource = ""
+            Msg.Hata(ex)
+        Finally
+            If Baglan.State = ConnectionState.Open Then Baglan.Close()
         End Try
     End Sub
 
