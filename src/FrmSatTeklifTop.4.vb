@@ -31,7 +31,7 @@ Partial Public Class FrmSatTeklifTop
 
     ''' <summary>
     ''' Refreshes the photos, the activity history and the button states for the focused request.
-    ''' Any exception outside the photo block is swallowed without a message.
+    ''' Any exception outside the photo block is shown, and everything tied to the request is cleared.
     ''' </summary>
     Private Sub BandedGridView1_FocusedRowObjectChanged(sender As Object,
                                                         e As FocusedRowObjectChangedEventArgs) _
@@ -45,8 +45,8 @@ Partial Public Class FrmSatTeklifTop
             If (BandedGridView1.FocusedRowHandle < 0) = False Then
                 Dim TalepNo As String = BandedGridView1.GetFocusedRowCellValue("TALNO").ToString.Trim()
                 ' TALKODTIP must hold the enum's numeric value as text. Any other text makes the
-                ' conversion throw, the outer Catch ends the handler silently, and the buttons
-                ' keep the previous row's state.
+                ' conversion throw, and the outer Catch shows the error and disables the
+                ' request's buttons.
                 Dim KodTipi As SatinalmaKodTipi = CType(BandedGridView1.GetFocusedRowCellValue("TALKODTIP").ToString.Trim, SatinalmaKodTipi)
                 ' Each request keeps its photos in a folder named after its TALNO. SatinalmaPath
                 ' is joined with no separator, so it must already end with one.
@@ -58,7 +58,7 @@ Partial Public Class FrmSatTeklifTop
                     ' Belirtilen dizini tarama ve dosya yollarını bir diziye al
                     Dim filePaths As String() = IO.Directory.GetFiles(directoryPath)
 
-                    imageSlider1.Images.Clear()
+                    ResimleriTemizle()
                     ' Dizideki her dosya yolunu bir FileInfo nesnesine dönüştürerek kullanabilirsiniz
                     For Each filePath As String In filePaths
                         Dim dosya = New IO.FileInfo(filePath)
@@ -75,7 +75,7 @@ Partial Public Class FrmSatTeklifTop
                         imageSlider1.Images.Clear()
                     End If
                 Catch ex As Exception
-                    imageSlider1.Images.Clear()
+                    ResimleriTemizle()
                 End Try
 
                 ' Product history is offered for every code type except Hizmet.
@@ -112,7 +112,7 @@ Partial Public Class FrmSatTeklifTop
                 End If
             Else
                 btnSeciliTalepBilgi.Enabled = False
-                imageSlider1.Images.Clear()
+                ResimleriTemizle()
                 GridControl3.DataSource = ""
                 btnKartBilgileri.Enabled = False
                 btnTalep.Enabled = False
@@ -120,12 +120,27 @@ Partial Public Class FrmSatTeklifTop
                 btnUrunHar.Enabled = False
             End If
         Catch Ex As Exception
-
+            Islemler.Command.Parameters.Clear()
+            btnSeciliTalepBilgi.Enabled = False
+            ResimleriTemizle()
+            GridControl3.DataSource = ""
+            btnKartBilgileri.Enabled = False
+            btnTalep.Enabled = False
+            btnCarKart.Enabled = False
+            btnUrunHar.Enabled = False
+            Msg.Hata(Ex)
         End Try
 
 
     End Sub
 
+
+    Private Sub ResimleriTemizle()
+        For i = 0 To imageSlider1.Images.Count - 1
+            imageSlider1.Images(i).Dispose()
+        Next
+        imageSlider1.Images.Clear()
+    End Sub
 
     Private Sub btnTalep_ItemClick(sender As Object, e As ItemClickEventArgs) Handles btnTalep.ItemClick
         Try
