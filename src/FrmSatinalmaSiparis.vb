@@ -40,7 +40,7 @@ ORDER BY SATTEKFISCARUNVAN"
             GridControl2.DataSource = Dt
             If Baglan.State = ConnectionState.Open Then Baglan.Close()
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
     Sub Detay(ByVal Kod As String)
@@ -177,8 +177,8 @@ ORDER BY SATTEKFISCARUNVAN"
                         ' With a currency code and a non-zero rate the list price is foreign and
                         ' is converted, e.g. 12.5 at rate 30 gives 375. Otherwise it is used as is
                         ' and the foreign price is 0.
-                        Dim Fiyt As Decimal = dr("SATTEKHARFIY").ToString
-                        Dim fytdov As Decimal = dr("SATTEKHARFIY").ToString
+                        Dim Fiyt As Decimal = If(dr("SATTEKHARFIY").ToString = "", 0, dr("SATTEKHARFIY").ToString)
+                        Dim fytdov As Decimal = If(dr("SATTEKHARFIY").ToString = "", 0, dr("SATTEKHARFIY").ToString)
                         If Dvkod <> "" And DvKur <> 0 Then
                             Fiyt = fytdov * DvKur
                         Else
