@@ -119,7 +119,11 @@ Module SatinalmaIslemler
 
             Dim da As New SqlDataAdapter(cmd)
             Dim dt As New DataTable
-            da.Fill(dt)
+            Try
+                da.Fill(dt)
+            Finally
+                baglanti.Dispose()
+            End Try
             Dim Fiyat1 As String = ""
             Dim Fiyat2 As String = ""
             Dim Fiyat3 As String = ""
@@ -228,39 +232,39 @@ Module SatinalmaIslemler
                     ' list, so skipped slots leave gaps, for example 0, 1, 3.
                     dtFiyatTipi.Rows.Add(1, Fiyat1)
                 End If
-                If Fiyat2 = "" Or Fiyat1.ToUpper = "FİYAT 2" Then
+                If Fiyat2 = "" Or Fiyat2.ToUpper = "FİYAT 2" Then
                 Else
                     dtFiyatTipi.Rows.Add(2, Fiyat2)
                 End If
-                If Fiyat3 = "" Or Fiyat1.ToUpper = "FİYAT 3" Then
+                If Fiyat3 = "" Or Fiyat3.ToUpper = "FİYAT 3" Then
                 Else
                     dtFiyatTipi.Rows.Add(3, Fiyat3)
                 End If
-                If Fiyat4 = "" Or Fiyat1.ToUpper = "FİYAT 4" Then
+                If Fiyat4 = "" Or Fiyat4.ToUpper = "FİYAT 4" Then
                 Else
                     dtFiyatTipi.Rows.Add(4, Fiyat4)
                 End If
-                If Fiyat5 = "" Or Fiyat1.ToUpper = "FİYAT 5" Then
+                If Fiyat5 = "" Or Fiyat5.ToUpper = "FİYAT 5" Then
                 Else
                     dtFiyatTipi.Rows.Add(5, Fiyat5)
                 End If
-                If Fiyat6 = "" Or Fiyat1.ToUpper = "FİYAT 6" Then
+                If Fiyat6 = "" Or Fiyat6.ToUpper = "FİYAT 6" Then
                 Else
                     dtFiyatTipi.Rows.Add(6, Fiyat6)
                 End If
-                If Fiyat7 = "" Or Fiyat1.ToUpper = "FİYAT 7" Then
+                If Fiyat7 = "" Or Fiyat7.ToUpper = "FİYAT 7" Then
                 Else
                     dtFiyatTipi.Rows.Add(7, Fiyat7)
                 End If
-                If Fiyat8 = "" Or Fiyat1.ToUpper = "FİYAT 8" Then
+                If Fiyat8 = "" Or Fiyat8.ToUpper = "FİYAT 8" Then
                 Else
                     dtFiyatTipi.Rows.Add(8, Fiyat8)
                 End If
-                If Fiyat9 = "" Or Fiyat1.ToUpper = "FİYAT 9" Then
+                If Fiyat9 = "" Or Fiyat9.ToUpper = "FİYAT 9" Then
                 Else
                     dtFiyatTipi.Rows.Add(9, Fiyat9)
                 End If
-                If Fiyat10 = "" Or Fiyat1.ToUpper = "FİYAT 10" Then
+                If Fiyat10 = "" Or Fiyat10.ToUpper = "FİYAT 10" Then
                 Else
                     dtFiyatTipi.Rows.Add(10, Fiyat10)
                 End If
@@ -324,63 +328,63 @@ Module SatinalmaIslemler
                         ' Caption and Tag they had before.
                         view1.Columns("SATTEKHARFIYAT").Tag = Fiyat1Int
                     End If
-                    If Fiyat2 = "" Or Fiyat1.ToUpper = "FİYAT 2" Then
+                    If Fiyat2 = "" Or Fiyat2.ToUpper = "FİYAT 2" Then
                         view1.Columns("SATTEKHARFIYAT2").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT2").Visible = True
                         view1.Columns("SATTEKHARFIYAT2").Caption = Fiyat2
                         view1.Columns("SATTEKHARFIYAT2").Tag = Fiyat2Int
                     End If
-                    If Fiyat3 = "" Or Fiyat1.ToUpper = "FİYAT 3" Then
+                    If Fiyat3 = "" Or Fiyat3.ToUpper = "FİYAT 3" Then
                         view1.Columns("SATTEKHARFIYAT3").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT3").Visible = True
                         view1.Columns("SATTEKHARFIYAT3").Caption = Fiyat3
                         view1.Columns("SATTEKHARFIYAT3").Tag = Fiyat3Int
                     End If
-                    If Fiyat4 = "" Or Fiyat1.ToUpper = "FİYAT 4" Then
+                    If Fiyat4 = "" Or Fiyat4.ToUpper = "FİYAT 4" Then
                         view1.Columns("SATTEKHARFIYAT4").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT4").Visible = True
                         view1.Columns("SATTEKHARFIYAT4").Caption = Fiyat4
                         view1.Columns("SATTEKHARFIYAT4").Tag = Fiyat4Int
                     End If
-                    If Fiyat5 = "" Or Fiyat1.ToUpper = "FİYAT 5" Then
+                    If Fiyat5 = "" Or Fiyat5.ToUpper = "FİYAT 5" Then
                         view1.Columns("SATTEKHARFIYAT5").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT5").Visible = True
                         view1.Columns("SATTEKHARFIYAT5").Caption = Fiyat5
                         view1.Columns("SATTEKHARFIYAT5").Tag = Fiyat5Int
                     End If
-                    If Fiyat6 = "" Or Fiyat1.ToUpper = "FİYAT 6" Then
+                    If Fiyat6 = "" Or Fiyat6.ToUpper = "FİYAT 6" Then
                         view1.Columns("SATTEKHARFIYAT6").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT6").Visible = True
                         view1.Columns("SATTEKHARFIYAT6").Caption = Fiyat6
                         view1.Columns("SATTEKHARFIYAT6").Tag = Fiyat6Int
                     End If
-                    If Fiyat7 = "" Or Fiyat1.ToUpper = "FİYAT 7" Then
+                    If Fiyat7 = "" Or Fiyat7.ToUpper = "FİYAT 7" Then
                         view1.Columns("SATTEKHARFIYAT7").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT7").Visible = True
                         view1.Columns("SATTEKHARFIYAT7").Caption = Fiyat7
                         view1.Columns("SATTEKHARFIYAT7").Tag = Fiyat7Int
                     End If
-                    If Fiyat8 = "" Or Fiyat1.ToUpper = "FİYAT 8" Then
+                    If Fiyat8 = "" Or Fiyat8.ToUpper = "FİYAT 8" Then
                         view1.Columns("SATTEKHARFIYAT8").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT8").Visible = True
                         view1.Columns("SATTEKHARFIYAT8").Caption = Fiyat8
                         view1.Columns("SATTEKHARFIYAT8").Tag = Fiyat8Int
                     End If
-                    If Fiyat9 = "" Or Fiyat1.ToUpper = "FİYAT 9" Then
+                    If Fiyat9 = "" Or Fiyat9.ToUpper = "FİYAT 9" Then
                         view1.Columns("SATTEKHARFIYAT9").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT9").Visible = True
                         view1.Columns("SATTEKHARFIYAT9").Caption = Fiyat9
                         view1.Columns("SATTEKHARFIYAT9").Tag = Fiyat9Int
                     End If
-                    If Fiyat10 = "" Or Fiyat1.ToUpper = "FİYAT 10" Then
+                    If Fiyat10 = "" Or Fiyat10.ToUpper = "FİYAT 10" Then
                         view1.Columns("SATTEKHARFIYAT10").Visible = False
                     Else
                         view1.Columns("SATTEKHARFIYAT10").Visible = True
@@ -397,63 +401,63 @@ Module SatinalmaIslemler
                             view1.Columns("SATTEKHARFIYAT").Caption = Fiyat1
                             view1.Columns("SATTEKHARFIYAT").Tag = Fiyat1Int
                         End If
-                        If Fiyat2 = "" Or Fiyat1.ToUpper = "FİYAT 2" Then
+                        If Fiyat2 = "" Or Fiyat2.ToUpper = "FİYAT 2" Then
                             view1.Columns("SATTEKHARFIYAT2").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT2").Visible = True
                             view1.Columns("SATTEKHARFIYAT2").Caption = Fiyat2
                             view1.Columns("SATTEKHARFIYAT2").Tag = Fiyat2Int
                         End If
-                        If Fiyat3 = "" Or Fiyat1.ToUpper = "FİYAT 3" Then
+                        If Fiyat3 = "" Or Fiyat3.ToUpper = "FİYAT 3" Then
                             view1.Columns("SATTEKHARFIYAT3").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT3").Visible = True
                             view1.Columns("SATTEKHARFIYAT3").Caption = Fiyat3
                             view1.Columns("SATTEKHARFIYAT3").Tag = Fiyat3Int
                         End If
-                        If Fiyat4 = "" Or Fiyat1.ToUpper = "FİYAT 4" Then
+                        If Fiyat4 = "" Or Fiyat4.ToUpper = "FİYAT 4" Then
                             view1.Columns("SATTEKHARFIYAT4").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT4").Visible = True
                             view1.Columns("SATTEKHARFIYAT4").Caption = Fiyat4
                             view1.Columns("SATTEKHARFIYAT4").Tag = Fiyat4Int
                         End If
-                        If Fiyat5 = "" Or Fiyat1.ToUpper = "FİYAT 5" Then
+                        If Fiyat5 = "" Or Fiyat5.ToUpper = "FİYAT 5" Then
                             view1.Columns("SATTEKHARFIYAT5").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT5").Visible = True
                             view1.Columns("SATTEKHARFIYAT5").Caption = Fiyat5
                             view1.Columns("SATTEKHARFIYAT5").Tag = Fiyat5Int
                         End If
-                        If Fiyat6 = "" Or Fiyat1.ToUpper = "FİYAT 6" Then
+                        If Fiyat6 = "" Or Fiyat6.ToUpper = "FİYAT 6" Then
                             view1.Columns("SATTEKHARFIYAT6").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT6").Visible = True
                             view1.Columns("SATTEKHARFIYAT6").Caption = Fiyat6
                             view1.Columns("SATTEKHARFIYAT6").Tag = Fiyat6Int
                         End If
-                        If Fiyat7 = "" Or Fiyat1.ToUpper = "FİYAT 7" Then
+                        If Fiyat7 = "" Or Fiyat7.ToUpper = "FİYAT 7" Then
                             view1.Columns("SATTEKHARFIYAT7").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT7").Visible = True
                             view1.Columns("SATTEKHARFIYAT7").Caption = Fiyat7
                             view1.Columns("SATTEKHARFIYAT7").Tag = Fiyat7Int
                         End If
-                        If Fiyat8 = "" Or Fiyat1.ToUpper = "FİYAT 8" Then
+                        If Fiyat8 = "" Or Fiyat8.ToUpper = "FİYAT 8" Then
                             view1.Columns("SATTEKHARFIYAT8").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT8").Visible = True
                             view1.Columns("SATTEKHARFIYAT8").Caption = Fiyat8
                             view1.Columns("SATTEKHARFIYAT8").Tag = Fiyat8Int
                         End If
-                        If Fiyat9 = "" Or Fiyat1.ToUpper = "FİYAT 9" Then
+                        If Fiyat9 = "" Or Fiyat9.ToUpper = "FİYAT 9" Then
                             view1.Columns("SATTEKHARFIYAT9").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT9").Visible = True
                             view1.Columns("SATTEKHARFIYAT9").Caption = Fiyat9
                             view1.Columns("SATTEKHARFIYAT9").Tag = Fiyat9Int
                         End If
-                        If Fiyat10 = "" Or Fiyat1.ToUpper = "FİYAT 10" Then
+                        If Fiyat10 = "" Or Fiyat10.ToUpper = "FİYAT 10" Then
                             view1.Columns("SATTEKHARFIYAT10").Visible = False
                         Else
                             view1.Columns("SATTEKHARFIYAT10").Visible = True
