@@ -7,7 +7,7 @@ Public Class SatinalmaSiparis
     ''' </summary>
     Public Sub SiparisOlustur(TeklifId As Integer, TalId As List(Of Integer), _Frm As ObredexOrderForms.FrmSiparis)
         Try
-            Dim Conn As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
+            Using Conn As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
             Dim CariKod As String = ""
             Dim CariUnvan As String = ""
             Dim DovKod As String = ""
@@ -44,6 +44,7 @@ Public Class SatinalmaSiparis
                 If Dr.Item("SATTEKFISKODTIP").ToString.Trim = "Cari" Then
                 Else
                     Msg.Mesaj("Teklif İçerinde Belirtmiş Olduğunuz Tedarikçi Aday Durumundadır.", True)
+                    Dr.Close()
                     Exit Sub
                 End If
                 CariKod = Dr.Item("SATTEKFISCARKOD").ToString.Trim
@@ -355,6 +356,7 @@ WHERE SATTEKHARTALID='" & id & "' and SATTEKHARFISID='" & TeklifId & "')SS"
                 Dr.Close()
                 Msg.Mesaj("Teklif Fişi Bulunamadı ...", True)
             End If
+            End Using
 
         Catch ex As Exception
             ' Any failure ends the build with an error message, and the form may keep whatever was
