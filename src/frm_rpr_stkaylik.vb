@@ -15,13 +15,13 @@ Public Class frm_rpr_stkaylik
             ' Both code editors share this handler. Their first button is Ellipsis when empty,
             ' which picks a code, and Delete when filled, which clears it.
             If CType(sender, DevExpress.XtraEditors.ButtonEdit).Properties.Buttons(0).Kind = DevExpress.XtraEditors.Controls.ButtonPredefines.Ellipsis Then
-                Dim LStk As ObredexStokForms.FrmListStk
-                LStk = New ObredexStokForms.FrmListStk(True)
-                If LStk.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    ' Only the first selected item is used.
-                    CType(sender, DevExpress.XtraEditors.ButtonEdit).Text = LStk.Result(0).StkKod
-                    Return
-                End If
+                Using LStk As New ObredexStokForms.FrmListStk(True)
+                    If LStk.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                        ' Only the first selected item is used.
+                        CType(sender, DevExpress.XtraEditors.ButtonEdit).Text = LStk.Result(0).StkKod
+                        Return
+                    End If
+                End Using
             Else
                 CType(sender, DevExpress.XtraEditors.ButtonEdit).Text = ""
                 Return
@@ -56,7 +56,6 @@ Public Class frm_rpr_stkaylik
             If Baglan.State = ConnectionState.Open Then
                 Baglan.Close()
             End If
-            Baglan.Open()
             Dim aylik As Integer = 0
             If txttar1.Text.Trim = "" Then
                 Msg.Mesaj("Lütfen İlk Tarihi Seçiniz ...", True)
@@ -72,11 +71,17 @@ Public Class frm_rpr_stkaylik
             ' both end months. For example, 15 Jan to 3 Mar gives 2 + 1 = 3 months, and 31 Jan to
             ' 1 Feb gives 2.
             aylik = CInt(DateDiff(DateInterval.Month, CDate(txttar1.Text.Trim), CDate(txttar2.Text.Trim))) + 1
+            If aylik <= 0 Then
+                Msg.Mesaj("Lütfen İlk Tarihi Son Tarihten Önce Seçiniz ...", True)
+                txttar1.Focus()
+                Return
+            End If
             If txtcarpan.Text.Trim = "" Or txtcarpan.Text.Trim = "0" Then
                 Msg.Mesaj("Lütfen Çarpan Sayısını Giriniz ...", True)
                 txtcarpan.Focus()
                 Return
             End If
+            Baglan.Open()
             Dim tar1 As String = ""
             If txttar1.Text.ToString = "" And txttar2.Text.ToString = "" Then
                 tar1 = ""
