@@ -114,7 +114,7 @@ Partial Public Class userTopluTalep
                     Kolon = "TALTALEPEDEN"
                     Konu = "Talep Edenleri"
                 Case "txtTalepTar"
-                    If txtTalepTar.EditValue.ToString = "" Then
+                    If txtTalepTar.EditValue Is Nothing OrElse txtTalepTar.EditValue.ToString = "" Then
                         Msg.Mesaj("Lütfen Seçim Yapınız ...", True)
                         Exit Sub
                     End If
@@ -135,6 +135,10 @@ Partial Public Class userTopluTalep
                     Eleman = txtAciklama.Text.ToString.Trim
                     Konu = "Açıklamaları"
                 Case "lookDepartman"
+                    If lookDepartman.EditValue Is Nothing Then
+                        Msg.Mesaj("Lütfen Seçim Yapınız ...", True)
+                        Exit Sub
+                    End If
                     Kolon = "TALDEPARTMAN"
                     Eleman = lookDepartman.EditValue.ToString.Trim
                     Konu = "Departmanları"
@@ -348,8 +352,8 @@ Partial Public Class userTopluTalep
     ''' searched; otherwise only "Cari" and "Aday" do anything.
     ''' </summary>
     Sub OnCariGetir(Kod As String, Tip As String)
+        Dim CarCon As New SqlConnection
         Try
-            Dim CarCon As New SqlConnection
             CarCon.ConnectionString = Islemler.Command.Connection.ConnectionString
             If CarCon.State = ConnectionState.Open Then CarCon.Close()
             CarCon.Open()
@@ -420,6 +424,8 @@ Partial Public Class userTopluTalep
             If CarCon.State = ConnectionState.Open Then CarCon.Close()
         Catch ex As Exception
             Msg.Hata(ex)
+        Finally
+            CarCon.Dispose()
         End Try
     End Sub
 
