@@ -624,7 +624,7 @@ Partial Class FrmSatTeklif
         '
         'gridBand2
         '
-        Me.gridBand2.AppearanceHeader.BackColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(198, Byte), Integer))
+        Me.gridBand2.AppearanceHeader.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(216, Byte), Integer), CType(CType(198, Byte), Integer))
         Me.gridBand2.AppearanceHeader.Options.UseBackColor = True
         Me.gridBand2.Caption = "Fiyat Bilgileri"
         Me.gridBand2.Columns.Add(Me.BandedGridColumn8)
