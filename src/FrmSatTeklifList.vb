@@ -231,9 +231,9 @@ WHERE SATTEKHARTALID=TALID AND SATTEKHARFISID=@FisId ORDER BY SATTEKHARID"
     Private Sub BandedGridView1_CustomColumnDisplayText(sender As Object, e As DevExpress.XtraGrid.Views.Base.CustomColumnDisplayTextEventArgs) Handles SatTeklifBandedGridView1.CustomColumnDisplayText
         Try
             ' These date columns show blank for null or DBNull values and for any date in the year
-            ' 1900. Other dates show their value as is.
+            ' 1900. Other dates keep the column's formatted text.
             If e.Column.FieldName = "SATTEKHARTERMINTAR" Or e.Column.FieldName = "SATTEKHARVADETAR" Then
-                e.DisplayText = If(Not (IsDBNull(e.Value) Or e.Value Is Nothing), If(CType(e.Value, Date).Year = 1900, "", e.Value), "")
+                e.DisplayText = If(Not (IsDBNull(e.Value) Or e.Value Is Nothing), If(CType(e.Value, Date).Year = 1900, "", e.DisplayText), "")
             End If
         Catch ex As Exception
 
