@@ -138,6 +138,10 @@ Public Class FrmSatMlzTalepListTests
             AktiviteEkle(id, SatinAlmaTalepleri.Onay_Surecinde, 1)
             f.BarButtonItem2.PerformClick()
             Assert.Equal(6, CInt(Deger(f, id, "SONDURUM")))
+            ' "Ekleyen" names the first activity's user, whoever acted last.
+            Sql("INSERT INTO SATAKT (SATAKTREFNO,SATAKTTIPI,SATAKTTAR,SATAKTKULKOD) VALUES (@p0,6,GETDATE(),'KULLANICI')", id)
+            f.BarButtonItem2.PerformClick()
+            Assert.Equal("ADMIN", Deger(f, id, "OLUSTURAN").ToString)
             f.BarButtonItem3.PerformClick()
             Assert.False(f.Visible)
         End Using
@@ -149,7 +153,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L1_DurumSuzgeci_obredexNETSorgusundaSonDurumaGoreSuzer()
+    Public Sub L1_DurumSuzgeci_IkiSorgudaDaSonDurumaGoreSuzer()
         Baslat()
         Dim fiyat = TalepEkle(YeniKod("TL"))
         AktiviteEkle(fiyat, SatinAlmaDurum.Fiyat_Bekliyor)
@@ -171,6 +175,11 @@ Public Class FrmSatMlzTalepListTests
         Finally
             Islemler.Uygulama = eski
         End Try
+        ' The plain application's query works SONDURUM out itself and filters on it too.
+        Using f As New FrmSatMlzTalepList(New List(Of Integer) From {0, 1}, True)
+            f.Show()
+            Assert.True(Satir(f, yeni) >= 0 AndAlso Satir(f, fiyat) = -1)
+        End Using
     End Sub
 
     <Fact>

@@ -133,6 +133,11 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal("50-69 Zorunlu", f.txtPuanSonuc.Text)
             Assert.Equal("Şartlı", f.txtYeterlilik.Text)
             Assert.Equal("Yüksek", f.cmbRisk.Text)
+            ' a critical row is judged on its own scale: 10 of 10 is full marks
+            f.GridViewPuan.SetRowCellValue(1, "SATDEGHARKRITIK", True)
+            Puan(f, 1, 10)
+            Assert.Equal("Yeterli", f.txtYeterlilik.Text)
+            Assert.Equal("Düşük", f.cmbRisk.Text)
             ' the read-only columns refuse the editor
             f.GridViewPuan.FocusedColumn = f.GridViewPuan.Columns.ColumnByFieldName("SATDEGHARAGIRLIK")
             Dim ce As New ComponentModel.CancelEventArgs
@@ -166,6 +171,11 @@ Public Class FrmSatTedarikciDegerlendirmeTests
 
             ' B10: unsaved scores make closing ask; No keeps the form
             Messages.Cevap = DialogResult.Cancel
+            f.btnKapat.PerformClick()
+            Assert.True(f.Visible)
+            ' so does an edit of the header alone
+            f.btnYeni.PerformClick()
+            f.txtAciklama.Text = "değişti"
             f.btnKapat.PerformClick()
             Assert.True(f.Visible)
             Messages.Cevap = DialogResult.OK
@@ -224,6 +234,9 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             End Using
             Assert.Equal(car, f.secCari.Text)
             Assert.Equal("Kart Tedarikçi", f.txtUnvan.Text)
+            ' another code drops that title, so it is not saved with the new code
+            f.secCari.Text = kod
+            Assert.Equal("", f.txtUnvan.Text)
             ' leaving a typed code looks it up while the title is empty; the FonNd code is no card here
             f.btnYeni.PerformClick()
             f.secCari.Text = kod

@@ -82,6 +82,17 @@ Public Class FrmSatTeklifTests
             Assert.True(CType(f.LookUpEdit1.Properties.DataSource, DataTable).Rows.Count > 0)
             Assert.False(f.Bekle)
         End Using
+        ' A slot still titled with its placeholder is unused: left out of the price types and its column hidden.
+        Const Baslik = "UPDATE BASLIKTANIM SET BASTANSTR=@p0 WHERE BASTANMODUL=106 AND BASTANKONU=1 AND BASTANKULKOD='' AND BASTANITEMNO=3"
+        Sql(Baslik, "FİYAT 3")
+        Try
+            Using f = YeniForm()
+                Assert.False(f.colFiy3.Visible)
+                Assert.True(f.colFiy4.Visible)
+            End Using
+        Finally
+            Sql(Baslik, "30 Gün Vadeli")
+        End Try
     End Sub
 
     <Fact>

@@ -87,4 +87,25 @@ Public Class FrmSatinalmaSiparisTests
         Assert.StartsWith(talNo & "/", sip.Rows(0)("SIPHARTAKIPNO").ToString)
     End Sub
 
+    <Fact>
+    Public Sub Siparislestir_FiyatTipiOlmayanSatirSifirFiyatlaGelir()
+        Baslat()
+        Dim talNo = ""
+        Dim kod = TeklifYap(talNo)
+        Sql("UPDATE SATTEKHAR SET SATTEKHARFIYTIP=0 WHERE SATTEKHARTALID IN (SELECT TALID FROM SATTALEP WHERE TALNO=@p0)", talNo)
+        Dim kaydedildi = False
+        Using frm As New FrmSatinalmaSiparis, tip = Diyalogda(Of ObredexOrderForms.FrmSipFisTipList)(Sub(f) f.Sec()),
+              sipFormu = Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(f)
+                                                                         kaydedildi = f.Kaydet()
+                                                                         f.Close()
+                                                                     End Sub)
+            frm.Show()
+            Assert.True(Odakla(frm, kod))
+            frm.GridView1.SelectRow(0)
+            frm.BarButtonItem3.PerformClick()
+        End Using
+        Assert.True(kaydedildi)
+        Assert.Equal(0D, CDec(Sql("SELECT SIPHARFIYAT FROM SIPHAR WHERE SIPHARCARKOD=@p0", kod)))
+    End Sub
+
 End Class
