@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Imports ObredexCommon.Obredex.Editors
 Imports SelvaVo
 
-' Suggested suppliers of a stock item (FrmOnerlienTedarikciler): jobs S1-S3.
+' Suggested suppliers of a stock item (FrmOnerlienTedarikciler).
 Public Class FrmOnerlienTedarikcilerTests
 
     ''' <summary>
@@ -31,7 +31,7 @@ Public Class FrmOnerlienTedarikcilerTests
     End Sub
 
     <Fact>
-    Public Sub S1_S2_SiralarVeSecileniDondurur()
+    Public Sub SiralarVeSecileniDondurur()
         Baslat()
         Dim a As String = Nothing, b As String = Nothing
         Dim stk = Hazirla(a, b)
@@ -41,7 +41,7 @@ Public Class FrmOnerlienTedarikcilerTests
             Dim hata As Exception = Nothing
             AddHandler f.Shown, Sub()
                                     Try
-                                        ' S1: best first, with the score columns
+                                        ' best first, with the score columns
                                         Assert.Equal(2, v.RowCount)
                                         Assert.Equal(a, v.GetRowCellValue(0, "CARI_KODU"))
                                         Assert.Equal("Önerilen", v.GetRowCellValue(0, "ONERI_DURUMU"))
@@ -53,7 +53,7 @@ Public Class FrmOnerlienTedarikcilerTests
                                         Assert.Equal(90D, CDec(v.GetRowCellValue(1, "KALITE_PUANI")))
                                         Assert.Equal(62D, CDec(v.GetRowCellValue(1, "TOPLAM_PUAN")))
                                         Assert.Equal("Şartlı Uygun", v.GetRowCellValue(1, "ONERI_DURUMU"))
-                                        ' S2: the row's "Seç" button
+                                        ' the row's "Seç" button
                                         v.FocusedRowHandle = 1
                                         v.FocusedColumn = f.GridColumn22
                                         v.ShowEditor()
@@ -74,7 +74,7 @@ Public Class FrmOnerlienTedarikcilerTests
     End Sub
 
     <Fact>
-    Public Sub S3_EscIptal_BosSatirSecilemez()
+    Public Sub EscIptal_BosSatirSecilemez()
         Baslat()
         Using f As New FrmOnerlienTedarikciler(YeniKod("YOK"), "Olmayan")
             Assert.EndsWith(" - Olmayan | Önerilen Tedarikçiler", f.Text)

@@ -1,7 +1,7 @@
 Imports ObredexForms
 Imports SelvaVo
 
-' The price comparison report (FrmSatFiyatTespitRaporu): jobs P1-P3.
+' The price comparison report (FrmSatFiyatTespitRaporu).
 Public Class FrmSatFiyatTespitRaporuTests
 
     ''' <summary>A request and one quote line of a supplier; returns the request id.</summary>
@@ -20,7 +20,7 @@ Public Class FrmSatFiyatTespitRaporuTests
     End Function
 
     <Fact>
-    Public Sub P1_P2_P3_KiyasTablosu()
+    Public Sub KiyasTablosu()
         Baslat()
         Dim no = YeniKod("TAL")
         Dim id = Talep(no)
@@ -45,7 +45,7 @@ Public Class FrmSatFiyatTespitRaporuTests
             Assert.DoesNotContain(t.Columns.Cast(Of DataColumn), Function(c) c.ColumnName.StartsWith("Grand Total"))
             Assert.Null(Satir(f, no, "15 Gün Vadeli"))
 
-            ' P2: the export window writes the table
+            ' the export window writes the table
             f.btnDisaVer.PerformClick()
             Dim ex = Application.OpenForms.OfType(Of FrmExport).Last()
             Dim yol = IO.Path.GetTempFileName()
@@ -62,7 +62,7 @@ Public Class FrmSatFiyatTespitRaporuTests
                 IO.File.Delete(yol)
             End Try
 
-            ' P3
+            ' close
             f.btnKapat.PerformClick()
             Assert.False(f.Visible)
         Finally
@@ -71,7 +71,7 @@ Public Class FrmSatFiyatTespitRaporuTests
     End Sub
 
     <Fact>
-    Public Sub P1_TalepListesiSuzer_AyniTedarikcininIkiTeklifiAyriSutun()
+    Public Sub TalepListesiSuzer_AyniTedarikcininIkiTeklifiAyriSutun()
         Baslat()
         Dim no1 = YeniKod("TAL"), no2 = YeniKod("TAL"), no3 = YeniKod("TAL")
         Dim id1 = Talep(no1), id2 = Talep(no2), id3 = Talep(no3)

@@ -128,7 +128,7 @@ Public Class FrmSatMlzTalepListTests
     End Function
 
     <Fact>
-    Public Sub L1_L2_L3_ListeSonDurumlaYenileKapatVeListeHakki()
+    Public Sub ListeSonDurumlaYenileKapatVeListeHakki()
         Baslat()
         Dim id = TalepEkle(YeniKod("TL"))
         AktiviteEkle(id, SatinAlmaTalepleri.Onay_Ok)
@@ -153,7 +153,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L1_DurumSuzgeci_IkiSorgudaDaSonDurumaGoreSuzer()
+    Public Sub DurumSuzgeci_IkiSorgudaDaSonDurumaGoreSuzer()
         Baslat()
         Dim fiyat = TalepEkle(YeniKod("TL"))
         AktiviteEkle(fiyat, SatinAlmaDurum.Fiyat_Bekliyor)
@@ -183,7 +183,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L26_SatirlarDurumaGoreBoyanirGecikenTarihKirmizi()
+    Public Sub SatirlarDurumaGoreBoyanirGecikenTarihKirmizi()
         Baslat()
         Dim geciken = TalepEkle(YeniKod("TL"), talepTar:=Date.Today.AddDays(-3))
         AktiviteEkle(geciken, SatinAlmaDurum.KONTROLDE)
@@ -210,7 +210,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L10_TalepOnay_OnayBekleyenleriOnayFormunaVerir()
+    Public Sub TalepOnay_OnayBekleyenleriOnayFormunaVerir()
         Baslat()
         Dim bekleyen = TalepEkle(YeniKod("TL"))
         Dim onayli = TalepEkle(YeniKod("TL"))
@@ -235,7 +235,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L12_TeklifOnayaGonder_HepsiOnayOkIseAktiviteYazar()
+    Public Sub TeklifOnayaGonder_HepsiOnayOkIseAktiviteYazar()
         Baslat()
         Dim hazir = TalepEkle(YeniKod("TL"))
         AktiviteEkle(hazir, SatinAlmaTalepleri.Onay_Ok)
@@ -261,7 +261,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L14_SiparisEmri_OdakliTekliftenSiparisFormunuDoldurur()
+    Public Sub SiparisEmri_OdakliTekliftenSiparisFormunuDoldurur()
         Baslat()
         Dim kod = YeniKod("TL")
         Dim car = YeniKod("C")
@@ -270,7 +270,7 @@ Public Class FrmSatMlzTalepListTests
         Dim fis = TeklifEkle(id, kod, car)
         Using f = ListeAc()
             Sec(f, id)
-            ' L8 filled the quotes panel; the order is made from its focused quote.
+            ' Focusing the request filled the quotes panel; the order is made from its focused quote.
             Assert.Equal(fis, CInt(f.GridViewTeklifList.GetFocusedRowCellValue("SATTEKFISID")))
             Dim cari = ""
             Dim satirlar As DataRow() = Nothing
@@ -289,7 +289,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L11_L13_TeklifOlusturVeTeklifOnayFormlariTalepleriAlir()
+    Public Sub TeklifOlusturVeTeklifOnayFormlariTalepleriAlir()
         Baslat()
         Dim onayli = TalepEkle(YeniKod("TL"))
         AktiviteEkle(onayli, SatinAlmaTalepleri.Talep_Onaylandi)
@@ -298,7 +298,7 @@ Public Class FrmSatMlzTalepListTests
         AktiviteEkle(surecte, SatinAlmaTalepleri.Onay_Surecinde)
         TeklifEkle(surecte, kod)
         Using f = ListeAc()
-            ' L11: only approved requests become quote lines.
+            ' only approved requests become quote lines.
             Dim kalem As New List(Of String)
             Dim acilan = Diyaloglar(Sub()
                                         Sec(f, onayli, surecte)
@@ -311,7 +311,7 @@ Public Class FrmSatMlzTalepListTests
             f.btnTeklifOlustur.PerformClick()
             Assert.Contains("Teklif Oluşturulacak Talep Bulunamadı ...", Messages.Gecmis)
 
-            ' L13: the quote approval form (modeless) gets the chosen request.
+            ' the quote approval form (modeless) gets the chosen request.
             f.btnTeklifOnay.PerformClick()
             Application.DoEvents()
             Dim ony = Assert.Single(Application.OpenForms.OfType(Of FrmSatTeklifOny).ToList())
@@ -324,7 +324,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L4_L5_L15_L16_L17_L18_L19_TalepTeklifSiparisVeKartlarAcilir()
+    Public Sub TalepTeklifSiparisVeKartlarAcilir()
         Baslat()
         Dim kod = YeniKod("TL")
         Dim id = TalepEkle(kod, carKod:="C1")
@@ -360,7 +360,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L8_DetayPanelleriVeTeslimAlinincaAkisKapanir()
+    Public Sub DetayPanelleriVeTeslimAlinincaAkisKapanir()
         Baslat()
         Dim kod = YeniKod("TL")
         Dim id = TalepEkle(kod, 10, carKod:="C1")
@@ -384,7 +384,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L20_TalepIptal_HakVeNedenIle()
+    Public Sub TalepIptal_HakVeNedenIle()
         Baslat()
         Dim id = TalepEkle(YeniKod("TL"))
         ' Without the right the reason is not even asked.
@@ -403,7 +403,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L21_TeklifHazirlanacagaDonus_SiparisBagliysaReddeder()
+    Public Sub TeklifHazirlanacagaDonus_SiparisBagliysaReddeder()
         Baslat()
         Dim kod = YeniKod("TL")
         Dim id = TalepEkle(kod)
@@ -430,7 +430,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L22_L23_TeslimAlindiVeKalanMiktarIcinTalep()
+    Public Sub TeslimAlindiVeKalanMiktarIcinTalep()
         Baslat()
         Dim uygun = TalepEkle(YeniKod("TL"))
         AktiviteEkle(uygun, SatinAlmaDurum.Fiyat_Bekliyor)
@@ -444,7 +444,7 @@ Public Class FrmSatMlzTalepListTests
             Assert.Empty(Aktiviteler(kismi))
             Assert.Contains(Messages.Gecmis, Function(m) m.StartsWith("1 Adet Talep Başarıyla Güncellendi.") AndAlso m.Contains("1 Adet Uygun Olmayan"))
 
-            ' L23: a new request for the part not ordered; nothing for a request with nothing ordered.
+            ' a new request for the part not ordered; nothing for a request with nothing ordered.
             Sec(f, kismi)
             f.btnKalTalepOlustur.PerformClick()
             Assert.Equal(60D, CDec(Sql("SELECT TALMIKTAR FROM SATTALEP WHERE TALESKIID=@p0", kismi)))
@@ -456,7 +456,7 @@ Public Class FrmSatMlzTalepListTests
     End Sub
 
     <Fact>
-    Public Sub L6_L7_L9_L24_L25_DisaAktarMenuSecimVeOzet()
+    Public Sub DisaAktarMenuSecimVeOzet()
         Baslat()
         Dim a = TalepEkle(YeniKod("TL"))
         Dim b = TalepEkle(YeniKod("TL"))
@@ -474,7 +474,7 @@ Public Class FrmSatMlzTalepListTests
                        End Sub, yaz, yaz, yaz)
             Assert.Equal({"Dışa Aktar - " & f.Text, "Dışa Aktar - " & f.DockPanel1.Text, "Dışa Aktar - " & f.Text & " (Özet)"}, basliklar)
 
-            ' L25: one pivot field a grid column; the layout is saved per user and reset.
+            ' one pivot field a grid column; the layout is saved per user and reset.
             Dim dosya = Islemler.LayoutPath & Islemler.KulKod & "_PivotGridControl1"
             IO.File.Delete(dosya)
             f.SimpleButton1.PerformClick()
@@ -484,14 +484,14 @@ Public Class FrmSatMlzTalepListTests
             Assert.Equal(f.SatTalepGridView1.Columns.Count, f.PivotGridControl1.Fields.Count)
             f.XtraTabControl1.SelectedTabPage = f.XtraTabPage1
 
-            ' L7: a right-click on a cell of a data row shows the row menu.
+            ' a right-click on a cell of a data row shows the row menu.
             Dim hi As New GV.ViewInfo.GridHitInfo With {.HitTest = GV.ViewInfo.GridHitTest.RowCell, .RowHandle = Satir(f, a)}
             f.SatTalepGridView1.GetType().GetMethod("OnPopupMenuShowing", BF.Instance Or BF.NonPublic).
                 Invoke(f.SatTalepGridView1, {New GV.PopupMenuShowingEventArgs(GV.GridMenuType.Row, hi, New Point(20, 40))})
             Assert.True(f.PopupMenu1.Opened)
             f.PopupMenu1.HidePopup()
 
-            ' L9: all / none, and the chosen row stays chosen through a filter.
+            ' all / none, and the chosen row stays chosen through a filter.
             Dim v = f.SatTalepGridView1
             f.BarButtonItem9.PerformClick()
             Assert.Equal(v.DataRowCount, v.SelectedRowsCount)

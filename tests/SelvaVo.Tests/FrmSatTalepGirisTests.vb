@@ -2,7 +2,7 @@ Imports ObredexCommon
 Imports ObredexCommon.Obredex.Editors
 Imports ObredexCommon.Obredex.Satinalma
 
-' Purchase request entry (FrmSatTalepGiris): jobs TG1-TG20 of the notes, through the form as the start opens it.
+' Purchase request entry (FrmSatTalepGiris): through the form as the start opens it.
 Public Class FrmSatTalepGirisTests
 
     ''' <summary>A stock card with a second unit (1 KOLI = 12 ADET: car 1, bol 12) and, when given, its purchase limits.</summary>
@@ -44,7 +44,7 @@ Public Class FrmSatTalepGirisTests
     End Function
 
     <Fact>
-    Public Sub TG17_TakvimdenTarihSecilinceKlavyeCalisir()
+    Public Sub TakvimdenTarihSecilinceKlavyeCalisir()
         ' The requested date picked from the calendar (which closes it), then the note typed with real keys.
         Baslat()
         Using f As New FrmSatTalepGiris
@@ -61,7 +61,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG1_AcilistaListelerDolar()
+    Public Sub AcilistaListelerDolar()
         Using f = YeniForm()
             Dim depolar = CType(f.txtDepo.Properties.DataSource, DataTable)
             Assert.Contains(depolar.Rows.Cast(Of DataRow), Function(r) r("DEPKOD").ToString = "01")
@@ -75,7 +75,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG1_Mex_TG3_Uretim_TG9_Ebat_UygulamaDallari()
+    Public Sub Mex_Uretim_Ebat_UygulamaDallari()
         Dim stk = YeniStok()
         Dim dep = YeniKod("D").Substring(0, 8)
         Sql("INSERT INTO TBLSTOKDP (DEPO_KODU,DEPO_ISMI) VALUES (@p0,'Mex Depo')", dep)
@@ -117,7 +117,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG2_YeniTalepVarsayilanlariKurar_YetkisizeKapali()
+    Public Sub YeniTalepVarsayilanlariKurar_YetkisizeKapali()
         Using f = YeniForm()
             Assert.Equal("", f.txtId.Text)
             Assert.Equal(CInt(SatinalmaKodTipi.Stok), CInt(f.txtKodTip.EditValue))
@@ -147,7 +147,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG5_TG3_KaydetGeriAcGuncelle()
+    Public Sub KaydetGeriAcGuncelle()
         Dim stk = YeniStok()
         Dim talId As Integer
         Dim talNo As String
@@ -172,7 +172,7 @@ Public Class FrmSatTalepGirisTests
         Assert.Equal("SATINALMA", r("TALDEPARTMAN").ToString)
         Assert.Equal("ADMIN", Sql("SELECT SATAKTKULKOD FROM SATAKT WHERE SATAKTREFNO=@p0 AND SATAKTTIPI=0", talId).ToString.Trim)
 
-        ' TG3: reopened by id, every field comes back; a change saves as an update of the same row.
+        ' reopened by id, every field comes back; a change saves as an update of the same row.
         Using f = YeniForm()
             f.EskiSatinAlmaTalep(talId)
             Assert.Equal(talId.ToString, f.txtId.Text)
@@ -196,7 +196,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG6_SilOnaySahipKontrolu()
+    Public Sub SilOnaySahipKontrolu()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Doldur(f, stk, 2)
@@ -230,7 +230,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG5_HaklarVeOnayEngeli()
+    Public Sub HaklarVeOnayEngeli()
         Dim stk = YeniStok()
         ' A rights code with the add right and without the change right: the first save passes, the second is refused.
         Dim yk = YeniKod("Y")
@@ -272,7 +272,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG5_ZorunluAlanlarKalemVeTarihler()
+    Public Sub ZorunluAlanlarKalemVeTarihler()
         Dim stk = YeniStok()
         Dim kapali = YeniStok(calflag:=0)
         Using f = YeniForm()
@@ -321,7 +321,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG9_TG17_StokAlisLimitleriVeTedarikSuresi()
+    Public Sub StokAlisLimitleriVeTedarikSuresi()
         Dim stk = YeniStok(min:=10, max:=100, gun:=5)
         Using f = YeniForm()
             Doldur(f, stk, 5)
@@ -338,7 +338,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG5_Netsis_KalemGrubuVeTedarikciTBLCASABIT()
+    Public Sub Netsis_KalemGrubuVeTedarikciTBLCASABIT()
         Baslat()
         Dim sarf = YeniKod("NS")
         Sql("INSERT INTO TBLSTSABIT (STOK_KODU,STOK_ADI,OLCU_BR1,GRUP_KODU,PAY_1,PAYDA_1) VALUES (@p0,'Sarf','ADET','S',1,1)", sarf)
@@ -366,7 +366,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG4_ListedenSecilenTalepAcilir()
+    Public Sub ListedenSecilenTalepAcilir()
         Dim stk = YeniStok()
         Dim talId As Integer
         Using f = YeniForm()
@@ -400,7 +400,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG8_KapatKaydedilmemisteSorar()
+    Public Sub KapatKaydedilmemisteSorar()
         Using f = YeniForm()
             f.txtAciklama.Text = "kaydedilmedi"
             Messages.Cevap = DialogResult.Cancel
@@ -417,7 +417,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG20_AktiviteVeDokumanKaydiIzler()
+    Public Sub AktiviteVeDokumanKaydiIzler()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Doldur(f, stk, 1)
@@ -438,7 +438,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG9_KodAramaEnterVeButon()
+    Public Sub KodAramaEnterVeButon()
         Dim stk = YeniStok()
         Using f = YeniForm()
             ' Enter with one match loads it.
@@ -472,7 +472,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG10_TG11_KodTipiDuzeniVeMiktarCevrimi()
+    Public Sub KodTipiDuzeniVeMiktarCevrimi()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Assert.True(f.grpMlz.Visible)
@@ -496,7 +496,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG12_AgirlikHesabiVeKayit()
+    Public Sub AgirlikHesabiVeKayit()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Doldur(f, stk, 2)
@@ -536,7 +536,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG13_TG14_CariVeTedarikciArama()
+    Public Sub CariVeTedarikciArama()
         Baslat()
         Dim cari = YeniKod("CR")
         Sql("INSERT INTO CARKART (CARKOD,CARUNVAN) VALUES (@p0,'Test Musteri')", cari)
@@ -583,7 +583,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG15_TG16_OzelKodVeTalepEdenDepartmani()
+    Public Sub OzelKodVeTalepEdenDepartmani()
         Baslat()
         Dim oz = YeniKod("OZ")
         Sql("INSERT INTO OZELKOD (OZKMODUL,OZKTIP,OZKKOD,OZKADI) VALUES (@p0,9,@p1,'Test Ozel Kod')",
@@ -604,7 +604,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG18_BilgiPencereleri()
+    Public Sub BilgiPencereleri()
         Dim stk = YeniStok()
         Dim cari = YeniKod("CR")
         Sql("INSERT INTO CARKART (CARKOD,CARUNVAN) VALUES (@p0,'Bilgi Musteri')", cari)
@@ -656,7 +656,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG19_TG3_ResimlerGeriGelirBuyutulur()
+    Public Sub ResimlerGeriGelirBuyutulur()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Doldur(f, stk, 1)
@@ -686,7 +686,7 @@ Public Class FrmSatTalepGirisTests
     End Sub
 
     <Fact>
-    Public Sub TG7_YazdirDizaynListesi()
+    Public Sub YazdirDizaynListesi()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Messages.Gecmis.Clear()

@@ -4,7 +4,7 @@ Imports ObredexCommon.Obredex.Satinalma
 Imports DevExpress.XtraGrid.Views.Grid
 Imports ObredexCommon.Obredex.Data.TTech.Models
 
-' Bulk purchase request entry (FrmSatTalepGirisTop with userTopluTalep): jobs B1-B17 of the notes, through the form as
+' Bulk purchase request entry (FrmSatTalepGirisTop with userTopluTalep): through the form as
 ' the start opens it (SelvaVo.exe FrmSatTalepGirisTop).
 Public Class FrmSatTalepGirisTopTests
 
@@ -27,7 +27,7 @@ Public Class FrmSatTalepGirisTopTests
         Return kod
     End Function
 
-    ''' <summary>The form as the start shows it, with a new sheet open (B3).</summary>
+    ''' <summary>The form as the start shows it, with a new sheet open.</summary>
     Private Function YeniForm() As FrmSatTalepGirisTop
         Baslat()
         Dim f As New FrmSatTalepGirisTop
@@ -93,7 +93,7 @@ Public Class FrmSatTalepGirisTopTests
     End Function
 
     <Fact>
-    Public Sub B1_B2_AcilisBasliklarVeListeler()
+    Public Sub AcilisBasliklarVeListeler()
         Using f = YeniForm()
             Dim u = f.UserTopluTalep1
             Assert.Equal("Proje Kodu", u.colTALACIKLAMA1.Caption)
@@ -110,7 +110,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B2_B7_TTech_BirimHizmetVeTedarikciYabanciKartlardan()
+    Public Sub TTech_BirimHizmetVeTedarikciYabanciKartlardan()
         Baslat()
         Dim kod = YeniKod("TTT")
         Dim birim = "B" & kod.Substring(3, 6)
@@ -138,7 +138,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B3_YeniSayfa_YetkisizeKapali()
+    Public Sub YeniSayfa_YetkisizeKapali()
         Using f = YeniForm()
             Assert.Equal(21, Grid(f).DataRowCount)
             Assert.Equal(0, Grid(f).FocusedRowHandle)
@@ -156,7 +156,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B4_KaydetHerSatirTalepOlur()
+    Public Sub KaydetHerSatirTalepOlur()
         Dim stk1 = YeniStok(gun:=5)
         Dim stk2 = YeniStok()
         Using f = YeniForm()
@@ -164,7 +164,7 @@ Public Class FrmSatTalepGirisTopTests
             f.UserTopluTalep1.txtDepo.Text = "01"
             Satir(f, 0, stk1, 3)
             Satir(f, 1, stk2, 4)
-            ' B7: the requested date sets the order date (lead time 5 days, or now without one).
+            ' the requested date sets the order date (lead time 5 days, or now without one).
             Grid(f).SetRowCellValue(0, "TALTALEPTAR", Date.Today.AddDays(10))
             Assert.Equal(Date.Today.AddDays(5), CDate(Grid(f).GetRowCellValue(0, "TALSATONTAR")))
             Grid(f).SetRowCellValue(1, "TALTALEPTAR", Date.Today.AddDays(7))
@@ -185,7 +185,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B4_KontrollerKayitYazdirmaz()
+    Public Sub KontrollerKayitYazdirmaz()
         Dim stk = YeniStok()
         Dim kapali = YeniStok(calflag:=0)
         Dim kapaliCari = YeniCari(0)
@@ -241,7 +241,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B4_B8_Tuslar_SatirAraclariVeDuzenlerkenF2()
+    Public Sub Tuslar_SatirAraclariVeDuzenlerkenF2()
         ' Real keys in the program's own message loop. The code type picked in its cell, Tab to the code, the code
         ' typed and Enter: the item is looked up. The row tools' shortcuts reach the grid's bar (the form's hidden bar
         ' repeats them without handlers), and F2 (Kaydet) while a cell is being typed in saves its value.
@@ -287,7 +287,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B4_Netsis_TedarikciTBLCASABITten()
+    Public Sub Netsis_TedarikciTBLCASABITten()
         Dim stk = YeniStok()
         Dim cari = YeniKod("TTN")
         Sql("INSERT INTO TBLCASABIT (CARI_KOD,CARI_ISIM) VALUES (@p0,'Netsis Tedarikçi')", cari)
@@ -322,7 +322,7 @@ Public Class FrmSatTalepGirisTopTests
     End Function
 
     <Fact>
-    Public Sub B6_EskiTalepler_OnayKontroluVeGuncelleme()
+    Public Sub EskiTalepler_OnayKontroluVeGuncelleme()
         Dim stk = YeniStok()
         Dim id1 = KayitliTalep(stk, 2)
         Dim id2 = KayitliTalep(stk, 5)
@@ -360,7 +360,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B5_YeniTalep_ModellerdenSatirlar()
+    Public Sub YeniTalep_ModellerdenSatirlar()
         Dim stk1 = YeniStok()
         Dim stk2 = YeniStok()
         Baslat()
@@ -393,7 +393,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B15_ModelListesindenYeni_GrupluVeGrupsuz()
+    Public Sub ModelListesindenYeni_GrupluVeGrupsuz()
         Dim stk = YeniStok()
         Dim satir = Function(miktar As Decimal) New ModelSatinalmaGrup.TALEP With {
             .TALKODTIP = 1, .TALSTKKOD = stk, .TALSTKCINS = "Toplu", .TALSTKBRM = "KOLI", .TALMIKTAR = miktar, .TALMIKTAR2 = miktar * 12,
@@ -414,7 +414,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B7_HucreDegisince_KoduBulurMiktarCevirir()
+    Public Sub HucreDegisince_KoduBulurMiktarCevirir()
         Dim stk = YeniStok()
         Dim cari = YeniCari()
         Dim hiz = YeniKod("TTH")
@@ -456,7 +456,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B8_StokBulunamayincaStokListesi_NetsisVeMercekTablolari()
+    Public Sub StokBulunamayincaStokListesi_NetsisVeMercekTablolari()
         Dim stk = YeniStok(gun:=2)
         Dim aday = YeniKod("TTA")
         Sql("INSERT INTO SATKART (SATKOD,SATUNVAN) VALUES (@p0,'Toplu Aday')", aday)
@@ -501,7 +501,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B9_HucreSecicileri()
+    Public Sub HucreSecicileri()
         Dim stk = YeniStok()
         Dim cari = YeniCari()
         Dim hiz = YeniKod("TTH")
@@ -534,7 +534,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B10_B14_BaslikDegeriTumSatirlara()
+    Public Sub BaslikDegeriTumSatirlara()
         Dim stk = YeniStok()
         Using f = YeniForm()
             Dim u = f.UserTopluTalep1
@@ -550,7 +550,7 @@ Public Class FrmSatTalepGirisTopTests
             u.txtBirimAmiri.EditValue = "ADMIN"
             u.txtBirimAmiri.PerformClick(u.txtBirimAmiri.Properties.Buttons(1))
             Assert.Equal("ADMIN", Hucre(f, 0, "TALBIRIMAMIRI"))
-            ' B14: the requester brings the requester's department.
+            ' the requester brings the requester's department.
             u.txtTalepEden.EditValue = "KULLANICI"
             Assert.Equal("URETIM", u.lookDepartman.EditValue)
             u.txtTalepEden.PerformClick(u.txtTalepEden.Properties.Buttons(1))
@@ -568,7 +568,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B11_SatirAraclari()
+    Public Sub SatirAraclari()
         Dim stk1 = YeniStok()
         Dim stk2 = YeniStok()
         Using f = YeniForm()
@@ -605,7 +605,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B12_DetayMenusu()
+    Public Sub DetayMenusu()
         Dim stk = YeniStok()
         Dim cari = YeniCari()
         Dim hiz = YeniKod("TTH")
@@ -641,7 +641,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B13_B16_OdakBakiyeDokumanVeOlaylar()
+    Public Sub OdakBakiyeDokumanVeOlaylar()
         Dim stk = YeniStok()
         Sql("INSERT INTO DEPSTKKART (DEPSTKSTKKOD,DEPSTKDEPOKOD,DEPSTKBAKIYE,DEPSTKBAKIYE2) VALUES (@p0,'01',15,180)", stk)
         Baslat()
@@ -681,7 +681,7 @@ Public Class FrmSatTalepGirisTopTests
     End Sub
 
     <Fact>
-    Public Sub B17_B1_KapatYerlesimiSaklar()
+    Public Sub KapatYerlesimiSaklar()
         Dim f = YeniForm()
         Dim eski = f.UserTopluTalep1.SplitContainerControl1.SplitterPosition
         f.UserTopluTalep1.SplitContainerControl1.SplitterPosition = eski + 7

@@ -4,7 +4,7 @@ Imports ObredexCommon.Obredex.Enums
 Imports SelvaVo
 Imports L = SelvaVo.Tests.FrmSatMlzTalepListTests
 
-' Request approval, opened as the list's "1-Talep Onay/Red" opens it (L10) with the chosen requests.
+' Request approval, opened as the list's "1-Talep Onay/Red" opens it with the chosen requests.
 Public Class FrmSatTalepOnayTests
 
     ''' <summary>Opens the list, chooses the requests, and runs isle on the approval form it opens; sonra handles the forms isle opens.</summary>
@@ -39,7 +39,7 @@ Public Class FrmSatTalepOnayTests
     End Function
 
     <Fact>
-    Public Sub O1_O4_O6_OnayVeRedKaydedilirTarihlerKayar()
+    Public Sub OnayVeRedKaydedilirTarihlerKayar()
         Baslat()
         Dim onay = L.TalepEkle(YeniKod("TO"))
         Dim red = L.TalepEkle(YeniKod("TO"))
@@ -64,7 +64,7 @@ Public Class FrmSatTalepOnayTests
     End Sub
 
     <Fact>
-    Public Sub O4_O6_KararsizSatirNedensizRedHaksizlikVeGecilmisSurecYazmaz()
+    Public Sub KararsizSatirNedensizRedHaksizlikVeGecilmisSurecYazmaz()
         Baslat()
         Dim a = L.TalepEkle(YeniKod("TO"))
         Dim b = L.TalepEkle(YeniKod("TO"))
@@ -106,7 +106,7 @@ Public Class FrmSatTalepOnayTests
     End Sub
 
     <Fact>
-    Public Sub O6_DokumanZorunluysaHerOnaylananinKendiDokumaniAranir()
+    Public Sub DokumanZorunluysaHerOnaylananinKendiDokumaniAranir()
         Baslat()
         Dim kod = YeniKod("TO")
         Dim belgeli = L.TalepEkle(kod)
@@ -132,7 +132,7 @@ Public Class FrmSatTalepOnayTests
     End Sub
 
     <Fact>
-    Public Sub O2_O3_O5_O7_O8_DepoStokuSecimKaldirmaKartlarVeKapat()
+    Public Sub DepoStokuSecimKaldirmaKartlarVeKapat()
         Baslat()
         Dim kod = YeniKod("TO")
         Dim a = L.TalepEkle(kod, carKod:="C1")
@@ -169,7 +169,7 @@ Public Class FrmSatTalepOnayTests
     End Sub
 
     <Fact>
-    Public Sub O1_O2_NebimdeDepolarVeStokHareketlerdenHesaplanir()
+    Public Sub NebimdeDepolarVeStokHareketlerdenHesaplanir()
         Baslat()
         Dim kod = YeniKod("TO")
         Dim a = L.TalepEkle(kod)

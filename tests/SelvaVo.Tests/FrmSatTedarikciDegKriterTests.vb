@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports ObredexCommon.Obredex.Editors
 Imports SelvaVo
 
-' Supplier evaluation criteria templates (FrmSatTedarikciDegKriter): jobs A1-A10.
+' Supplier evaluation criteria templates (FrmSatTedarikciDegKriter).
 Public Class FrmSatTedarikciDegKriterTests
 
     Private Shared Sub Kriter(f As FrmSatTedarikciDegKriter, satir As Integer, adi As String, agirlik As Decimal)
@@ -15,12 +15,12 @@ Public Class FrmSatTedarikciDegKriterTests
     End Function
 
     <Fact>
-    Public Sub A1_A5_A3_A4_A6_KaydetListeleYukleSil()
+    Public Sub KaydetListeleYukleSil()
         Baslat()
         Dim kod = YeniKod("SAB")
         Using f As New FrmSatTedarikciDegKriter
             f.Show()
-            ' A1: an empty template with ten placeholder rows
+            ' an empty template with ten placeholder rows
             Assert.Equal(10, f.GridViewKriter.RowCount)
             Assert.Equal("0-100", f.GridViewKriter.GetRowCellValue(0, "SATKRITPUANTIP"))
 
@@ -40,10 +40,10 @@ Public Class FrmSatTedarikciDegKriterTests
             Assert.Equal(100D, CDec(k.Rows(0)("SATKRITMAXPUAN")))
             Assert.Contains(Messages.Gecmis, Function(m) m.Contains("Kayıt Başarıyla"))
 
-            ' A3: the list shows the new template
+            ' the list shows the new template
             Dim h = Enumerable.Range(0, f.GridViewSablon.RowCount).First(Function(i) CStr(f.GridViewSablon.GetRowCellValue(i, "SATSABKOD")) = kod)
 
-            ' A2, then A4: a double-click on the list loads it back
+            ' a double-click on the list loads it back
             f.btnYeni.PerformClick()
             Assert.Equal("", f.txtId.Text)
             f.GridViewSablon.FocusedRowHandle = h
@@ -52,14 +52,14 @@ Public Class FrmSatTedarikciDegKriterTests
             Assert.Equal("Şablon " & kod, f.txtSabAdi.Text)
             Assert.Equal(2, f.GridViewKriter.RowCount)
 
-            ' A5 again: an update of the same header, criteria replaced
+            ' saved again: an update of the same header, criteria replaced
             f.GridViewKriter.SetRowCellValue(0, "SATKRITAGIRLIK", 70D)
             f.GridViewKriter.SetRowCellValue(1, "SATKRITAGIRLIK", 30D)
             f.btnKaydet.PerformClick()
             Assert.Equal(1, SablonSay(kod))
             Assert.Equal(70D, CDec(Sql("SELECT SATKRITAGIRLIK FROM SATDEGKRITER WHERE SATKRITSABID=@p0 AND SATKRITADI='Kalite'", id)))
 
-            ' A6: delete removes header and criteria
+            ' delete removes header and criteria
             f.btnSil.PerformClick()
             Assert.Equal(0, SablonSay(kod))
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM SATDEGKRITER WHERE SATKRITSABID=@p0", id)))
@@ -68,7 +68,7 @@ Public Class FrmSatTedarikciDegKriterTests
     End Sub
 
     <Fact>
-    Public Sub A5_KodAdVeAgirlikToplamiZorunlu_AyniKodReddedilir()
+    Public Sub KodAdVeAgirlikToplamiZorunlu_AyniKodReddedilir()
         Baslat()
         Dim kod = YeniKod("SAB")
         Using f As New FrmSatTedarikciDegKriter
@@ -111,7 +111,7 @@ Public Class FrmSatTedarikciDegKriterTests
     End Sub
 
     <Fact>
-    Public Sub A5_BirKriterYazilamazsaBaslikDaGeriAlinir()
+    Public Sub BirKriterYazilamazsaBaslikDaGeriAlinir()
         Baslat()
         Dim kod = YeniKod("SAB")
         Using f As New FrmSatTedarikciDegKriter
@@ -129,7 +129,7 @@ Public Class FrmSatTedarikciDegKriterTests
     End Sub
 
     <Fact>
-    Public Sub A7_A8_A10_SatirEkleSilVeKapatmaSorusu()
+    Public Sub SatirEkleSilVeKapatmaSorusu()
         Baslat()
         Dim kod = YeniKod("SAB")
         Dim f As New FrmSatTedarikciDegKriter
@@ -154,7 +154,7 @@ Public Class FrmSatTedarikciDegKriterTests
             Dim id = CInt(f.txtId.Text)
             Assert.Equal(1, CInt(Sql("SELECT COUNT(*) FROM SATDEGKRITER WHERE SATKRITSABID=@p0", id)))
 
-            ' A10: after a cell edit, closing asks; No keeps the form open
+            ' after a cell edit, closing asks; No keeps the form open
             f.GridViewKriter.SetRowCellValue(0, "SATKRITACIKLAMA", "değişti")
             Messages.Cevap = DialogResult.Cancel
             f.btnKapat.PerformClick()

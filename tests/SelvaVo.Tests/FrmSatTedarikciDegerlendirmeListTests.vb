@@ -4,7 +4,7 @@ Imports DevExpress.Utils
 Imports DevExpress.XtraGrid.Views.Grid
 Imports SelvaVo
 
-' The list of supplier evaluations (FrmSatTedarikciDegerlendirmeList): jobs C1-C6.
+' The list of supplier evaluations (FrmSatTedarikciDegerlendirmeList).
 Public Class FrmSatTedarikciDegerlendirmeListTests
 
     Private Shared Function Fis(car As String, puan As Object, kalite As Integer) As Integer
@@ -20,7 +20,7 @@ Public Class FrmSatTedarikciDegerlendirmeListTests
     End Function
 
     <Fact>
-    Public Sub C1_C2_C4_ListeleYenileAc()
+    Public Sub ListeleYenileAc()
         Baslat()
         Dim car = YeniKod("TED")
         Dim id = Fis(car, 45.5D, 1)
@@ -32,14 +32,14 @@ Public Class FrmSatTedarikciDegerlendirmeListTests
             Assert.Equal("Evet", f.GridViewListe.GetRowCellValue(h, "KALITEYON"))
             Assert.Equal("Yönetici", f.GridViewListe.GetRowCellDisplayText(h, f.colSatSorumlu))
 
-            ' C2: a record made since shows after refresh, with its band
+            ' a record made since shows after refresh, with its band
             Dim id2 = Fis(car, 70D, 0)
             Assert.Equal(-1, Satir(f, id2))
             f.btnYenile.PerformClick()
             Assert.Equal("70-89", f.GridViewListe.GetRowCellValue(Satir(f, id2), "PUANARALIK"))
             Assert.Equal("Hayır", f.GridViewListe.GetRowCellValue(Satir(f, id2), "KALITEYON"))
 
-            ' C4: the focused record opens in the evaluation form
+            ' the focused record opens in the evaluation form
             f.GridViewListe.FocusedRowHandle = Satir(f, id)
             f.btnAc.PerformClick()
             Dim acilan = Application.OpenForms.OfType(Of FrmSatTedarikciDegerlendirme).Last()
@@ -53,13 +53,13 @@ Public Class FrmSatTedarikciDegerlendirmeListTests
     End Sub
 
     <Fact>
-    Public Sub C3_C5_C6_YeniRenklerKapat()
+    Public Sub YeniRenklerKapat()
         Baslat()
         Dim car = YeniKod("TED")
         Dim id = Fis(car, 49.99D, 0)
         Using f As New FrmSatTedarikciDegerlendirmeList
             f.Show()
-            ' C3: an empty evaluation form
+            ' an empty evaluation form
             Dim once = Application.OpenForms.OfType(Of FrmSatTedarikciDegerlendirme).Count()
             f.btnYeni.PerformClick()
             Dim yeni = Application.OpenForms.OfType(Of FrmSatTedarikciDegerlendirme).Last()
@@ -70,7 +70,7 @@ Public Class FrmSatTedarikciDegerlendirmeListTests
                 yeni.Dispose()
             End Try
 
-            ' C5: the score band colours, the verdict, risk and quality colours
+            ' the score band colours, the verdict, risk and quality colours
             Dim h = Satir(f, id)
             Dim renk = Function(alan As String) As Color
                            Dim a As New AppearanceObject
@@ -88,7 +88,7 @@ Public Class FrmSatTedarikciDegerlendirmeListTests
             h = Satir(f, id)
             Assert.Equal(Color.FromArgb(225, 245, 225), renk("SATDEGFISTOPLAMPUAN"))
 
-            ' C6
+            ' close
             f.btnKapat.PerformClick()
             Assert.False(f.Visible)
         End Using

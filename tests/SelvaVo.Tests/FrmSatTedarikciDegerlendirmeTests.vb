@@ -4,7 +4,7 @@ Imports ObredexCommon.Obredex.Editors
 Imports ObredexCommon.Obredex.Enums
 Imports SelvaVo
 
-' Supplier evaluation (FrmSatTedarikciDegerlendirme): jobs B1-B10.
+' Supplier evaluation (FrmSatTedarikciDegerlendirme).
 Public Class FrmSatTedarikciDegerlendirmeTests
 
     ''' <summary>A supplier and an active template: Kalite 60 (critical), Termin 40 (maximum 10), and an inactive criterion.</summary>
@@ -23,14 +23,14 @@ Public Class FrmSatTedarikciDegerlendirmeTests
     End Sub
 
     <Fact>
-    Public Sub B1_B3_B6_B7_B8_B2_B9_YeniPuanlaKaydetYukleSil()
+    Public Sub YeniPuanlaKaydetYukleSil()
         Baslat()
         Dim car As String = Nothing
         Dim sab = Hazirla(car)
         Dim id As Integer
         Using f As New FrmSatTedarikciDegerlendirme
             f.Show()
-            ' B1: a new rating
+            ' a new rating
             Assert.Equal("Taslak", f.cmbDurum.Text)
             Assert.Equal(Islemler.KulKod, f.txtSorumlu.EditValue)
             Assert.Equal(Date.Today, CDate(f.dtTarih.EditValue))
@@ -38,12 +38,12 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             f.YeniCari(car)
             Assert.Equal("Tedarikçi " & car, f.txtUnvan.Text)
 
-            ' B6: the template's active criteria at zero scores
+            ' the template's active criteria at zero scores
             f.cmbSablon.EditValue = sab
             Assert.Equal(2, f.GridViewPuan.RowCount)
             Assert.Equal("Termin", f.GridViewPuan.GetRowCellValue(1, "SATDEGHARKRITADI"))
 
-            ' B7: 80 of 100 at 60 and 8 of 10 at 40: 48 + 32 = 80
+            ' 80 of 100 at 60 and 8 of 10 at 40: 48 + 32 = 80
             Puan(f, 0, 80)
             Puan(f, 1, 8)
             Assert.Equal(80D, f.calcToplam.Value)
@@ -54,7 +54,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal("Orta", f.cmbRisk.Text)
             Assert.Equal(32D, CDec(f.GridViewPuan.GetRowCellValue(1, "SATDEGHARAGIRLIKPUAN")))
 
-            ' B8
+            ' save
             f.cmbDurum.Text = "Kaliteye Yönlendirildi"
             f.txtAciklama.Text = "ilk"
             f.btnKaydet.PerformClick()
@@ -80,7 +80,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM SATDEGHAR WHERE SATDEGHARFISID=@p0", id)))
         End Using
 
-        ' B2: load it into another form
+        ' load it into another form
         Using f As New FrmSatTedarikciDegerlendirme
             f.Show()
             f.Yukle(id)
@@ -93,7 +93,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal("90-100 Çok İyi", f.txtPuanSonuc.Text)
             Assert.Equal("Kaliteye Yönlendirildi", f.cmbDurum.Text)
 
-            ' B9
+            ' delete
             f.btnSil.PerformClick()
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM SATDEGFIS WHERE SATDEGFISID=@p0", id)))
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM SATDEGHAR WHERE SATDEGHARFISID=@p0", id)))
@@ -103,7 +103,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
     End Sub
 
     <Fact>
-    Public Sub B7_KritikSatirVeUygunsuzlukYetersizSayilir_BantSiniri()
+    Public Sub KritikSatirVeUygunsuzlukYetersizSayilir_BantSiniri()
         Baslat()
         Dim car As String = Nothing
         Dim sab = Hazirla(car)
@@ -147,7 +147,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
     End Sub
 
     <Fact>
-    Public Sub B8_ZorunlularVeIslemButunlugu_B10_KapatmaSorusu()
+    Public Sub ZorunlularVeIslemButunlugu_KapatmaSorusu()
         Baslat()
         Dim car As String = Nothing
         Dim sab = Hazirla(car)
@@ -169,7 +169,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
             Assert.Equal("", f.txtId.Text)
             Assert.Equal(0, CInt(Sql("SELECT COUNT(*) FROM SATDEGFIS WHERE SATDEGFISCARKOD=@p0", car)))
 
-            ' B10: unsaved scores make closing ask; No keeps the form
+            ' unsaved scores make closing ask; No keeps the form
             Messages.Cevap = DialogResult.Cancel
             f.btnKapat.PerformClick()
             Assert.True(f.Visible)
@@ -208,7 +208,7 @@ Public Class FrmSatTedarikciDegerlendirmeTests
     End Function
 
     <Fact>
-    Public Sub B5_TedarikciUygulamayaGoreSecilir()
+    Public Sub TedarikciUygulamayaGoreSecilir()
         Baslat()
         Dim kod = YeniKod("FON")
         Sql("INSERT INTO TBLCASABIT(CARI_KOD,CARI_ISIM) VALUES(@p0,@p1)", kod, "Fon Tedarikçi")

@@ -1,7 +1,7 @@
 Imports ObredexCommon.Obredex.Editors
 Imports DevExpress.XtraBars
 
-' Purchase quote list (FrmSatTeklifList): jobs L1-L13 of the notes, through the form as the start opens it.
+' Purchase quote list (FrmSatTeklifList): through the form as the start opens it.
 Public Class FrmSatTeklifListTests
 
     ''' <summary>A saved quote with one line (its request has the given type), and the list shown with it focused.</summary>
@@ -29,19 +29,19 @@ Public Class FrmSatTeklifListTests
     End Sub
 
     <Fact>
-    Public Sub L1_L4_L12_ListeSatirlarDugmeler()
+    Public Sub ListeSatirlarDugmeler()
         Dim id, tal As Integer
         Using f = Hazirla(id, tal)
-            ' L4: the focused quote's lines, with their requests.
+            ' the focused quote's lines, with their requests.
             Assert.Equal(1, f.SatTeklifBandedGridView1.DataRowCount)
             Assert.Equal(tal, CInt(f.SatTeklifBandedGridView1.GetRowCellValue(0, "TALID")))
             Assert.Equal(BarItemVisibility.Never, f.btnSiparis.Visibility)
-            ' L12: the line buttons follow the line focus.
+            ' the line buttons follow the line focus.
             f.SatTeklifBandedGridView1.FocusedRowHandle = 0
             Assert.True(f.btnKartInfo.Enabled AndAlso f.btnTalepInfo.Enabled AndAlso f.BarButtonItem7.Enabled)
-            ' L13: a 1900 date shows blank.
+            ' a 1900 date shows blank.
             Assert.Equal("", f.SatTeklifBandedGridView1.GetRowCellDisplayText(0, f.BandedGridColumn1))
-            ' L3: refresh shows a quote saved meanwhile, and an order number shows the order button.
+            ' refresh shows a quote saved meanwhile, and an order number shows the order button.
             Dim yeni = FrmSatTeklifTests.YeniTeklif(FrmSatTeklifTests.YeniCari(), 1D, tal)
             Sql("UPDATE SATTEKFIS SET SATTEKFISSIPREFNO=77 WHERE SATTEKFISID=@p0", yeni)
             f.BarButtonItem5.PerformClick()
@@ -51,7 +51,7 @@ Public Class FrmSatTeklifListTests
     End Sub
 
     <Fact>
-    Public Sub L12_SatirsizTeklifteSatirDugmeleriKapali()
+    Public Sub SatirsizTeklifteSatirDugmeleriKapali()
         Dim id, tal As Integer
         Dim bos = CInt(Sql("INSERT INTO SATTEKFIS (SATTEKFISTAR,SATTEKFISKODTIP,SATTEKFISCARKOD) VALUES (GETDATE(),'Cari','X') SELECT SCOPE_IDENTITY()"))
         Using f = Hazirla(id, tal)
@@ -63,15 +63,15 @@ Public Class FrmSatTeklifListTests
     End Sub
 
     <Fact>
-    Public Sub L5_L6_CiftTiklamaVeDuzenle()
+    Public Sub CiftTiklamaVeDuzenle()
         Dim id, tal As Integer
-        ' L5 in dialog mode: the quote is handed back.
+        ' In dialog mode the quote is handed back.
         Using f = Hazirla(id, tal, True)
             CiftTikla(f)
             Assert.Equal(id, f.Result.Single.TekFisId)
             Assert.Equal("Cari", f.Result.Single.TekFisCarTip)
         End Using
-        ' L5 otherwise, and L6: the quote opens in its form.
+        ' Otherwise a double-click, and Düzenle, open the quote in its form.
         Using f = Hazirla(id, tal)
             CiftTikla(f)
             f.BarButtonItem2.PerformClick()
@@ -85,7 +85,7 @@ Public Class FrmSatTeklifListTests
     End Sub
 
     <Fact>
-    Public Sub L7_L11_YazdirDisaVerKartlarAktivite()
+    Public Sub YazdirDisaVerKartlarAktivite()
         Dim id, tal As Integer
         Using f = Hazirla(id, tal)
             f.SatTeklifBandedGridView1.FocusedRowHandle = 0

@@ -5,7 +5,7 @@ Imports ObredexCommon
 Imports ObredexCommon.Obredex.Editors
 Imports ObredexOrderForms
 
-' Quote approval (FrmSatTeklifOny): jobs O1-O14 of the notes, opened as the request list opens it (the chosen requests).
+' Quote approval (FrmSatTeklifOny): opened as the request list opens it (the chosen requests).
 Public Class FrmSatTeklifOnyTests
 
     Public Sub New()
@@ -95,27 +95,27 @@ Public Class FrmSatTeklifOnyTests
     End Function
 
     <Fact>
-    Public Sub O1_O2_O3_O5_AcilistaTalepTeklifleriToplamlarVeDepoBakiyesi()
+    Public Sub AcilistaTalepTeklifleriToplamlarVeDepoBakiyesi()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim id = IkiTeklif(carA, carB)
         Using f = Ac(id)
-            ' O1: the request and its two quote lines; the order quantity starts at the deliverable one
+            ' the request and its two quote lines; the order quantity starts at the deliverable one
             Assert.Equal(1, f.GridView1.RowCount)
             Assert.Equal(2, f.GridView2.RowCount)
             Assert.Equal(60D, CDec(f.GridView2.GetRowCellValue(0, "SATTEKHARSIPMIKTAR")))
             Assert.Equal(600D, CDec(f.GridView2.GetRowCellValue(0, "SATTEKHARTUTAR")))
             Assert.Equal(360D, CDec(f.GridView2.GetRowCellValue(1, "SATTEKHARTUTAR")))
             Assert.Equal(2, f.GridView5.RowCount)
-            ' O2: price-type captions, depots
+            ' price-type captions, depots
             Assert.Equal("15 Gün Vadeli", f.GridView2.Columns("SATTEKHARFIYAT2").Caption)
             Assert.True(CType(f.secDepo.DataSource, DataTable).Rows.Count >= 3)
-            ' O3: the side panel of the focused request and its totals
+            ' the side panel of the focused request and its totals
             Assert.Equal(id.ToString, f.txtTalepNo.Text)
             Assert.Equal("Vida M8", f.txtCins.Text)
             Assert.Equal(90D, CDec(f.txtSipMiktar.EditValue))
             Assert.Equal(10D, CDec(f.txtKalMiktar.EditValue))
             Assert.Equal(#1/5/2027#, CDate(f.txtTeslimTar.EditValue))
-            ' O5: the item's stock per depot
+            ' the item's stock per depot
             Dim bakiye = CType(f.GridControl3.DataSource, DataTable)
             Assert.Equal(2, bakiye.Rows.Count)
             Assert.Equal(40D, CDec(bakiye.Rows(0)("DEPSTKBAKIYE")))
@@ -123,7 +123,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O1_YalnizAsama2Ve3TalepleriGelir_HicTeklifYoksaKapanir()
+    Public Sub YalnizAsama2Ve3TalepleriGelir_HicTeklifYoksaKapanir()
         Dim carA As String = Nothing
         Dim fis = Teklif(carA)
         Dim uygun = Talep(10, 7), yeni = Talep(10, 0), aktsiz = Talep(10, -1)
@@ -142,7 +142,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O4_MiktarVeFiyatTipiDegisinceTutarVeToplamlarIzler()
+    Public Sub MiktarVeFiyatTipiDegisinceTutarVeToplamlarIzler()
         Dim carA As String = Nothing, carB As String = Nothing
         Using f = Ac(IkiTeklif(carA, carB))
             Dim v = f.GridView2
@@ -156,7 +156,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O6_RedNedeniYazilirGeriAlinir_RedEdilenKaydedilinceSiparisOlmaz()
+    Public Sub RedNedeniYazilirGeriAlinir_RedEdilenKaydedilinceSiparisOlmaz()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim red = IkiTeklif(carA, carB)
         Dim onay = Talep(20)
@@ -189,7 +189,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O11_O7_KaydetTedarikciBasinaSiparisTakipAktiviteVeKalanIcinTalep()
+    Public Sub KaydetTedarikciBasinaSiparisTakipAktiviteVeKalanIcinTalep()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim fisA = Teklif(carA), fisB = Teklif(carB)
         Dim kopya = IkiTeklif(carA, carB, fisA, fisB)
@@ -198,7 +198,7 @@ Public Class FrmSatTeklifOnyTests
         Dim takip = Sql("SELECT TALTAKIPNO FROM SATTALEP WHERE TALID=@p0", kopya).ToString
         Dim sonNo = CInt(Sql("SELECT EVRNO FROM EVRAKNO WHERE EVRNOMODUL=44 AND EVRSIRANO=1"))
         Using f = Ac(kopya, kapat)
-            ' O7: the first request's rest becomes a new request, the second's is closed (the one focused last)
+            ' the first request's rest becomes a new request, the second's is closed (the one focused last)
             f.GridView1.FocusedRowHandle = 0
             f.txtTalepKalDurum.EditValue = 2
             Assert.Equal(2, CInt(f.GridView1.GetRowCellValue(0, "TALKALDURUM")))
@@ -242,7 +242,7 @@ Public Class FrmSatTeklifOnyTests
             Assert.Equal(7, CInt(akt("SATAKTTIPI")))
             Assert.Contains("Teklif Onaylandı", akt("SATAKTACIKLAMA").ToString)
         Next
-        ' O7: the rest of 100 - 90 as a new request; none for the closed one
+        ' the rest of 100 - 90 as a new request; none for the closed one
         Dim yeni = Tablo("SELECT TALID,TALMIKTAR,TALNO,TALSTKKOD FROM SATTALEP WHERE TALESKIID=@p0", kopya)
         Assert.Equal(1, yeni.Rows.Count)
         Assert.Equal(10D, CDec(yeni.Rows(0)("TALMIKTAR")))
@@ -251,7 +251,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O11_KontrollerYetkiVeVazgecmeHicbirSeyYazmaz()
+    Public Sub KontrollerYetkiVeVazgecmeHicbirSeyYazmaz()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim id = IkiTeklif(carA, carB)
         Dim durum As New Dictionary(Of String, Action(Of GridView)) From {
@@ -303,7 +303,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O11_TedarikciAdayinaSiparisOlmaz()
+    Public Sub TedarikciAdayinaSiparisOlmaz()
         Dim aday As String = Nothing
         Dim id = Talep(10)
         Satir(Teklif(aday, "Aday"), id, 10, 1, 5, 0, #1/1/2027#)
@@ -321,14 +321,14 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O8_O9_FiyatTipiTedarikcininSatirlarinaVeVadeFarkiTablosu()
+    Public Sub FiyatTipiTedarikcininSatirlarinaVeVadeFarkiTablosu()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim fisA = Teklif(carA)
         Dim id1 = IkiTeklif(carA, carB, fisA)
         Dim id2 = Talep(20)
         Satir(fisA, id2, 25, 1, 4, 5, #1/1/2027#)
         Using f = Ac(id1, id2)
-            ' O8: supplier A's price type 2 for all its lines; the order quantity capped at the request's
+            ' supplier A's price type 2 for all its lines; the order quantity capped at the request's
             Dim i = Enumerable.Range(0, f.GridView5.RowCount).First(Function(r) f.GridView5.GetRowCellValue(r, "SATTEKFISCARKOD").ToString = carA)
             f.GridView5.FocusedRowHandle = i
             f.GridView5.SetRowCellValue(i, "SATTEKHARFIYTIP", "2")
@@ -339,7 +339,7 @@ Public Class FrmSatTeklifOnyTests
             Assert.Equal("2", f.GridView2.GetRowCellValue(0, "SATTEKHARFIYTIP").ToString)
             Assert.Equal(20D, CDec(f.GridView2.GetRowCellValue(0, "SATTEKHARSIPMIKTAR")))
 
-            ' O9: 25 % a month: the 30-day price of a 10 cash price is 12.5, the 15-day one 10 x 1.25^0.5
+            ' 25 % a month: the 30-day price of a 10 cash price is 12.5, the 15-day one 10 x 1.25^0.5
             f.GridView1.FocusedRowHandle = 0
             f.txtOran.EditValue = 25
             f.BarButtonItem6.PerformClick()
@@ -362,7 +362,7 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O10_KaldirilanTalepKaydedilmez()
+    Public Sub KaldirilanTalepKaydedilmez()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim fisA = Teklif(carA)
         Dim kalan = IkiTeklif(carA, carB, fisA)
@@ -382,17 +382,17 @@ Public Class FrmSatTeklifOnyTests
     End Sub
 
     <Fact>
-    Public Sub O12_O13_O14_KartlarTeklifTedarikciVeKapat()
+    Public Sub KartlarTeklifTedarikciVeKapat()
         Dim carA As String = Nothing, carB As String = Nothing
         Dim id = IkiTeklif(carA, carB)
         Dim f = Ac(id)
         Try
-            ' O12: the request card
+            ' the request card
             f.btnTalepInfo.PerformClick()
             Using talep = Application.OpenForms.OfType(Of FrmSatTalepGiris).Last()
                 Assert.Equal(Sql("SELECT TALNO FROM SATTALEP WHERE TALID=@p0", id), talep.txtTalepNo.Text)
             End Using
-            ' O13: the focused line's quote, and its supplier's card
+            ' the focused line's quote, and its supplier's card
             f.GridView2.FocusedRowHandle = 0
             Dim fis = f.GridView2.GetRowCellValue(0, "SATTEKFISID").ToString
             Dim acilan As String = Nothing
@@ -422,7 +422,7 @@ Public Class FrmSatTeklifOnyTests
                 f.btnTedarikciBilgi.PerformClick()
             End Using
             Assert.Equal(carA, cari)
-            ' O14
+            ' close
             f.BarButtonItem4.PerformClick()
             Assert.True(f.IsDisposed OrElse Not f.Visible)
         Finally

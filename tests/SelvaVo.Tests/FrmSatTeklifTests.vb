@@ -1,7 +1,7 @@
 Imports ObredexCommon
 Imports ObredexCommon.Obredex.Editors
 
-' Purchase quote (FrmSatTeklif): jobs T1-T25 of the notes, through the form as the start and its callers open it.
+' Purchase quote (FrmSatTeklif): through the form as the start and its callers open it.
 Public Class FrmSatTeklifTests
 
     ''' <summary>A purchase request for a new stock code (type 1), as the request entry saves it.</summary>
@@ -57,7 +57,7 @@ Public Class FrmSatTeklifTests
         Return f
     End Function
 
-    ''' <summary>T13: adds the requests through "Talep Ekle", picking them in the request list dialog.</summary>
+    ''' <summary>Adds the requests through "Talep Ekle", picking them in the request list dialog.</summary>
     Private Sub TalepEkle(f As FrmSatTeklif, ParamArray talIdler As Integer())
         Diyalogda(Of FrmSatMlzTalepList)(Sub(l)
                                                   l.IResult.AddRange(talIdler)
@@ -73,7 +73,7 @@ Public Class FrmSatTeklifTests
     End Function
 
     <Fact>
-    Public Sub T1_T3_AcilisFiyatTipleriVeBasliklar()
+    Public Sub AcilisFiyatTipleriVeBasliklar()
         Using f = YeniForm()
             Dim tipler = CType(f.txtFiyatTipi.Properties.DataSource, DataTable)
             Assert.Equal(10, tipler.Rows.Count)
@@ -96,7 +96,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T5_KaydetEvrakNoFisSatirAktivite_T13_TalepEkle()
+    Public Sub KaydetEvrakNoFisSatirAktivite_TalepEkle()
         Dim tal = YeniTalep()
         Dim car = YeniCari()
         Sql("DELETE FROM EVRAKNO WHERE EVRNOMODUL=43 AND EVRSIRANO=2")
@@ -135,7 +135,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T5_KurallarKaydiDurdurur()
+    Public Sub KurallarKaydiDurdurur()
         Dim tal = YeniTalep()
         Using f = YeniForm()
             Assert.Equal(0, Kaydet(f))
@@ -170,7 +170,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T5_SatirYazilamazsaHicbirSeyKalmaz()
+    Public Sub SatirYazilamazsaHicbirSeyKalmaz()
         Dim tal = YeniTalep()
         Dim car = YeniCari()
         Dim sayac = CInt(Sql("SELECT EVRNO FROM EVRAKNO WHERE EVRNOMODUL=43 AND EVRSIRANO=1"))
@@ -186,7 +186,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T2_EskiBaslikSatirlarVade_T17_Dugmeler()
+    Public Sub EskiBaslikSatirlarVade_Dugmeler()
         Dim tal = YeniTalep(3)
         Dim car = YeniCari()
         Dim id = YeniTeklif(car, 7.5D, tal)
@@ -219,7 +219,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub AltToplam_FiyatTipiIskontoKdvDoviz_T11_T12()
+    Public Sub AltToplam_FiyatTipiIskontoKdvDoviz()
         Dim t1 = YeniTalep(10)
         Dim t2 = YeniTalep(2)
         Sql("INSERT INTO " & Islemler.MasterName & "..DOVIZKUR (DOVKOD,DOVTAR,DOVALIS,DOVSATIS) VALUES ('USD',GETDATE(),31.5,32)")
@@ -249,17 +249,17 @@ Public Class FrmSatTeklifTests
             Dim dovizler = CType(f.GridControl1.DataSource, DataTable)
             Assert.Equal(972D, CDec(dovizler.Select("SIPFISDOVKOD='USD'")(0)("SIPFISGENTOPLAM")))
             Assert.Equal(110D, CDec(dovizler.Select("SIPFISDOVKOD='TL'")(0)("SIPFISGENTOPLAM")))
-            ' T12: the second price type: 10 x 110 less 19% = 891; 2 x 60 = 120.
+            ' the second price type: 10 x 110 less 19% = 891; 2 x 60 = 120.
             f.txtFiyatTipi.EditValue = 2
             Assert.Equal(891D * 32 + 120D, CDec(f.txtTopMatrah.EditValue))
-            ' T11: a currency without a rate gives 0.
+            ' a currency without a rate gives 0.
             f.txtDovKod.SelectedItem = "TL"
             Assert.Equal(0D, CDec(f.txtDovKuru.EditValue))
         End Using
     End Sub
 
     <Fact>
-    Public Sub T6_T7_TedarikciVeVarsayilanKosullari()
+    Public Sub TedarikciVeVarsayilanKosullari()
         Dim car = YeniCari(uyari:="Kara gün")
         Dim odeme = YeniKod("ODM")
         Sql("INSERT INTO TTANODEME (ODEMEACIKLAMA) VALUES (@p0)", odeme)
@@ -283,7 +283,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T16_Siparislestir_T18_SiparisFisi()
+    Public Sub Siparislestir_SiparisFisi()
         Dim tal = YeniTalep(4)
         Dim car = YeniCari()
         Dim id = YeniTeklif(car, 12.5D, tal)
@@ -312,7 +312,7 @@ Public Class FrmSatTeklifTests
             f.btnSiparis.PerformClick()
             Assert.Contains("Siparişleştirilmiş Teklif Üzerinde Siparişleştirme İşlemi Yapılamaz ...", Messages.Gecmis)
 
-            ' T18: the linked order opens.
+            ' the linked order opens.
             Dim acilan As String = ""
             Diyalogda(Of ObredexOrderForms.FrmSiparis)(Sub(s)
                                                                 acilan = s.txtcarkod.Text
@@ -324,7 +324,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T16_SiparisKurallari_DovizliFiyatVeTakipNo()
+    Public Sub SiparisKurallari_DovizliFiyatVeTakipNo()
         Dim tal = YeniTalep(4)
         Dim car = YeniCari()
         Dim id = YeniTeklif(car, 10D, tal)
@@ -363,7 +363,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T8_T9_VadeGunTarihVeSatirlara()
+    Public Sub VadeGunTarihVeSatirlara()
         Dim tal = YeniTalep()
         Using f = YeniForm()
             TalepEkle(f, tal)
@@ -379,19 +379,19 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T4_Yeni_T14_Kaldir_T23_Sira_KapatirkenSorar()
+    Public Sub Yeni_Kaldir_Sira_KapatirkenSorar()
         Dim t1 = YeniTalep()
         Dim t2 = YeniTalep()
         Dim f = YeniForm()
         TalepEkle(f, t1, t2)
         f.CariGetir(YeniCari(), "", "Cari")
-        ' T23: row down and up.
+        ' row down and up.
         f.SatTeklifBanded1.FocusedRowHandle = 0
         f.btnAsagi.PerformClick()
         Assert.Equal(t1, CInt(f.SatTeklifBanded1.GetRowCellValue(1, "TALID")))
         f.btnYukari.PerformClick()
         Assert.Equal(t1, CInt(f.SatTeklifBanded1.GetRowCellValue(0, "TALID")))
-        ' T14: the focused request leaves the quote, and its amount the totals (4 x 10 + 4 x 20).
+        ' the focused request leaves the quote, and its amount the totals (4 x 10 + 4 x 20).
         f.SatTeklifBanded1.SetRowCellValue(0, "SATTEKHARFIYAT", 10D)
         f.SatTeklifBanded1.SetRowCellValue(1, "SATTEKHARFIYAT", 20D)
         Assert.Equal(120D, CDec(f.txtTopToplam.EditValue))
@@ -399,7 +399,7 @@ Public Class FrmSatTeklifTests
         Assert.Equal(1, f.SatTeklifBanded1.DataRowCount)
         Assert.Equal(t2, CInt(f.SatTeklifBanded1.GetRowCellValue(0, "TALID")))
         Assert.Equal(80D, CDec(f.txtTopToplam.EditValue))
-        ' T4: a new quote after confirming the unsaved changes clears the header.
+        ' a new quote after confirming the unsaved changes clears the header.
         Assert.True(f.Bekle)
         f.BarButtonItem4.PerformClick()
         Assert.Equal("", f.txtTedKod.Text)
@@ -419,7 +419,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T15_FiyatYapistir_T10_OzelKod()
+    Public Sub FiyatYapistir_OzelKod()
         Dim t1 = YeniTalep()
         Dim t2 = YeniTalep()
         Using f = YeniForm()
@@ -432,7 +432,7 @@ Public Class FrmSatTeklifTests
             f.SatTeklifBanded1.FocusedColumn = f.BandedGridColumn10
             f.btnYapistir.PerformClick()
             Assert.Contains("Lütfen Fiyat Sahası Seçiniz ...", Messages.Gecmis)
-            ' T10: the special-code pick list writes the picked code.
+            ' the special-code pick list writes the picked code.
             Diyalogda(Of ObredexForms.FrmListOzkod)(Sub(l)
                                                              l.Result.Add(New ObredexForms.FrmListOzkod.OzkodModel With {.OzKod = " OZ1 "})
                                                              l.DialogResult = DialogResult.OK
@@ -443,7 +443,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T19_T25_YazdirKartlarBelgelerDisaVer()
+    Public Sub YazdirKartlarBelgelerDisaVer()
         Dim tal = YeniTalep()
         Dim car = YeniCari()
         Dim id = YeniTeklif(car, 5D, tal)
@@ -467,9 +467,9 @@ Public Class FrmSatTeklifTests
             Assert.Equal(1, AcikKapat(Of FrmSatTalepGiris)())
             f.btnUrunDetay.PerformClick()
             Assert.Equal(1, AcikKapat(Of ObredexStokForms.FrmDetayStk)())
-            ' T24: the focused line shows its request's documents.
+            ' the focused line shows its request's documents.
             Assert.Equal(1, CType(f.UserDocument1.GridControl1.DataSource, DataTable).Rows.Count)
-            ' T25: export.
+            ' export.
             Dim disa = False
             Diyalogda(Of ObredexForms.FrmExport)(Sub(x)
                                                           disa = True
@@ -494,7 +494,7 @@ Public Class FrmSatTeklifTests
     End Sub
 
     <Fact>
-    Public Sub T6_T7_T5_GenelMuhasebeNetsisKarti()
+    Public Sub GenelMuhasebeNetsisKarti()
         Baslat()
         Dim kod = YeniKod("NTS")
         Sql("INSERT INTO TBLCASABIT (CARI_KOD,CARI_ISIM,VERGI_DAIRESI,VERGI_NUMARASI) VALUES (@p0,@p1,'Ulus','987')", kod, "Netsis " & kod)
@@ -508,7 +508,7 @@ Public Class FrmSatTeklifTests
                 Assert.Equal("Netsis " & kod, f.txtTedUnvan.Text)
                 Assert.Equal("987", f.txtVerHesNo.Text)
                 Assert.Equal("Cari", f.txtTedKodTip.Text)
-                ' T5 checks the supplier in the same table.
+                ' Saving checks the supplier in the same table.
                 Assert.True(Kaydet(f) > 0, String.Join(" | ", Messages.Gecmis))
             End Using
         Finally

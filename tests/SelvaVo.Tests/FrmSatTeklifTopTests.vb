@@ -163,7 +163,7 @@ Public Class FrmSatTeklifTopTests
         End Using
         Dim once = Tablo("SELECT TEDGRPKOD,TEDGRPTEKID FROM SATTEKFISTED WHERE TEDGRPFISID=@p0", refNo)
 
-        ' A third supplier typed into a blank row: its card, first address and terms fill the row (T-7).
+        ' A third supplier typed into a blank row: its card, first address and terms fill the row.
         Dim kod3 = TestOrtam.YeniKod("C")
         Sql("INSERT INTO CARKART (CARKOD,CARUNVAN,CARYETKILI,CARMUAFGUN) VALUES (@p0,@p1,N'Ayşe',45)", kod3, "Yeni " & kod3)
         Sql("INSERT INTO ADRESLER (ADRMODUL,ADRKOD1,ADRITEMNO,ADRTEL1,ADREMAIL1) VALUES (2,@p0,1,'555',@p1)", kod3, "y@test.local")
@@ -225,12 +225,12 @@ Public Class FrmSatTeklifTopTests
         Using frm As New FrmSatTeklifTop
             frm.Yeni()
             frm.Show()
-            ' T-9: days give the date, the date gives the days.
+            ' days give the date, the date gives the days.
             frm.txtVadeGun.EditValue = 10
             Assert.Equal(Now.AddDays(10).Date, CDate(frm.txtVadeTAr.EditValue).Date)
             frm.txtVadeTAr.EditValue = Now.Date.AddDays(20)
             Assert.Equal(20, CInt(frm.txtVadeGun.EditValue))
-            ' T-10: an edit makes the screen unsaved; Cancel keeps the form open.
+            ' an edit makes the screen unsaved; Cancel keeps the form open.
             Messages.Cevap = DialogResult.Cancel
             frm.Close()
             Assert.True(frm.Visible)
@@ -256,7 +256,7 @@ Public Class FrmSatTeklifTopTests
             Assert.True(frm.btnTalep.Enabled)
             Assert.True(frm.btnKartBilgileri.Enabled)
             Assert.False(frm.btnCarKart.Enabled)
-            ' T-11: a row is inserted at the focused supplier row and deleted again.
+            ' a row is inserted at the focused supplier row and deleted again.
             Dim n = frm.GridView1.DataRowCount
             frm.GridView1.FocusedRowHandle = 0
             frm.btnSatirEkle.PerformClick()
@@ -331,7 +331,7 @@ Public Class FrmSatTeklifTopTests
         Islemler.Config(0).MdlCrm = True
         Try
             Using frm = YeniTeklif(talIds, cariKod, adayKod)
-                ' T-24: no reference number, no print/mail/activity; T-21: the CRM setting shows the activity menu.
+                ' no reference number, no print/mail/activity; the CRM setting shows the activity menu.
                 Assert.False(frm.btnYazdir.Enabled)
                 Assert.False(frm.btnAktivite.Enabled)
                 Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, frm.btnAktivite.Visibility)
@@ -341,7 +341,7 @@ Public Class FrmSatTeklifTopTests
                 frm.GridView1.FocusedRowHandle = 0
                 Dim tekId = CInt(frm.GridView1.GetFocusedRowCellValue("TEDGRPTEKID"))
 
-                ' T-18: printing needs the design right.
+                ' printing needs the design right.
                 Dim acildi = False
                 Dim eski = Islemler.KulInfo.KULYETKIKOD
                 Islemler.KulInfo.KULYETKIKOD = "YETKISIZ"
@@ -361,7 +361,7 @@ Public Class FrmSatTeklifTopTests
                 frm.btnYazdir.PerformClick()
                 Assert.True(acildi)
 
-                ' T-19: the supplier's own quote opens as FrmSatTeklif.
+                ' the supplier's own quote opens as FrmSatTeklif.
                 Dim ed = CType(frm.secYazdir.CreateEditor(), DevExpress.XtraEditors.ButtonEdit)
                 ed.PerformClick(ed.Properties.Buttons(1))
                 Dim tek = Application.OpenForms.OfType(Of FrmSatTeklif).Single()
@@ -369,7 +369,7 @@ Public Class FrmSatTeklifTopTests
                 Assert.Equal(frm.GridView1.GetFocusedRowCellValue("TEDGRPKOD").ToString, tek.txtTedKod.Text)
                 tek.Dispose()
 
-                ' T-21: a new activity on the bulk quote.
+                ' a new activity on the bulk quote.
                 Diyalogda(Of ObredexCrmForms.FrmAktivite)(Sub(f)
                                                                                           f.txtKonu.Text = "arandı"
                                                                                           f.Kaydet()
@@ -421,16 +421,16 @@ Public Class FrmSatTeklifTopTests
             frm.Yeni()
             SatirEkle(frm, talId, talNo, carKod)
             frm.Show()
-            ' T-13: only the picture files of the request's folder; T-23 enlarges them.
+            ' only the picture files of the request's folder, enlarged on a double-click.
             Assert.Equal(1, frm.imageSlider1.Images.Count)
             Assert.True(Acar(Of ObredexPreview.FrmResim)(Sub() GetType(FrmSatTeklifTop).GetMethod("imageSlider1_DoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frm, {frm.imageSlider1, EventArgs.Empty})))
             Assert.True(frm.btnCarKart.Enabled)
-            Assert.True(Acar(Of FrmSatTalepGiris)(Sub() frm.btnTalep.PerformClick()))                         ' T-14
-            Assert.True(Acar(Of ObredexForms.FrmHizmetKarti)(Sub() frm.btnKartBilgileri.PerformClick()))        ' T-15 (Hizmet)
-            Assert.True(Acar(Of ObredexCariForms.FrmCariKart)(Sub() frm.btnCarKart.PerformClick()))             ' T-16
-            Assert.True(Acar(Of ObredexForms.FrmExport)(Sub() frm.btnDisaVer.PerformClick()))                   ' T-12
-            Assert.True(Acar(Of ObredexForms.FrmListOzkod)(Sub() frm.txtOzkod1.PerformClick(frm.txtOzkod1.Properties.Buttons(0)))) ' T-22
-            ' T-11/T-17: supplier tools and cards.
+            Assert.True(Acar(Of FrmSatTalepGiris)(Sub() frm.btnTalep.PerformClick()))
+            Assert.True(Acar(Of ObredexForms.FrmHizmetKarti)(Sub() frm.btnKartBilgileri.PerformClick()))
+            Assert.True(Acar(Of ObredexCariForms.FrmCariKart)(Sub() frm.btnCarKart.PerformClick()))
+            Assert.True(Acar(Of ObredexForms.FrmExport)(Sub() frm.btnDisaVer.PerformClick()))
+            Assert.True(Acar(Of ObredexForms.FrmListOzkod)(Sub() frm.txtOzkod1.PerformClick(frm.txtOzkod1.Properties.Buttons(0))))
+            ' supplier tools and cards.
             frm.GridView1.FocusedRowHandle = 0
             frm.GridView1.SetFocusedRowCellValue("TEDGRPTIP", "Cari")
             frm.GridView1.SetFocusedRowCellValue("TEDGRPKOD", carKod)

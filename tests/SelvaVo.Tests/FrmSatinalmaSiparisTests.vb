@@ -45,7 +45,7 @@ Public Class FrmSatinalmaSiparisTests
             Assert.Equal(10D, CDec(frm.GridView1.GetRowCellValue(0, "TUTAR")))
             Assert.StartsWith(talNo & "/", frm.GridView1.GetRowCellValue(0, "TAKIPNO").ToString)
 
-            ' S-4: select every line, then none.
+            ' select every line, then none.
             frm.BarButtonItem1.PerformClick()
             Assert.Equal(2, frm.GridView1.SelectedRowsCount)
             frm.BarButtonItem2.PerformClick()

@@ -8,11 +8,11 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports ObredexCommon.Obredex.Editors
 Imports SelvaVo.Compoments.Edit
 
-' The quantity editor helper (Compoments/Edit/obredexMiktar): jobs E1-E3.
+' The quantity editor helper (Compoments/Edit/obredexMiktar).
 Public Class ObredexMiktarTests
 
     <Fact>
-    Public Sub E1_E2_SutunVeKutuBicimi_NegatifKirmizi()
+    Public Sub SutunVeKutuBicimi_NegatifKirmizi()
         Baslat()
         Dim m As New obredexMiktar
         Dim dt As New DataTable
@@ -26,19 +26,19 @@ Public Class ObredexMiktarTests
             frm.Controls.AddRange({grid, kutu, hesap})
             frm.Show()
 
-            ' E1: a grid column shows three decimals and gets a right-aligned text editor
+            ' a grid column shows three decimals and gets a right-aligned text editor
             m.Ayar(3, c)
             Assert.Equal((1234.5D).ToString("n3"), v.GetRowCellDisplayText(0, c))
             Dim repo = Assert.IsType(Of RepositoryItemTextEdit)(c.ColumnEdit)
             Assert.Equal("n3", repo.EditFormat.FormatString)
 
-            ' E1: a text box: formats, mask, and the sign colour
+            ' a text box: formats, mask, and the sign colour
             m.Ayar(2, kutu)
             Assert.Equal("n2", kutu.Properties.DisplayFormat.FormatString)
             Assert.Equal("n2", kutu.Properties.MaskSettings.Get("mask"))
             kutu.EditValue = 1234.5D
             Assert.Equal((1234.5D).ToString("n2"), kutu.Text)
-            ' E2: a negative value turns the box red with white text, a positive one back
+            ' a negative value turns the box red with white text, a positive one back
             kutu.EditValue = -3D
             Assert.Equal(DXSkinColors.ForeColors.Critical, kutu.Properties.Appearance.BackColor)
             Assert.Equal(Color.White, kutu.Properties.Appearance.ForeColor)
@@ -57,7 +57,7 @@ Public Class ObredexMiktarTests
     End Sub
 
     <Fact>
-    Public Sub E3_TarihKisaltmalari()
+    Public Sub TarihKisaltmalari()
         Baslat()
         Dim m As New obredexMiktar
         Using frm As New Form, t As New TextEdit

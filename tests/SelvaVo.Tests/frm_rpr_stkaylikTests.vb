@@ -5,7 +5,7 @@ Imports ObredexForms
 Imports ObredexStokForms
 Imports SelvaVo
 
-' The stock holding report (frm_rpr_stkaylik): jobs D1-D6.
+' The stock holding report (frm_rpr_stkaylik).
 Public Class frm_rpr_stkaylikTests
 
     ''' <summary>Three items of one range: A sold 100 in Jan-Mar (+ 7 in April, outside), balance 40, price 5; B balance 70; C unsold.</summary>
@@ -31,7 +31,7 @@ Public Class frm_rpr_stkaylikTests
     End Function
 
     <Fact>
-    Public Sub D3_D6_ListeleAylikOrtalamaCarpiBakiye()
+    Public Sub ListeleAylikOrtalamaCarpiBakiye()
         Baslat()
         Dim on1 = Hazirla()
         Using f = DirectCast(SelvaVo.Program.FormOlustur({"frm_rpr_stkaylik"}), frm_rpr_stkaylik)
@@ -58,7 +58,7 @@ Public Class frm_rpr_stkaylikTests
             f.SimpleButton1.PerformClick()
             Assert.Equal(3, f.GridView1.RowCount)
 
-            ' D6: the row indicator shows the row number
+            ' the row indicator shows the row number
             Dim info As New DevExpress.XtraGrid.Views.Grid.IndicatorObjectInfoArgs
             Dim e As New DevExpress.XtraGrid.Views.Grid.RowIndicatorCustomDrawEventArgs(1, Nothing, Drawing.Rectangle.Empty, info, New DevExpress.Utils.AppearanceObject)
             f.indicator(f.GridView1, e)
@@ -67,7 +67,7 @@ Public Class frm_rpr_stkaylikTests
     End Sub
 
     <Fact>
-    Public Sub D1_YerlesimKullaniciyaGoreSaklanir()
+    Public Sub YerlesimKullaniciyaGoreSaklanir()
         Baslat()
         Using f As New frm_rpr_stkaylik
             f.Show()
@@ -87,7 +87,7 @@ Public Class frm_rpr_stkaylikTests
     End Sub
 
     <Fact>
-    Public Sub D3_TarihlerVeCarpanZorunlu()
+    Public Sub TarihlerVeCarpanZorunlu()
         Baslat()
         Using f As New frm_rpr_stkaylik
             f.Show()
@@ -105,7 +105,7 @@ Public Class frm_rpr_stkaylikTests
     End Sub
 
     <Fact>
-    Public Sub D2_KodSecilirVeTemizlenir()
+    Public Sub KodSecilirVeTemizlenir()
         Baslat()
         Dim kod = YeniKod("R")
         Sql("INSERT INTO STKKART(STKKOD,STKCINSI) VALUES(@p0,'Seçilen')", kod)
@@ -142,7 +142,7 @@ Public Class frm_rpr_stkaylikTests
     End Sub
 
     <Fact>
-    Public Sub D4_D5_DisaVerVeStokDetayi()
+    Public Sub DisaVerVeStokDetayi()
         Baslat()
         Dim on1 = Hazirla()
         Using f As New frm_rpr_stkaylik
@@ -173,11 +173,11 @@ Public Class frm_rpr_stkaylikTests
                                End Sub
             t.Start()
             Try
-                ' D4
+                ' export
                 f.SimpleButton2.PerformClick()
                 Dim metin = IO.File.ReadAllText(yol)
                 Assert.Contains(on1 & "B", metin)
-                ' D5: a double-click on a row opens its stock detail; the wait form is gone by then
+                ' a double-click on a row opens its stock detail; the wait form is gone by then
                 f.GridView1.FocusedRowHandle = Satir(f, on1 & "B")
                 f.GetType().GetMethod("GridControl1_DoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f, {f.GridControl1, EventArgs.Empty})
                 Assert.StartsWith("Stok Detay - " & on1 & "B", baslik)
