@@ -41,8 +41,6 @@ Namespace DevExpress.XtraGrid
             If value Is Nothing Then Return ""
             If String.IsNullOrEmpty(DisplayFormat) Then Return Convert.ToString(value)
             Try
-                ' A bare format specifier ("n3") formats the value itself.
-                If Not DisplayFormat.Contains("{") AndAlso TypeOf value Is IFormattable Then Return DirectCast(value, IFormattable).ToString(DisplayFormat, Nothing)
                 Return String.Format(DisplayFormat, value)
             Catch ex As FormatException
                 Return Convert.ToString(value)
