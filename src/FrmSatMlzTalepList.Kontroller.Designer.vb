@@ -1,6 +1,62 @@
 Partial Class FrmSatMlzTalepList
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Friend WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Friend WithEvents SatTalepGridView1 As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents colTALNO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALTAR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALTALEPTAR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALTALEPEDEN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALBIRIMAMIRI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALKODTIP As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALSTKKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALSTKCINS As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALSTKBRM As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMIKTAR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALDEPO As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALCARKOD As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALCARUNVAN As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALACIKLAMA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZMARKA As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZKALITE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZMEKANIK As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZMATERYAL As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZOZKUTLE As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALMLZSEKLI As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALEBT0 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALEBT1 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALEBT2 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALEBT3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALTOPBRMAGR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents colTALTOPAGR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents BarButtonItem1 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlRight As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents btnDuzenle As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem5 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SatTalepDockManager1 As DevExpress.XtraBars.Docking.DockManager
+    Friend WithEvents DockPanel1 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockPanel1_Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents DockPanel3 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockPanel3_Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents DockPanel2 As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockPanel2_Container As DevExpress.XtraBars.Docking.ControlContainer
+    Friend WithEvents BarButtonItem7 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem8 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarHeaderItem1 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents BarHeaderItem2 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents BarButtonItem9 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem10 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem11 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarHeaderItem3 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents BarButtonItem12 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarHeaderItem4 As DevExpress.XtraBars.BarHeaderItem
     Friend WithEvents btnMusteriInfo As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem14 As DevExpress.XtraBars.BarButtonItem
     Friend WithEvents BarButtonItem15 As DevExpress.XtraBars.BarButtonItem

@@ -68,4 +68,49 @@ Partial Class userTopluTalep
     Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
     Friend WithEvents UserStokBakiye1 As ObredexComponents.userStokBakiye
     Friend WithEvents BarManager1 As DevExpress.XtraBars.BarManager
+    Friend WithEvents BarHeaderItem1 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents btnYeniUrunKarti As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUrunKarti As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnUrunDetay As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarHeaderItem2 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents btnYeniHizmetKarti As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnEskiHizmet As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarHeaderItem3 As DevExpress.XtraBars.BarHeaderItem
+    Friend WithEvents btnYeniTedarikci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnSeciliTedarikci As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents barDockControlTop As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlBottom As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents barDockControlLeft As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BarDockControl1 As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents Bar1 As DevExpress.XtraBars.Bar
+    Friend WithEvents btnKaydet As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents btnKaydetYeni As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem2 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem3 As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents BarButtonItem4 As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents GridControl1 As DevExpress.XtraGrid.GridControl
+    Public WithEvents GridViewSatTalepTop As DevExpress.XtraGrid.Views.Grid.GridView
+    Public WithEvents txtDepo As DevExpress.XtraEditors.ButtonEdit
+    Public WithEvents txtTalepTar As DevExpress.XtraEditors.DateEdit
+    Public WithEvents txtTalepEden As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtBirimAmiri As DevExpress.XtraEditors.LookUpEdit
+    Public WithEvents txtAciklama As DevExpress.XtraEditors.ButtonEdit
+    Public WithEvents btnSatirEkle As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnSatirSil As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnOtomatikGenislik As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnYukari As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnAsagi As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnCopy As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnYapistir As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnDisardanAl As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnDisaVer As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnSutunSecimi As DevExpress.XtraBars.BarButtonItem
+    Public WithEvents btnDetayBilgi As DevExpress.XtraBars.BarSubItem
+    Public WithEvents Bar2 As DevExpress.XtraBars.Bar
+    Public WithEvents StandaloneBarDockControl3 As DevExpress.XtraBars.StandaloneBarDockControl
+    Friend WithEvents colTALSATONTAR As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn3 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn4 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents GridColumn5 As DevExpress.XtraGrid.Columns.GridColumn
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
 End Class

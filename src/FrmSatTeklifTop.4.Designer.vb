@@ -1,4 +1,0 @@
-Partial Class FrmSatTeklifTop
-    Inherits DevExpress.XtraBars.Ribbon.RibbonForm
-
-End Class
