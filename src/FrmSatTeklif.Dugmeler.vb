@@ -108,8 +108,6 @@ Partial Public Class FrmSatTeklif
                     ' "no date" and is shown blank rather than as a real date.
                     If CDate(e.Value).Year = 1900 Then
                         e.DisplayText = ""
-                    Else
-                        e.DisplayText = e.Value
                     End If
                 End If
             End If
