@@ -241,14 +241,10 @@ Partial Public Class FrmSatTalepGiris
     End Sub
 
     Private Sub ResimleriTemizle()
-        Dim Eskiler As New List(Of Image)
-        For Each img As Image In txtImages.Images
-            Eskiler.Add(img)
+        For i = 0 To txtImages.Images.Count - 1
+            txtImages.Images(i).Dispose()
         Next
         txtImages.Images.Clear()
-        For Each img As Image In Eskiler
-            If img IsNot Nothing Then img.Dispose()
-        Next
     End Sub
 
     ''' <summary>
