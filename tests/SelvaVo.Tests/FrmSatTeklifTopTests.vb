@@ -304,7 +304,7 @@ Public Class FrmSatTeklifTopTests
         Dim talNo = YeniKod("TLP")
         Dim talId = TalepYap(talNo)
         Sql("INSERT INTO SATAKT (SATAKTREFNO,SATAKTTIPI) VALUES (@p0,1)", talId)
-        Dim satirlar = -1, termin As Object = Nothing
+        Dim satirlar = -1, termin As Object = Nothing, birim As Object = Nothing
         Using liste As New FrmSatMlzTalepList(ObredexCommon.Obredex.Enums.SatinAlmaDurum.Tumu, False)
             liste.Show()
             Application.DoEvents()
@@ -314,6 +314,7 @@ Public Class FrmSatTeklifTopTests
             Diyalogda(Of FrmSatTeklifTop)(Sub(f)
                                                                          satirlar = f.BandedGridView1.DataRowCount
                                                                          termin = f.BandedGridView1.GetRowCellValue(0, "SATTEKHARTERMINTAR")
+                                                                         birim = f.BandedGridView1.GetRowCellValue(0, "TALSTKBRM")
                                                                          f.Close()
                                                                      End Sub)
             liste.btnTeklifOlustur.PerformClick()
@@ -321,6 +322,8 @@ Public Class FrmSatTeklifTopTests
         Assert.Equal(1, satirlar)
         ' Load keeps the term date the list passed in (the requested date).
         Assert.Equal(New Date(2026, 3, 5), CDate(termin).Date)
+        ' The line keeps the request's unit.
+        Assert.Equal("Adet", birim.ToString)
     End Sub
 
     <Fact>
