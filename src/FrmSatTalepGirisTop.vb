@@ -747,7 +747,7 @@ Public Class FrmSatTalepGirisTop
                     ' fails, the error is shown and the lead time falls back to 0, so saving goes
                     ' on with the order date set to now.
                     Dim Mxtedarik = 0R
-                    If CInt(ObredexCommon.Obredex.Params.ParamList.Satinalma.GTalepStokKontrolKullan) = 1 AndAlso CInt(KodTip) <> ObredexCommon.Obredex.Satinalma.SatinalmaKodTipi.Hizmet Then
+                    If CInt(ObredexCommon.Obredex.Params.ParamList.Satinalma.GTalepStokKontrolKullan) = 1 AndAlso KodTip <> "" AndAlso CInt(KodTip) <> ObredexCommon.Obredex.Satinalma.SatinalmaKodTipi.Hizmet Then
                         Dim _con As New SqlClient.SqlConnection(ObredexCommon.Islemler.Command.Connection.ConnectionString)
                         Try
                             If _con.State = ConnectionState.Open Then _con.Close()

@@ -168,6 +168,12 @@ Public Class FrmSatTalepGirisTopTests
             Grid(f).SetRowCellValue(0, "TALTALEPTAR", Date.Today.AddDays(10))
             Assert.Equal(Date.Today.AddDays(5), CDate(Grid(f).GetRowCellValue(0, "TALSATONTAR")))
             Grid(f).SetRowCellValue(1, "TALTALEPTAR", Date.Today.AddDays(7))
+            ' A code typed before its code type is left out of the save.
+            Grid(f).FocusedRowHandle = 2
+            Grid(f).SetRowCellValue(2, "TALTALEPTAR", Date.Today.AddDays(7))
+            Grid(f).SetRowCellValue(2, "TALSATONTAR", Date.Today.AddDays(7))
+            Grid(f).SetRowCellValue(2, "TALSTKKOD", stk2)
+            Grid(f).SetRowCellValue(2, "TALMIKTAR", 1D)
             Kaydet(f)
             Assert.Contains(New Messages().Saved, Messages.Gecmis)
             Assert.Equal(DialogResult.OK, f.DialogResult)
@@ -181,6 +187,7 @@ Public Class FrmSatTalepGirisTopTests
                 Assert.Equal("01|ADMIN|ADMIN|KOLI", String.Join("|", r("TALDEPO"), r("TALBIRIMAMIRI"), r("TALTALEPEDEN"), r("TALSTKBRM")))
                 Assert.Equal(Date.Today.AddDays({5, 0}(i)), CDate(r("TALSATONTAR")).Date)
             Next
+            Assert.Equal("", Hucre(f, 2, "TALID"))
         End Using
     End Sub
 
