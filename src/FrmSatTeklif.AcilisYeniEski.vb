@@ -193,7 +193,7 @@ Partial Public Class FrmSatTeklif
                 ' stored Date.MinValue.
                 Dim TeslimatTarihi As Date = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARVADETAR").ToString = "", "01.01.1900", CDate(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARVADETAR").ToString))
                 Dim TerminTarihi As Date = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARTERMINTAR").ToString = "", "01.01.1900", CDate(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARTERMINTAR").ToString))
-                Dim DvzKur As Integer = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARDOVKUR").ToString = "", 0, CInt(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARDOVKUR").ToString))
+                Dim DvzKur As Decimal = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARDOVKUR").ToString = "", 0, CDec(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARDOVKUR").ToString))
                 Dim VadeGun As Integer = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARVADEGUN").ToString = "", 0, CInt(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARVADEGUN").ToString))
                 Dim Fiyat As Decimal = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARFIYAT").ToString = "", 0, CDec(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARFIYAT").ToString))
                 Dim Tutar As Decimal = If(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARTUTAR").ToString = "", 0, CDec(SatTeklifBanded1.GetRowCellValue(I, "SATTEKHARTUTAR").ToString))

@@ -179,8 +179,8 @@ Yinede Yeni Kayıt Açmak İstediğinizden Emin misiniz...", True) = DialogResul
                 Else
                     Exit Sub
                 End If
-                Yeni()
             End If
+            Yeni()
         Catch ex As Exception
         End Try
     End Sub
@@ -262,10 +262,8 @@ order by a.CARKOD,a.[Tipi]"
                     End If
                 Else
                     If Baglanti.State = ConnectionState.Open Then Baglanti.Close()
-                    Dim frm As New ObredexCariForms.FrmListCarKart(True)
-                    If frm.ShowDialog = DialogResult.OK Then
-                        CariGetir(frm.Result(0).CarKod, "", "Cari")
-                    End If
+                    ' The box's button opens the card list of the table the count read.
+                    txtTedKod_ButtonClick(txtTedKod, Nothing)
                 End If
             End If
         Catch ex As Exception

@@ -215,6 +215,15 @@ Public Class FrmSatTeklifTests
             Assert.False(f.btnSiparis.Enabled)
             Assert.True(f.btnSiparisFisi.Enabled)
             Assert.False(f.BarButtonItem1.Enabled)
+            ' With nothing unsaved, "Yeni" opens a new quote without asking.
+            Assert.False(f.Bekle)
+            f.BarButtonItem4.PerformClick()
+            Assert.Equal("", f.txtRefNo.Text)
+        End Using
+        ' A line's rate below 1 stays.
+        Sql("UPDATE SATTEKHAR SET SATTEKHARDOVKUR=0.4 WHERE SATTEKHARFISID=@p0", id)
+        Using f = EskiForm(id)
+            Assert.Equal(0.4D, CDec(f.SatTeklifBanded1.GetRowCellValue(0, "SATTEKHARDOVKUR")))
         End Using
     End Sub
 
@@ -510,6 +519,20 @@ Public Class FrmSatTeklifTests
                 Assert.Equal("Cari", f.txtTedKodTip.Text)
                 ' Saving checks the supplier in the same table.
                 Assert.True(Kaydet(f) > 0, String.Join(" | ", Messages.Gecmis))
+                ' With no single match, Enter opens the list of the same table.
+                Dim liste As String = Nothing
+                Using tm = Diyalogda(Of Form)(Sub(l)
+                                                  liste = l.GetType.Name
+                                                  CallByName(l, "txtAra", CallType.Get).Text = kod
+                                                  CallByName(l, "Listele", CallType.Method)
+                                                  CallByName(l, "Sec", CallType.Method)
+                                                  If l.Visible Then l.Close()
+                                              End Sub)
+                    f.txtTedKod.Text = "YOK" & kod
+                    Tus(f.txtTedKod)
+                End Using
+                Assert.Equal("FrmListNCarKart", liste)
+                Assert.Equal("Netsis " & kod, f.txtTedUnvan.Text)
             End Using
         Finally
             Islemler.Uygulama = eski
