@@ -210,7 +210,7 @@ order by BASTANITEMNO"
             Dim _Grid = New ObredexCommon.Obredex.Views.Grid(GridView5)
             _Grid.Indicator(50)
         Catch ex As Exception
-
+            Msg.Hata(ex)
         End Try
     End Sub
 
@@ -388,12 +388,12 @@ order by BASTANITEMNO"
                     End If
                 Next
 
-                ' Fallback when the suffix loop gave 0: type "1" maps to the unnumbered column,
-                ' and other numeric types map to SATTEKHARFIYATn. Type "1" with SATTEKHARFIYAT 7
-                ' and quantity 4 gives 28.
-                If seciliFiyat = 0D AndAlso IsNumeric(fiyatTipi) AndAlso fiyatTipi <> "0" Then
+                ' Fallback when the suffix loop gave 0: types "1" and "0" map to the unnumbered
+                ' column, as on opening, and other numeric types map to SATTEKHARFIYATn. Type "1"
+                ' with SATTEKHARFIYAT 7 and quantity 4 gives 28.
+                If seciliFiyat = 0D AndAlso IsNumeric(fiyatTipi) Then
                     Dim fiyatKol As String = "SATTEKHARFIYAT" & fiyatTipi
-                    If fiyatTipi = "1" Then fiyatKol = "SATTEKHARFIYAT"
+                    If fiyatTipi = "1" OrElse fiyatTipi = "0" Then fiyatKol = "SATTEKHARFIYAT"
                     If View.Columns(fiyatKol) IsNot Nothing Then
                         Dim fiyatVal As Object = View.GetRowCellValue(rowHandle, fiyatKol)
                         If IsNumeric(fiyatVal) Then

@@ -1358,7 +1358,7 @@ Partial Class FrmSatTeklifOny
         Me.colTALMIKTAR.FieldName = "TALMIKTAR"
         Me.colTALMIKTAR.Name = "colTALMIKTAR"
         Me.colTALMIKTAR.OptionsColumn.ReadOnly = True
-        Me.colTALMIKTAR.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TALMIKTAR", "n3")})
+        Me.colTALMIKTAR.Summary.AddRange(New DevExpress.XtraGrid.GridSummaryItem() {New DevExpress.XtraGrid.GridColumnSummaryItem(DevExpress.Data.SummaryItemType.Sum, "TALMIKTAR", "{0:n3}")})
         Me.colTALMIKTAR.Visible = True
         Me.colTALMIKTAR.VisibleIndex = 9
         '

@@ -304,8 +304,9 @@ Partial Public Class FrmSatTeklifOny
                     tcp_Dr.Close()
 
                     ' Header data comes from the first Dt row with this supplier code, so when
-                    ' several quotes share a supplier only that row's totals and currency are
-                    ' used. No matching row throws and rolls the whole save back.
+                    ' several quotes share a supplier only that row's terms and currency are
+                    ' used; the totals are summed from the order lines below. No matching row
+                    ' throws and rolls the whole save back.
                     Dim satTekFisDr As DataRow = Dt.Select("SATTEKFISCARKOD = '" & eskiCarKod.Replace("'", "''") & "'")(0)
 
                     Dim SIPFIS As New Obredex.Data.Eta.Models.ModelSiparisGrup.SIPFIS() With {
@@ -524,6 +525,12 @@ Partial Public Class FrmSatTeklifOny
                         Sorgu1.Parameters.Clear()
 
                     Next
+                    SIPFIS.SIPFISMALTOP = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARTUTAR)
+                    SIPFIS.SIPFISKALINDTTOP = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARTOPLAMIND)
+                    SIPFIS.SIPFISKDVTUTARI = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARKDVTUTAR)
+                    SIPFIS.SIPFISKDVMATRAHI = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARKDVMATRAH)
+                    SIPFIS.SIPFISGENTOPLAM = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARTOPLAMTUT)
+                    SIPFIS.SIPFISGENDOVTOP = SIPFIS.SIPHAREKET.Sum(Function(h) h.SIPHARDOVTUTAR * (1 + h.SIPHARKDVYUZ / 100))
 
                     SIPFISGRUP.Add(SIPFIS)
                 Next

@@ -152,6 +152,9 @@ Public Class FrmSatTeklifOnyTests
             Assert.Equal(20D, CDec(f.txtKalMiktar.EditValue))
             v.SetRowCellValue(0, "SATTEKHARFIYTIP", 2)
             Assert.Equal(550D, CDec(v.GetRowCellValue(0, "SATTEKHARTUTAR")))
+            ' The blank type (0) takes the base price, as on opening.
+            v.SetRowCellValue(0, "SATTEKHARFIYTIP", 0)
+            Assert.Equal(500D, CDec(v.GetRowCellValue(0, "SATTEKHARTUTAR")))
         End Using
     End Sub
 
@@ -232,6 +235,9 @@ Public Class FrmSatTeklifOnyTests
         Assert.Equal(120D, CDec(la("SIPHARKDVTUTAR")))
         Assert.Equal("01", la("SIPHARDEPOKOD"))
         Assert.Equal(12D, CDec(b(0)("SIPHARFIYAT")))
+        ' the order's totals are those of its own lines (600 + 120, VAT 20 %)
+        Dim toplam = Tablo("SELECT SIPFISMALTOP,SIPFISKDVTUTARI,SIPFISGENTOPLAM FROM SIPFIS WHERE SIPFISREFNO=@p0", a(0)("SIPFISREFNO")).Rows(0)
+        Assert.Equal({720D, 144D, 864D}, toplam.ItemArray.Select(Function(x) CDec(x)).ToArray())
         ' a request split over two suppliers: tracking numbers -1 and -2, one SATTAKIP row each
         Assert.Equal({takip & "-1", takip & "-2"}, sip.Select("SIPHAREKINT1=" & kopya).Select(Function(r) r("SIPHARTAKIPNO").ToString).OrderBy(Function(s) s).ToArray())
         Assert.Equal(2, CInt(Sql("SELECT COUNT(*) FROM SATTAKIP WHERE TALID=@p0 AND TALTAKIPNO=@p1", kopya, takip)))
