@@ -162,7 +162,8 @@ and ADRITEMNO=1"
                 Exit Sub
             End If
         Catch ex As Exception
-
+            YanBekle = False
+            Msg.Hata(ex)
         End Try
 
     End Sub
