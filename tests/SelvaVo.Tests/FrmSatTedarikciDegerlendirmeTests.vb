@@ -188,25 +188,6 @@ Public Class FrmSatTedarikciDegerlendirmeTests
         End Try
     End Sub
 
-    ''' <summary>Picks the row of code in the pick list T once its modal loop runs (a timer of the UI thread).</summary>
-    Private Shared Function Secimde(Of T As Form)(kod As String) As Timer
-        Dim z As New Timer With {.Interval = 150}
-        AddHandler z.Tick, Sub()
-                               Dim l = Application.OpenForms.OfType(Of T).FirstOrDefault()
-                               If l Is Nothing OrElse Not l.Visible Then Return
-                               z.Stop()
-                               Try
-                                   CallByName(l, "txtAra", CallType.Get).Text = kod
-                                   CallByName(l, "Listele", CallType.Method)
-                                   CallByName(l, "Sec", CallType.Method)
-                               Finally
-                                   If l.Visible Then l.Close()
-                               End Try
-                           End Sub
-        z.Start()
-        Return z
-    End Function
-
     <Fact>
     Public Sub TedarikciUygulamayaGoreSecilir()
         Baslat()

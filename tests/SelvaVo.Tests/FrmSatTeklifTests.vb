@@ -520,19 +520,13 @@ Public Class FrmSatTeklifTests
                 ' Saving checks the supplier in the same table.
                 Assert.True(Kaydet(f) > 0, String.Join(" | ", Messages.Gecmis))
                 ' With no single match, Enter opens the list of the same table.
-                Dim liste As String = Nothing
-                Using tm = Diyalogda(Of Form)(Sub(l)
-                                                  liste = l.GetType.Name
-                                                  CallByName(l, "txtAra", CallType.Get).Text = kod
-                                                  CallByName(l, "Listele", CallType.Method)
-                                                  CallByName(l, "Sec", CallType.Method)
-                                                  If l.Visible Then l.Close()
-                                              End Sub)
+                Dim kod2 = YeniKod("NTS")
+                Sql("INSERT INTO TBLCASABIT (CARI_KOD,CARI_ISIM) VALUES (@p0,@p1)", kod2, "Netsis " & kod2)
+                Using Secimde(Of Form)(kod2)
                     f.txtTedKod.Text = "YOK" & kod
                     Tus(f.txtTedKod)
                 End Using
-                Assert.Equal("FrmListNCarKart", liste)
-                Assert.Equal("Netsis " & kod, f.txtTedUnvan.Text)
+                Assert.Equal("Netsis " & kod2, f.txtTedUnvan.Text)
             End Using
         Finally
             Islemler.Uygulama = eski

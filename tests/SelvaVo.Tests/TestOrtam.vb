@@ -136,6 +136,19 @@ Public Module TestOrtam
             ust + d.Rows(h).Height <= d.VerticalScrollingOffset + d.DisplayRectangle.Height - d.ColumnHeadersHeight
     End Function
 
+    ''' <summary>Picks the row of code in the next pick list T that a job opens (searched, chosen, closed).</summary>
+    Public Function Secimde(Of T As Form)(kod As String) As Timer
+        Return Diyalogda(Of T)(Sub(l)
+                                   Try
+                                       CallByName(l, "txtAra", CallType.Get).Text = kod
+                                       CallByName(l, "Listele", CallType.Method)
+                                       CallByName(l, "Sec", CallType.Method)
+                                   Finally
+                                       If l.Visible Then l.Close()
+                                   End Try
+                               End Sub)
+    End Function
+
     ''' <summary>A code no earlier run has used, for test rows that must not meet old ones.</summary>
     Public Function YeniKod(onEk As String) As String
         Return onEk & Guid.NewGuid().ToString("N").Substring(0, 8).ToUpperInvariant()
